@@ -1,0 +1,2 @@
+Partial Class RgCtrlDBDataSet1
+End Class

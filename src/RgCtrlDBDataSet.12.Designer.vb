@@ -8,6 +8,240 @@ Partial Public Class RgCtrlDBDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableRgMsGroup = CType(Me.Table,RgMsGroupDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property GrpSysNo() As Integer
+            Get
+                Return CType(Me(Me.tableRgMsGroup.GrpSysNoColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableRgMsGroup.GrpSysNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property GrpNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRgMsGroup.GrpNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'RgMsGroup' にある列 'GrpNo' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRgMsGroup.GrpNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property GrpName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRgMsGroup.GrpNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'RgMsGroup' にある列 'GrpName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRgMsGroup.GrpNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rsv1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRgMsGroup.Rsv1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'RgMsGroup' にある列 'Rsv1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRgMsGroup.Rsv1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rsv2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRgMsGroup.Rsv2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'RgMsGroup' にある列 'Rsv2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRgMsGroup.Rsv2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rsv3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRgMsGroup.Rsv3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'RgMsGroup' にある列 'Rsv3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRgMsGroup.Rsv3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property AddDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableRgMsGroup.AddDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'RgMsGroup' にある列 'AddDate' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRgMsGroup.AddDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property AddM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRgMsGroup.AddMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'RgMsGroup' にある列 'AddM' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRgMsGroup.AddMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property UppDate() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRgMsGroup.UppDateColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'RgMsGroup' にある列 'UppDate' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRgMsGroup.UppDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property UpM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRgMsGroup.UpMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'RgMsGroup' にある列 'UpM' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRgMsGroup.UpMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DelFlg() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRgMsGroup.DelFlgColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'RgMsGroup' にある列 'DelFlg' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRgMsGroup.DelFlgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsGrpNoNull() As Boolean
+            Return Me.IsNull(Me.tableRgMsGroup.GrpNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetGrpNoNull()
+            Me(Me.tableRgMsGroup.GrpNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsGrpNameNull() As Boolean
+            Return Me.IsNull(Me.tableRgMsGroup.GrpNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetGrpNameNull()
+            Me(Me.tableRgMsGroup.GrpNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRsv1Null() As Boolean
+            Return Me.IsNull(Me.tableRgMsGroup.Rsv1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRsv1Null()
+            Me(Me.tableRgMsGroup.Rsv1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRsv2Null() As Boolean
+            Return Me.IsNull(Me.tableRgMsGroup.Rsv2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRsv2Null()
+            Me(Me.tableRgMsGroup.Rsv2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRsv3Null() As Boolean
+            Return Me.IsNull(Me.tableRgMsGroup.Rsv3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRsv3Null()
+            Me(Me.tableRgMsGroup.Rsv3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsAddDateNull() As Boolean
+            Return Me.IsNull(Me.tableRgMsGroup.AddDateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetAddDateNull()
             Me(Me.tableRgMsGroup.AddDateColumn) = Global.System.Convert.DBNull
         End Sub

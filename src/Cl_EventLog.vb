@@ -1,5 +1,12 @@
 Public Class Cl_EventLog
 
+    ''' <summary>
+    ''' LogType values for EventLogWrite; callers that pass a plain 1 mean Err.
+    ''' </summary>
+    Public Enum enmLogKbn As Integer
+        Err = 1
+    End Enum
+
     '****************************
     '　イベントログ書き込み（ダミー）
     '****************************

@@ -11,7 +11,7 @@ Public Class FmRgCtrl
     ''' prefixes log entries and names the log file.
     ''' </summary>
     Private _modulename As String = Reflection.Assembly.GetEntryAssembly.GetName.ToString.Split(CChar(","))(0)
-    Private _modulepath As String() = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location).Split(CChar("\"))
+    Private _modulepath As String() = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location).Split(System.IO.Path.DirectorySeparatorChar)
     ''' <summary>
     ''' Parent folder of the executable's folder. For a path ending in \bin\Debug this gives "bin",
     ''' which marks a development run.
@@ -268,7 +268,7 @@ Public Class FmRgCtrl
         Dim logpath As String         'ログの名前を実行ファイル名_YYMMDD.log形式にする
 
         Try
-            logpath = _directry & "\" & _modulename & "_" & GetTodayYMD() & ".log"
+            logpath = _directry & System.IO.Path.DirectorySeparatorChar & _modulename & "_" & GetTodayYMD() & ".log"
             Dim sw As New System.IO.StreamWriter( _
                 logpath, True, System.Text.Encoding.GetEncoding(932))
             sw.WriteLine(contents)

@@ -115,9 +115,5 @@ Partial Public Class FmRgMsMaster
     ''' NullReferenceException.
     ''' </summary>
     Dim dtRec As DataTable
-    ''' <summary>
-    ''' Like any Integer field, this starts at 0 until code sets it.
-    ''' </summary>
-    Private FormShow As Integer
 
 End Class

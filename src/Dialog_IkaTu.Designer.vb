@@ -155,7 +155,6 @@ Partial Class Dialog_IkaTu
         Me.NuCnt.Name = "NuCnt"
         Me.NuCnt.Size = New System.Drawing.Size(80, 23)
         Me.NuCnt.TabIndex = 0
-        Me.NuCnt.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.NuCnt.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'Dialog_IkaTu

@@ -28,7 +28,6 @@ Public Class Dialog_IkaTu
             TxExpDate.Text = ExpDate
         End If
         TxLotNo.Text = RgLotNo
-        NuCnt.Select(0, NuCnt.Text.Length)
         Me.ActiveControl = NuCnt
     End Sub
 

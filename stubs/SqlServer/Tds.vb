@@ -204,7 +204,7 @@ Public Class TdsConn : Inherits Sink
         EnvChange(4, PacketSize.ToString(), "4096")
         Dim prog = "SQL Server stand-in"
         W1(&HAD) : W2(1 + 4 + 1 + prog.Length * 2 + 4) : W1(1)
-        W1(CInt(ver And 255)) : W1(CInt((ver >> 8) And 255)) : W1(CInt((ver >> 16) And 255)) : W1(CInt(ver >> 24))
+        W1(CInt(ver >> 24)) : W1(CInt((ver >> 16) And 255)) : W1(CInt((ver >> 8) And 255)) : W1(CInt(ver And 255))
         BVar(prog) : W1(11) : W1(0) : W1(0) : W1(0)
         Done(&HFD, 0, 0, 0)
         Flush()

@@ -608,7 +608,7 @@ Public Class Interp
             If t(j).IsOp(")") Then d -= 1
             If (d = 0 AndAlso t(j).IsOp(",")) OrElse j = cl Then items.Add(t.GetRange(st, j - st)) : st = j + 1
         Next
-        Dim cols As New List(Of String), pk As New List(Of String), idents As New List(Of String), extra As New List(Of String)
+        Dim cols As New List(Of String), pk As New List(Of String), idents As New List(Of String), extra As New List(Of String), dates As New List(Of String)
         For Each it In items
             If it.Count = 0 Then Continue For
             Dim u = it(0).Up()
@@ -660,6 +660,7 @@ Public Class Interp
                 End If
             End While
             If isIdent Then idents.Add(cn)
+            If ty = "datetime" OrElse ty = "smalldatetime" Then dates.Add(cn & "|" & ty)
             cols.Add(sb.ToString())
         Next
         Dim r As New List(Of String)
@@ -668,6 +669,13 @@ Public Class Interp
             Dim k = cols.FindIndex(Function(x) x.StartsWith(QI(idc) & " "))
             cols(k) = cols(k).Replace(" NOT NULL", "")
             r.Add("CREATE TRIGGER " & QI("ident_" & tbl & "_" & idc) & " AFTER INSERT ON " & QI(tbl) & " WHEN NEW." & QI(idc) & " IS NULL BEGIN UPDATE " & QI(tbl) & " SET " & QI(idc) & " = (SELECT ifnull(max(" & QI(idc) & "), 0) + 1 FROM " & QI(tbl) & ") WHERE rowid = NEW.rowid; END")
+        Next
+        For Each dc In dates
+            ' stored values keep the precision of the type (smalldatetime: minutes; datetime: 1/300 s), as the server does
+            Dim c = QI(dc.Split("|"c)(0)), fx = "tsql_round(" & c & ", '" & dc.Split("|"c)(1) & "')"
+            For Each ev In {"INSERT", "UPDATE OF " & c}
+                r.Add("CREATE TRIGGER " & QI("round_" & tbl & "_" & dc.Split("|"c)(0) & "_" & ev.Split(" "c)(0)) & " AFTER " & ev & " ON " & QI(tbl) & " WHEN NEW." & c & " IS NOT NULL BEGIN UPDATE " & QI(tbl) & " SET " & c & " = " & fx & " WHERE rowid = NEW.rowid AND " & c & " IS NOT " & fx & "; END")
+            Next
         Next
         If pk.Count > 0 Then cols.Add("PRIMARY KEY (" & String.Join(", ", pk) & ")")
         cols.AddRange(extra)

@@ -514,6 +514,21 @@ Public Class FnNow : Inherits SqliteFunction
     End Function
 End Class
 
+<SqliteFunction(Name:="tsql_round", Arguments:=2, FuncType:=FunctionType.Scalar)>
+Public Class FnRound : Inherits SqliteFunction
+    Public Overrides Function Invoke(a() As Object) As Object
+        Dim d = ToDate(a(0))
+        If Not d.HasValue Then Return a(0)
+        Dim v = d.Value
+        If CStr(a(1)) = "smalldatetime" Then
+            v = New DateTime(v.Year, v.Month, v.Day, v.Hour, v.Minute, 0).AddMinutes(If(v.Second * 1000 + v.Millisecond >= 29999, 1, 0))
+        Else
+            v = New DateTime(v.Year, v.Month, v.Day, v.Hour, v.Minute, v.Second).AddMilliseconds(Math.Round(Math.Round(v.Millisecond * 0.3) / 0.3))
+        End If
+        Return Canon(v)
+    End Function
+End Class
+
 <SqliteFunction(Name:="tsql_dt", Arguments:=1, FuncType:=FunctionType.Scalar)>
 Public Class FnDt : Inherits SqliteFunction
     Public Overrides Function Invoke(a() As Object) As Object

@@ -629,7 +629,7 @@ Public Class Interp
                 If a.ToLowerInvariant() <> "max" Then ty &= "(" & a & ")"
                 p = e + 1
             End If
-            Dim sb As New StringBuilder(QI(cn) & " " & ty)
+            Dim sb As New StringBuilder(QI(cn) & " " & ty & If(IsStrType(ty), " COLLATE TSQL", ""))
             Dim isIdent = False
             While p < it.Count
                 Dim w = it(p).Up()

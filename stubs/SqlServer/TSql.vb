@@ -514,6 +514,14 @@ Public Class FnNow : Inherits SqliteFunction
     End Function
 End Class
 
+' character columns compare as the server's case-insensitive collation does: case and trailing spaces ignored
+<SqliteFunction(Name:="TSQL", FuncType:=FunctionType.Collation)>
+Public Class CollTsql : Inherits SqliteFunction
+    Public Overrides Function Compare(a As String, b As String) As Integer
+        Return String.Compare(a.TrimEnd(" "c), b.TrimEnd(" "c), StringComparison.OrdinalIgnoreCase)
+    End Function
+End Class
+
 <SqliteFunction(Name:="tsql_round", Arguments:=2, FuncType:=FunctionType.Scalar)>
 Public Class FnRound : Inherits SqliteFunction
     Public Overrides Function Invoke(a() As Object) As Object

@@ -17,7 +17,7 @@ Public Module Program
         Dim schema = If(args.Length > 2, args(2), "src/RgCtrlDB.sql")
         Dim ken = If(args.Length > 3, args(3), "stubs/KenNetV.sql")
         Directory.CreateDirectory(Db.Dir)
-        For Each f In {GetType(FnNow), GetType(FnDt), GetType(FnRound), GetType(FnDts), GetType(FnStr), GetType(FnRight), GetType(FnReplicate), GetType(FnDateAdd), GetType(FnDateDiff)}
+        For Each f In {GetType(FnNow), GetType(FnDt), GetType(FnRound), GetType(CollTsql), GetType(FnDts), GetType(FnStr), GetType(FnRight), GetType(FnReplicate), GetType(FnDateAdd), GetType(FnDateDiff)}
             SqliteFunction.RegisterFunction(f)
         Next
         For Each kv In {New KeyValuePair(Of String, String)("RgCtrlDB", schema), New KeyValuePair(Of String, String)("RgCtrlDB2", schema), New KeyValuePair(Of String, String)("KenNetV", ken)}

@@ -2,6 +2,11 @@
 ' the part of the protocol Mono's System.Data.SqlClient needs (PRELOGIN without encryption,
 ' LOGIN7 with SQL login, SQL batches, RPC for sp_executesql and stored procedures, result sets,
 ' DONE counts, return status, errors, attention), and the program entry.
+' Build: dotnet build stubs/SqlServer/SqlServer.vbproj
+' Start: mono stubs/SqlServer/bin/Debug/net48/SqlServer.exe [port=1433] [dataDir=data]
+'        [schema=src/RgCtrlDB.sql] [kenNetV=stubs/KenNetV.sql]   (paths relative to the current folder)
+' A missing <dataDir>/<name>.db is created from its script: RgCtrlDB and RgCtrlDB2 from the schema
+' script, KenNetV from the KenNetV script. "listening on" on stdout means the databases are ready.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -99,6 +104,7 @@ Public Class TdsConn : Inherits Sink
             Dim h = ReadN(8)
             If h Is Nothing Then Return Nothing
             typ = h(0)
+            If (h(1) And 8) <> 0 Then NoCount = False ' pooled connection reset: session options back to defaults
             Dim len = (CInt(h(2)) << 8) Or h(3)
             If len > 8 Then
                 Dim p = ReadN(len - 8)

@@ -926,9 +926,11 @@ LetEnd:
         Dim TrgKey As String = TxRgNameSearch.Text.Trim
         If String.IsNullOrWhiteSpace(TrgKey) Then Exit Sub
 
+        FormShow = 0 ' the combo handler would clear the name being searched
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0
+        FormShow = 1
         SubLotNoRead(String.Empty, TxRgNameSearch.Text.Trim)
 
     End Sub

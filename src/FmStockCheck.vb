@@ -882,9 +882,11 @@ StockRead:
             Return
         End If
 
+        FormShow = 0 ' the combo handler would clear the name being searched
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0
+        FormShow = 1
         SubStockRead(String.Empty, TxRgNameSearch.Text.Trim)
     End Sub
 

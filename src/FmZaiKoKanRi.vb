@@ -903,9 +903,11 @@ SEARCHEXIT:
             Exit Sub
         End If
 
+        FormShow = 0 ' the combo handler would clear the name being searched
         Me.ComboBox1.SelectedIndex = 0
         Me.ComboBox2.SelectedIndex = 0
         Me.ComboBox3.SelectedIndex = 0
+        FormShow = 1
 
         ' The name goes in as the second argument, so the ID filter stays empty.
         SubZaikoRead(, TxRgNameSearch.Text.Trim)

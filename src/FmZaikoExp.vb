@@ -814,12 +814,12 @@ Public Class FmZaikoExp
             If String.IsNullOrWhiteSpace(WkPing) Then
                 Exit Sub
             Else
-                ' Any combo not already at index 0 fires ComboBox1_SelectedIndexChanged here,
-                ' which clears this box and reloads. The clearing re-enters this handler, which
-                ' then exits on the blank text.
+                ' FormShow 0 keeps ComboBox1_SelectedIndexChanged from clearing this box.
+                FormShow = 0
                 ComboBox1.SelectedIndex = 0
                 ComboBox2.SelectedIndex = 0
                 ComboBox3.SelectedIndex = 0
+                FormShow = 1
                 '===入庫賞味期限読込
                 SubNyuKoRead("", TxRgNameSearch.Text.Trim())
             End If

@@ -307,7 +307,7 @@ Public Class FmLotNoKanRi
         Next
 
         '表示データフィルター　All
-        Dim view As DataView = dt.AsDataView()
+        Dim view As DataView = New DataView(dt)
 
         '試薬ID指定　コードスキャン
         If Not String.IsNullOrWhiteSpace(RgSysNo) Then
@@ -926,9 +926,11 @@ LetEnd:
         Dim TrgKey As String = TxRgNameSearch.Text.Trim
         If String.IsNullOrWhiteSpace(TrgKey) Then Exit Sub
 
+        FormShow = 0 ' the combo handler would clear the name being searched
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0
+        FormShow = 1
         SubLotNoRead(String.Empty, TxRgNameSearch.Text.Trim)
 
     End Sub

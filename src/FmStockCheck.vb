@@ -234,7 +234,7 @@ Public Class FmStockCheck
         Next
 
 
-        Dim dView As DataView = dtDetail.AsDataView()
+        Dim dView As DataView = New DataView(dtDetail)
 
         ' The ID filter is an exact match and takes precedence over the name filter. Only single
         ' quotes are doubled, so * or % typed into the name box act as LIKE wildcards.
@@ -882,9 +882,11 @@ StockRead:
             Return
         End If
 
+        FormShow = 0 ' the combo handler would clear the name being searched
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0
+        FormShow = 1
         SubStockRead(String.Empty, TxRgNameSearch.Text.Trim)
     End Sub
 

@@ -282,7 +282,7 @@ Public Class FmZaiKoKanRi
         Next
 
         'バインディング用データビュー作成
-        Dim dv As DataView = dtView.AsDataView()
+        Dim dv As DataView = New DataView(dtView)
 
         ' When both an ID and a name are given, the ID filter wins and the name is ignored.
         If Not String.IsNullOrWhiteSpace(RgSysNo) Then
@@ -903,9 +903,11 @@ SEARCHEXIT:
             Exit Sub
         End If
 
+        FormShow = 0 ' the combo handler would clear the name being searched
         Me.ComboBox1.SelectedIndex = 0
         Me.ComboBox2.SelectedIndex = 0
         Me.ComboBox3.SelectedIndex = 0
+        FormShow = 1
 
         ' The name goes in as the second argument, so the ID filter stays empty.
         SubZaikoRead(, TxRgNameSearch.Text.Trim)

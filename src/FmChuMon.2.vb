@@ -708,7 +708,10 @@ Public Class FmChuMon
     End Sub
     ' //--- TAB Key押下でセルが抜けた時にエラーを解除する
     Private Sub DataGridView1_CellValidated(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView1.CellValidated
-        DataGridView1.EndEdit()
+        ' Mono's EndEdit raises CellValidated again while committing; the flag stops the recursion.
+        Static Ending As Boolean
+        If Ending Then Exit Sub
+        Ending = True : DataGridView1.EndEdit() : Ending = False
     End Sub
 
     Private Sub BtOrderAdd_Click(sender As System.Object, e As System.EventArgs) Handles BtOrderAdd.Click

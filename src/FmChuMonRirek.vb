@@ -218,7 +218,7 @@ Public Class FmChuMonRirek
             dt.Rows.Add(dr)
         Next
         '検索条件にて抽出
-        Dim dv As DataView = dt.AsDataView()
+        Dim dv As DataView = New DataView(dt)
         If Not String.IsNullOrWhiteSpace(RgSysNo) Then
             ' An ID filter is an exact match and takes precedence over the name. Quotes are
             ' doubled so the value stays a literal in the filter expression.
@@ -698,7 +698,7 @@ ExitDef:
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0
-        SubOrderRead("", TxRgNameSearch.Text.Trim)      '試薬名称の一部による画面検索
+        SubOrderRead("", strTemp)      '試薬名称の一部による画面検索
     End Sub
 
     Private Sub BtReSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtReSet.Click

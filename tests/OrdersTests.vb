@@ -94,13 +94,22 @@ Public Class OrdersTests
         Reagent("710012", "注文試薬B", "04987000000012")
         Reagent("710013", "注文試薬C", "ABC123", 2, 3, 8)
         Reagent("710014", "注文試薬D")
+        Reagent("710015", "注文試薬E")
+        Reagent("710016", "注文試薬F")
         Using f = Open(New FmChuMon)
             Dim g = Ctl(Of DataGridView)(f, "DataGridView1")
             Scan(f, "710011")                          ' management ID
             Scan(f, "0104987000000012")                ' GS1 "01" + 14
             Scan(f, "zzABC123zz")                      ' master-defined positions 3 to 8
             Scan(f, "LABEL-00710014XXXX")              ' 18-character label, ID at 9 to 14
-            AreEqual("710011,710012,710013,710014", Ids(g, "71001"), "rows found")
+            Dim cb = Ctl(Of ComboBox)(f, "ComboBox1"), m = Ctl(Of DataGridView)(f, "RgMsMasterDataGridView")
+            cb.SelectedItem = cb.Items.Cast(Of Cl_ComboItem)().First(Function(c) c.ItemCode = Dealer)
+            Ctl(Of TextBox)(f, "TxRgNameSearch").Text = "注文試薬E"
+            AreEqual(1, m.Rows.Count, "search grid by dealer and name")
+            m.CurrentCell = m(0, 0) : Run(f, "RgMsMasterDataGridView_CellClick", m, New DataGridViewCellEventArgs(0, 0))
+            Dim n = Ctl(Of DataGridView)(f, "DataGridView2"), k = Row(n, "710016")
+            n.CurrentCell = n("管理ID", k) : Run(f, "DataGridView2_CellClick", n, New DataGridViewCellEventArgs(0, k))
+            AreEqual("710011,710012,710013,710014,710015,710016", Ids(g, "71001"), "rows found")
             Answer()
             Scan(f, "4987000000011")                   ' JAN of a reagent already on the list
             Scan(f, "01049870000000122612311234")      ' long "0" code of another listed one
@@ -112,7 +121,7 @@ Public Class OrdersTests
             Run(f, "BtOrderAdd_Click", f, EventArgs.Empty)
             Dim a = Order("710011")
             AreEqual("3|0|TT|" & Today8, a("注文数").ToString & "|" & a("修正数").ToString & "|" & a("注文者").ToString & "|" & a("注文日").ToString, "saved row")
-            Check(Order("710014") IsNot Nothing, "all four saved")
+            Check(Order("710016") IsNot Nothing, "all six saved")
             Check(g.Rows.Cast(Of DataGridViewRow)().All(Function(r) r.Cells("No").Value.ToString <> "未"), "numbers after save")
             Dim r0 = g.Rows(Row(g, "710011"))
             r0.Cells("修正数").Value = "-1" : r0.Cells("コメント").Value = "至急"

@@ -916,9 +916,12 @@ Public Class FmShuKoRirek
             Exit Sub
         End If
 
+        ' The combo handler is held off while the combos reset, so it does not clear the name.
+        FormShow = 0
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0
+        FormShow = 1
         SubShuKoRead("", TxRgNameSearch.Text.Trim())
     End Sub
 

@@ -20,6 +20,18 @@ Public Class IssuingTests
         Return CInt(New RgCtrl.Cl_RgMs().RgMsMaterCount(0).Select("管理ID = '" & RgSysNo & "'")(0)("在庫数"))
     End Function
 
+    ''' <summary>Today's 出庫 log rows (区分 and 処理内容) naming the label, read as the log screen reads them (Rg_DaLogDsp, 'TN' 03).</summary>
+    Private Shared Function LogOf(ByVal Label As String) As List(Of String)
+        Dim t As New DataTable
+        Using c As New SqlClient.SqlCommand("Rg_DaLogDsp", New SqlClient.SqlConnection(ConnStr("RgCtrlDB"))) With {.CommandType = CommandType.StoredProcedure}
+            c.Parameters.AddWithValue("@StaDateWk", Format(Today, "yyyy-MM-dd"))
+            c.Parameters.AddWithValue("@EndDateWk", Format(Today, "yyyy-MM-dd") & " 99")
+            c.Parameters.AddWithValue("@TblNo", "03")
+            Call New SqlClient.SqlDataAdapter(c).Fill(t)
+        End Using
+        Return t.Rows.Cast(Of DataRow)().Where(Function(r) r("処理内容").ToString.Contains(Label)).Select(Function(r) r("区分").ToString & " " & r("処理内容").ToString).ToList()
+    End Function
+
     ''' <summary>Runs act while answering each modal dialog it opens (OK/Yes, initials "T"); returns the dialogs' texts.</summary>
     Private Shared Function Answering(ByVal act As Action, Optional ByVal prepare As Action(Of Form) = Nothing) As List(Of String)
         Dim seen As New List(Of String), done As New HashSet(Of Form)
@@ -66,41 +78,62 @@ Public Class IssuingTests
         Return Ctl(Of DataGridView)(f, "DataGridView1")
     End Function
 
-    ''' <summary>出庫処理: scans by JAN code and by label, the no-stock message, F12 with a comment, then the label scan that ends a bottle in use.</summary>
+    ''' <summary>出庫処理: scans in the code forms, the no-stock message, F12 with comments, a 替 issue, the label scan that
+    ''' ends a bottle in use, cancelling (and refusing to cancel a used bottle), the 出庫処理済み表示 check and the date picker.</summary>
     Public Shared Sub TestIssueByScanInShuKo()
         AddReagent("730011", "Issue A", RgCod:="4900000730011")
         AddReagent("730012", "Issue B")
         AddReagent("730013", "Issue none")
-        Receive("730011", "20301231")
-        Dim a As String = Receive("730011", "20300131")
-        Dim b As String = Receive("730012", "20300630")
+        AddReagent("730014", "Issue G", RgCod:="04900000730014")
+        Dim a2 As String = Receive("730011", "20301231"), a As String = Receive("730011", "20300131")
+        Dim b As String = Receive("730012", "20300630"), g As String = Receive("730014", "20300630")
         AreEqual(2, Stock("730011"), "A in stock")
         Using f As New RgCtrl.FmShuKo
             f.Show() : Application.DoEvents()
             AreEqual(0, Scan(f, "4900000730011").Count, "JAN scan messages")
             AreEqual(0, Scan(f, b).Count, "label scan messages")
+            AreEqual(0, Scan(f, "0104900000730014").Count, "GS1 (01 + GTIN) scan messages")
+            Check(Scan(f, "010490000073001417301231" & "10LOT")(0).Contains("Issue G"), "GS1-128 scan reads the same reagent")
+            Check(Scan(f, "730011")(0).Contains("既に出庫登録"), "same reagent twice")
             Dim msg As List(Of String) = Scan(f, "730013")
             Check(msg.Count = 1 AndAlso msg(0).Contains("在庫がありません"), "no-stock message: " & String.Join("|", msg))
-            Check(Scan(f, "730011")(0).Contains("既に出庫登録"), "same reagent twice")
-            AreEqual(2, Grid(f).Rows.Count, "pending rows")
+            AreEqual(3, Grid(f).Rows.Count, "pending rows")
             AreEqual("未", Grid(f).Rows(0).Cells(0).Value, "pending mark")
             AreEqual(a, Grid(f).Rows(0).Cells("RgCtrlNoDtl").Value, "earliest expiry bottle first")
             Grid(f).Rows(0).Cells("コメント").Value = "for run 1"
             Answering(Sub() Ctl(Of Button)(f, "BtReagentAdd").PerformClick())
-            AreEqual(1, CInt(Bottle(a)("StateFlg")), "A issued")
-            AreEqual(1, CInt(Bottle(b)("StateFlg")), "B issued")
+            For Each x In {a, b, g} : AreEqual(1, CInt(Bottle(x)("StateFlg")), "issued " & x) : Next
             AreEqual("for run 1", Bottle(a)("コメント").ToString, "comment stored")
+            Check(LogOf(a).Any(Function(l) l.StartsWith("402") AndAlso l.Contains("for run 1~T")), "issue logged: " & String.Join("|", LogOf(a)))
             AreEqual(Day, Grid(f).Rows(0).Cells(0).Value, "issued rows read back")
             AreEqual(1, Stock("730011"), "A stock after issue")
+            AreEqual(0, Stock("730012"), "B stock after issue")
             Grid(f).Rows(1).Cells("コメント").Value = "late note"
             Answering(Sub() Ctl(Of Button)(f, "BtReagentAdd").PerformClick())
             AreEqual("late note", Bottle(b)("コメント").ToString, "comment of an issued row edited")
-            AreEqual(0, Stock("730012"), "B stock after issue")
             Ctl(Of CheckBox)(f, "CbShuKo").Checked = False
-            msg = Scan(f, a)
+            Check(Scan(f, "730011")(0).Contains("使用中分を使用終了"), "替 question")
+            AreEqual("替", Grid(f).Rows(0).Cells(0).Value, "替 mark")
+            AreEqual(a2, Grid(f).Rows(0).Cells("RgCtrlNoDtl").Value, "bottle in stock before the one in use")
+            Answering(Sub() Ctl(Of Button)(f, "BtReagentAdd").PerformClick())
+            AreEqual(9, CInt(Bottle(a)("StateFlg")), "A ended by the 替 issue")
+            AreEqual(0, Stock("730011"), "A stock after 替")
+            Ctl(Of CheckBox)(f, "CbShuKo").Checked = False
+            msg = Scan(f, a2)
             Check(msg.Count = 2 AndAlso msg(0).Contains("使用中です"), "end-of-use question: " & String.Join("|", msg))
-            AreEqual(9, CInt(Bottle(a)("StateFlg")), "A ended")
-            AreEqual(Day, Bottle(a)("使用終了").ToString, "A end date")
+            AreEqual(9, CInt(Bottle(a2)("StateFlg")), "A2 ended")
+            AreEqual(Day, Bottle(a2)("使用終了").ToString, "A2 end date")
+            Ctl(Of CheckBox)(f, "CbShuKo").Checked = True
+            AreEqual(4, Grid(f).Rows.Count, "issued today")
+            Dim rowOf As Func(Of String, Integer) = Function(x) Grid(f).Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("RgCtrlNoDtl").Value.ToString = x).Index
+            Check(Answering(Sub() Handler(f, "DataGridView1_CellClick", New DataGridViewCellEventArgs(0, rowOf(a))))(0).Contains("使用済み"), "used bottle not cancelled")
+            AreEqual(2, Answering(Sub() Handler(f, "DataGridView1_CellClick", New DataGridViewCellEventArgs(0, rowOf(b)))).Count, "cancel question and initials")
+            AreEqual(0, CInt(Bottle(b)("StateFlg")), "B back in stock")
+            Check(LogOf(b).Any(Function(l) l.StartsWith("409")), "cancel logged")
+            AreEqual(1, Stock("730012"), "B stock after cancel")
+            AreEqual(3, Grid(f).Rows.Count, "issued today after cancel")
+            Ctl(Of DateTimePicker)(f, "DateTimePicker1").Value = Today.AddDays(-1)
+            AreEqual(0, Grid(f).Rows.Count, "issued yesterday")
         End Using
     End Sub
 
@@ -148,30 +181,17 @@ Public Class IssuingTests
         End Using
     End Sub
 
-    ''' <summary>Issue rules: a 替 issue ends the reagent's bottle in use; a bottle not in stock is not issued.</summary>
-    Public Shared Sub TestSwapIssueEndsBottleInUse()
-        AddReagent("730041", "Swap reagent")
-        Dim a As String = Receive("730041", "20300131"), b As String = Receive("730041", "20300228")
-        Dim cl As New RgCtrl.Cl_RgShuKo
-        AreEqual(1, cl.RgShuKoCtrlNoDtl(a, Day, "", "0", "T"), "first issued")
-        AreEqual(-1, cl.RgShuKoCtrlNoDtl(a, Day, "", "0", "T"), "issued twice")
-        AreEqual(1, cl.RgShuKoCtrlNoDtl(b, Day, "", "1", "T"), "swap issued")
-        AreEqual(9, CInt(Bottle(a)("StateFlg")), "first ended by the swap")
-        AreEqual(Day, Bottle(a)("使用終了").ToString, "first end date")
-        AreEqual(1, CInt(Bottle(b)("StateFlg")), "second in use")
-        AreEqual(-1, cl.RgUsedUpd(a, 0, 9, "", Day, 0, "", "T"), "ending a bottle not in use")
-    End Sub
-
-    ''' <summary>出庫取消: the bottle goes back to stock; a bottle not in use is not cancelled.</summary>
-    Public Shared Sub TestCancelIssue()
+    ''' <summary>A bottle is issued, cancelled (Rg_ShuKoDelCtrlNoDtl) or ended only from the right state.</summary>
+    Public Shared Sub TestIssueStateRules()
         AddReagent("730001", "Cancel reagent")
         Dim b As String = Receive("730001", "20300101")
         Dim cl As New RgCtrl.Cl_RgShuKo
+        AreEqual(-1, cl.RgUsedUpd(b, 0, 9, "", Day, 0, "", "T"), "ending a bottle in stock")
+        AreEqual(-1, cl.RgShuKoDelCtrlNoDtl(b, Day, "T"), "cancelling a bottle in stock")
         AreEqual(1, cl.RgShuKoCtrlNoDtl(b, Day, "", "0", "T"), "issued")
-        AreEqual(0, Stock("730001"), "stock after issue")
-        AreEqual(1, cl.RgShuKoDelCtrlNoDtl(b, Day, "T"), "cancelled")
-        AreEqual(1, Stock("730001"), "stock after cancel")
-        AreEqual("", Bottle(b)("使用開始").ToString, "use start cleared")
-        AreEqual(-1, cl.RgShuKoDelCtrlNoDtl(b, Day, "T"), "cancelled twice")
+        AreEqual(-1, cl.RgShuKoCtrlNoDtl(b, Day, "", "0", "T"), "issuing a bottle in use")
+        AreEqual(1, cl.RgUsedUpd(b, 0, 9, "", Day, 0, "", "T"), "ended")
+        AreEqual(-1, cl.RgShuKoDelCtrlNoDtl(b, Day, "T"), "cancelling a used bottle")
+        AreEqual(9, CInt(Bottle(b)("StateFlg")), "still used")
     End Sub
 End Class

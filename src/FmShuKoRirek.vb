@@ -293,7 +293,7 @@ Public Class FmShuKoRirek
             Dt.Rows.Add(Row)
         Next
 
-        Dim DvRgDt As DataView = Dt.AsDataView()
+        Dim DvRgDt As DataView = New DataView(Dt)
         If Not String.IsNullOrWhiteSpace(RgSysNo) Then
             ' Quotes are doubled so an apostrophe in the input cannot end the string literal. An
             ' ID filter takes priority over a name filter.
@@ -916,9 +916,12 @@ Public Class FmShuKoRirek
             Exit Sub
         End If
 
+        ' The combo handler is held off while the combos reset, so it does not clear the name.
+        FormShow = 0
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0
+        FormShow = 1
         SubShuKoRead("", TxRgNameSearch.Text.Trim())
     End Sub
 

@@ -12,7 +12,11 @@ Public Class Cl_BarCod
 
     Public Sub SubLablPrint(ByVal RqRgName As String, ByVal RqRgCtrlNo As String, ByVal RqDelivedDay As String, _
                             ByVal RqExpDate As String, ByVal RqLotNo As String, ByVal RqCutterFlg As Integer)
-
+        RgName = RqRgName : RgCtrlNo = RqRgCtrlNo : DelivedDay = RqDelivedDay
+        ExpDate = RqExpDate : LotNo = RqLotNo : CutterFlg = RqCutterFlg
+        SubBarCodLabInj()
+        ' The printer is the device or file the setting names; each label is appended as Shift_JIS bytes.
+        IO.File.AppendAllText(My.Settings.LabelPrinter, ETOutBuf, System.Text.Encoding.GetEncoding("Shift_JIS"))
     End Sub
 
     Private Sub SubBarCodLabInj()

@@ -432,7 +432,7 @@ DlgSet:
             DlgSysNo = frmNyuKo.GetRgSysNo
             DlgExp = frmNyuKo.GetEXP
             DlgLot = frmNyuKo.GetLot
-            Call SubReagentSet(DlgSysNo, DlgExp, DlgLot)
+            If btn = Windows.Forms.DialogResult.OK Then Call SubReagentSet(DlgSysNo, DlgExp, DlgLot)
         End Using
 
 Rend:

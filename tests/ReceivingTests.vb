@@ -1,0 +1,170 @@
+Imports System.Reflection
+Imports RgCtrl
+
+''' <summary>Receiving (issue 8): 入庫処理 (FmNyuKo, Dialog_NyuKo, Dialog_IkaTu, labels), entry cancel and comments, 入庫一覧 (FmNyuKoRirek).</summary>
+Public Class ReceivingTests
+    Private Const NP As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+    Private Shared ReadOnly Today8 As String = Format(Today, "yyyyMMdd")
+
+    ''' <summary>A Friend control or a private field of a form.</summary>
+    Private Shared Function Ctl(o As Object, name As String) As Object
+        Dim p = o.GetType().GetProperty(name, NP)
+        Return If(p IsNot Nothing, p.GetValue(o, Nothing), o.GetType().GetField(name, NP).GetValue(o))
+    End Function
+
+    Private Shared Sub Run(o As Object, name As String, ParamArray args() As Object)
+        o.GetType().GetMethod(name, NP).Invoke(o, args)
+    End Sub
+
+    ' Answers the modal dialogs the code under test opens: message texts are kept in Said and answered
+    ' OK/Yes; Dialog_NyuKo gets Lot and Exp (Cancel when Lot is Nothing), Dialog_IkaTu gets Count (Cancel when 0),
+    ' the initials InputBox gets "TK".
+    Private Shared Said As New List(Of String)
+    Private Shared Lot As String, Exp As Date, Count As Integer
+    Private Shared Done As New HashSet(Of Form)
+    Private Shared WithEvents Tm As New Timer With {.Interval = 50}
+
+    Private Shared Sub Tm_Tick(sender As Object, e As EventArgs) Handles Tm.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Visible OrElse Not f.Modal OrElse Not Done.Add(f) Then Continue For
+            If TypeOf f Is MessegeOKDialog OrElse TypeOf f Is MessegeYesNoDialog Then
+                Said.Add(CType(Ctl(f, "Label1"), Label).Text)
+                CType(Ctl(f, If(TypeOf f Is MessegeOKDialog, "OK_Button", "Yes_Button")), Button).PerformClick()
+            ElseIf TypeOf f Is Dialog_NyuKo Then
+                If Lot Is Nothing Then CType(Ctl(f, "Cancel_Button"), Button).PerformClick() : Continue For
+                CType(Ctl(f, "TxLotNo"), TextBox).Text = Lot
+                CType(Ctl(f, "ExpDate"), DateTimePicker).Value = Exp
+                CType(Ctl(f, "OK_Button"), Button).PerformClick()
+            ElseIf TypeOf f Is Dialog_IkaTu Then
+                If Count > 0 Then CType(Ctl(f, "NuCnt"), NumericUpDown).Value = Count
+                CType(Ctl(f, If(Count > 0, "OK_Button", "Cancel_Button")), Button).PerformClick()
+            Else
+                Dim all = Descendants(f)
+                all.OfType(Of TextBox)().First().Text = "TK"
+                all.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+            End If
+        Next
+    End Sub
+
+    Private Shared Function Descendants(c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each x As Control In c.Controls : l.Add(x) : l.AddRange(Descendants(x)) : Next
+        Return l
+    End Function
+
+    Private Shared Function Shown(Of T As {Form, New})() As T
+        Dim f As New T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Shared Sub AddGs1Reagent(sysNo As String, name As String, gtin As String)
+        AreEqual(1, New Cl_RgMs().RgMasterAdd(sysNo, 1, sysNo.Substring(2), name, name, 0, "", 0, "ITEM" & sysNo, "100mL", 1000, 1, 1, 1,
+            0, 0, 0, 0, 19, 24, 0, 27, 32, gtin, 0, 0, 0, "", "", "", Now, "T", "", "T", ""), "master row " & sysNo)
+    End Sub
+
+    ''' <summary>F2 as a user does it: a GS1 scan (AI 17 expiry, lot) and a 管理ID scan through Dialog_NyuKo whose
+    ''' open order of 3 offers the bulk entry (Dialog_IkaTu, 3 bottles); 入庫登録 writes them and prints their labels.</summary>
+    Public Shared Sub TestReceiveScanBulkAndLabels()
+        AddGs1Reagent("720101", "受入試薬A", "04912345720101")
+        AddReagent("720102", "受入試薬B", BarCodOut:=2)
+        Check(New Cl_RgChuMon().RgOrderAdd(Format(Today.AddDays(-1), "yyyyMMdd"), "720102", 1, 3, 0, "", "T") >= 1, "order")
+        Dim prn = IO.Path.Combine(DataDir, "labels.prn")
+        SetSetting("LabelPrinter", prn)
+        Lot = "LOTB02" : Exp = Today.AddDays(90) : Count = 3 : Said.Clear() : Tm.Start()
+        Try
+            Using f = Shown(Of FmNyuKo)()
+                Dim tx = CType(Ctl(f, "TxRgText"), TextBox), grid = CType(Ctl(f, "DataGridView1"), DataGridView)
+                tx.Text = "0104912345720101" & "17281231" & "10LOTA01" : Run(f, "TxRgText_Leave", tx, EventArgs.Empty)
+                tx.Text = "720102" : Run(f, "TxRgText_Leave", tx, EventArgs.Empty)
+                AreEqual(4, grid.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Cells(0).Value.ToString = "未"), "pending rows")
+                Check(Said.Any(Function(s) s.Contains("3 個、注文しています")), "bulk entry offered")
+                Run(f, "BtReagentAdd_Click", f, EventArgs.Empty)
+            End Using
+        Finally
+            Tm.Stop() : SetSetting("LabelPrinter", "")
+        End Try
+        Dim dt = New Cl_RgNyuKo().RgReagentRead(Today8, Today8, 0, 0, 0, 0)
+        AreEqual(1, dt.Select("管理ID = '720101' AND 使用期限 = '20281231' AND LotNo = 'LOTA01'").Length, "entry A")
+        AreEqual(3, dt.Select("管理ID = '720102' AND 使用期限 = '" & Format(Exp, "yyyyMMdd") & "' AND LotNo = 'LOTB02'").Length, "entries B")
+        AreEqual(0, New Cl_RgChuMon().RgOrderSel("720102", Format(Today, "yyyy/MM/dd")).Rows.Count, "order delivered")
+        Dim labels = IO.File.ReadAllText(prn, Text.Encoding.GetEncoding("Shift_JIS"))
+        AreEqual(7, labels.Count(Function(c) c = Chr(2)), "labels (1 + 3 x 2)")
+        For Each s In {"受入試薬A", "720101　包装01　使用01", Today8 & "72010101", "2028/12/31", "LOTA01", Format(Today, "yyyy/MM/dd"),
+                       "受入試薬B", "720102　包装03　使用02", Format(Exp, "yyyy/MM/dd"), "LOTB02"}
+            Check(labels.Contains(s), "label stream holds " & s)
+        Next
+    End Sub
+
+    ''' <summary>Dialog_NyuKo refuses a missing LotNo and a past expiry with their messages; a Cancel after a
+    ''' scan and a cancelled bulk entry add no row.</summary>
+    Public Shared Sub TestDialogChecksAndCancels()
+        AddReagent("720201", "受入試薬C")
+        Check(New Cl_RgChuMon().RgOrderAdd(Today8, "720201", 1, 2, 0, "", "T") >= 1, "order")
+        Said.Clear() : Tm.Start()
+        Try
+            Using d As New Dialog_NyuKo("720201", "")
+                d.Show() : Application.DoEvents()
+                CType(Ctl(d, "OK_Button"), Button).PerformClick()
+                CType(Ctl(d, "TxLotNo"), TextBox).Text = "L1"
+                CType(Ctl(d, "ExpDate"), DateTimePicker).Value = Today.AddDays(-30)
+                CType(Ctl(d, "OK_Button"), Button).PerformClick()
+                AreEqual("LotNo を入力してください。|使用期限が過去となっています。", String.Join("|", Said), "messages")
+                Check(d.Visible AndAlso d.DialogResult <> DialogResult.OK, "dialog stays open")
+            End Using
+            Using f = Shown(Of FmNyuKo)()
+                Dim tx = CType(Ctl(f, "TxRgText"), TextBox), grid = CType(Ctl(f, "DataGridView1"), DataGridView)
+                Lot = Nothing
+                tx.Text = "720201" : Run(f, "TxRgText_Leave", tx, EventArgs.Empty)
+                Lot = "L1" : Exp = Today.AddDays(30) : Count = 0
+                Run(f, "SubReagentSet", "720201", "20300101", "L1")
+                AreEqual(0, grid.Rows.Count, "rows after Cancel / bulk count 0")
+            End Using
+        Finally
+            Tm.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>Entry cancel and comment update (Cl_RgNyuKo), and the 輸血製剤 end of use of the first bottle.</summary>
+    Public Shared Sub TestCommentCancelAndEndOfUse()
+        AddReagent("720301", "受入試薬D", BarCodOut:=2)
+        Check(New Cl_RgChuMon().RgOrderAdd(Today8, "720301", 1, 1, 0, "", "T") >= 1, "order")
+        Dim nk As New Cl_RgNyuKo
+        AreEqual(1, nk.RgReagentAdd(Today8, "720301", 1, "20300101", "L1", "", "TK"), "entry 1")
+        AreEqual(2, nk.RgReagentAdd(Today8, "720301", 1, "20300101", "L1", "", "TK"), "entry 2")
+        Dim ctl1 = Today8 & "72030101", ctl2 = Today8 & "72030102"
+        AreEqual(1, nk.RgReagentUpd(ctl1, "開封済", "TK"), "comment update")
+        AreEqual("開封済", nk.RgReagentSel(ctl1).Rows(0).Item("コメント").ToString, "comment saved")
+        AreEqual(1, New Cl_RgShuKo().RgShuKoCtrlNoDtlEnd(ctl1 & "01", Today8, "TK"), "end of use")
+        AreEqual(Today8, nk.RgReagentSel(ctl1).Rows(0).Item("出庫日").ToString, "issued day")
+        AreEqual(-1, New Cl_RgShuKo().RgShuKoCtrlNoDtlEnd(ctl1 & "01", Today8, "TK"), "second end of use")
+        AreEqual(1, nk.RgReagentDel(ctl2, "TK", "D"), "cancel entry 2")
+        AreEqual(1, nk.RgReagentDel(ctl1, "TK", "D"), "cancel entry 1")
+        AreEqual(-1, nk.RgReagentDel(ctl1, "TK", "D"), "cancel again")
+        AreEqual(0, nk.RgReagentRead(Today8, Today8, 0, 0, 0, 0).Select("管理ID = '720301'").Length, "entries listed")
+        AreEqual(1, New Cl_RgChuMon().RgOrderSel("720301", Format(Today, "yyyy/MM/dd")).Rows.Count, "order open again")
+    End Sub
+
+    ''' <summary>入庫一覧 (F6): the period's entries grouped by reagent, expiry and lot, then the ID and name filters.</summary>
+    Public Shared Sub TestNyuKoListAndFilters()
+        AddReagent("720401", "一覧試薬E")
+        AddReagent("720402", "一覧試薬F")
+        Dim nk As New Cl_RgNyuKo
+        For Each a In {"720401|L1", "720401|L1", "720401|L2", "720402|L9"}
+            Check(nk.RgReagentAdd(Today8, a.Split("|"c)(0), 1, "20300101", a.Split("|"c)(1), "", "TK") >= 1, "entry " & a)
+        Next
+        Using f = Shown(Of FmNyuKoRirek)()
+            Dim grid = CType(Ctl(f, "DataGridView1"), DataGridView)
+            Dim rows = Function() grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Cells("管理ID").Value.ToString.StartsWith("7204")).
+                Select(Function(r) r.Cells("管理ID").Value.ToString & " " & r.Cells("LotNo").Value.ToString & " " & r.Cells("入庫数").Value.ToString).ToList()
+            AreEqual("720401 L1 2|720401 L2 1|720402 L9 1", String.Join("|", rows()), "period list")
+            Dim tx = CType(Ctl(f, "TxRgText"), TextBox)
+            tx.Text = "720402" : Run(f, "TxRgText_Leave", tx, EventArgs.Empty)
+            AreEqual(1, grid.Rows.Count, "ID filter")
+            CType(Ctl(f, "TxRgNameSearch"), TextBox).Text = "試薬E"
+            AreEqual("720401 L1 2|720401 L2 1", String.Join("|", rows()), "name filter")
+            AreEqual(2, grid.Rows.Count, "name filter rows")
+        End Using
+    End Sub
+End Class

@@ -18,10 +18,10 @@ Public Class ReceivingTests
 
     ' Answers the modal dialogs the code under test opens: message texts are kept in Said and answered
     ' OK/Yes; Dialog_NyuKo gets Lot and Exp (Cancel when Lot is Nothing), Dialog_IkaTu gets Count (Cancel when 0),
-    ' the initials InputBox gets "TK".
+    ' an InputBox gets the next of Typed, else the initials "TK".
     Private Shared Said As New List(Of String)
     Private Shared Lot As String, Exp As Date, Count As Integer
-    Private Shared Done As New HashSet(Of Form)
+    Private Shared Done As New HashSet(Of Form), Typed As New Queue(Of String)
     Private Shared WithEvents Tm As New Timer With {.Interval = 50}
 
     Private Shared Sub Tm_Tick(sender As Object, e As EventArgs) Handles Tm.Tick
@@ -40,7 +40,7 @@ Public Class ReceivingTests
                 CType(Ctl(f, If(Count > 0, "OK_Button", "Cancel_Button")), Button).PerformClick()
             Else
                 Dim all = Descendants(f)
-                all.OfType(Of TextBox)().First().Text = "TK"
+                all.OfType(Of TextBox)().First().Text = If(Typed.Count > 0, Typed.Dequeue(), "TK")
                 all.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
             End If
         Next
@@ -59,16 +59,20 @@ Public Class ReceivingTests
         Return f
     End Function
 
-    Private Shared Sub AddGs1Reagent(sysNo As String, name As String, gtin As String)
+    ''' <summary>A master row read from GS1 scans: type 0 (AI 17 expiry at 19-24, lot at 27-32) or type 3 (code at 3-16 of the
+    ''' first half; expiry at 3-8 and lot at 11-16 of the second half).</summary>
+    Private Shared Sub AddGs1Reagent(sysNo As String, name As String, gtin As String, Optional typ As Byte = 0)
+        Dim p() As Byte = If(typ = 3, New Byte() {3, 16, 3, 8, 11, 16}, New Byte() {0, 0, 19, 24, 27, 32})
         AreEqual(1, New Cl_RgMs().RgMasterAdd(sysNo, 1, sysNo.Substring(2), name, name, 0, "", 0, "ITEM" & sysNo, "100mL", 1000, 1, 1, 1,
-            0, 0, 0, 0, 19, 24, 0, 27, 32, gtin, 0, 0, 0, "", "", "", Now, "T", "", "T", ""), "master row " & sysNo)
+            typ, 0, p(0), p(1), p(2), p(3), 0, p(4), p(5), gtin, 0, 0, 0, "", "", "", Now, "T", "", "T", ""), "master row " & sysNo)
     End Sub
 
-    ''' <summary>F2 as a user does it: a GS1 scan (AI 17 expiry, lot) and a 管理ID scan through Dialog_NyuKo whose
+    ''' <summary>F2 as a user does it: a GS1 scan (AI 17 expiry, lot), a split GS1 scan (BarCodTyp 3, second half asked) and a 管理ID scan through Dialog_NyuKo whose
     ''' open order of 3 offers the bulk entry (Dialog_IkaTu, 3 bottles); 入庫登録 writes them and prints their labels.</summary>
     Public Shared Sub TestReceiveScanBulkAndLabels()
         AddGs1Reagent("720101", "受入試薬A", "04912345720101")
         AddReagent("720102", "受入試薬B", BarCodOut:=2)
+        AddGs1Reagent("720103", "受入試薬G", "04912345720103", 3)
         Check(New Cl_RgChuMon().RgOrderAdd(Format(Today.AddDays(-1), "yyyyMMdd"), "720102", 1, 3, 0, "", "T") >= 1, "order")
         Dim prn = IO.Path.Combine(DataDir, "labels.prn")
         SetSetting("LabelPrinter", prn)
@@ -78,7 +82,9 @@ Public Class ReceivingTests
                 Dim tx = CType(Ctl(f, "TxRgText"), TextBox), grid = CType(Ctl(f, "DataGridView1"), DataGridView)
                 tx.Text = "0104912345720101" & "17281231" & "10LOTA01" : Run(f, "TxRgText_Leave", tx, EventArgs.Empty)
                 tx.Text = "720102" : Run(f, "TxRgText_Leave", tx, EventArgs.Empty)
-                AreEqual(4, grid.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Cells(0).Value.ToString = "未"), "pending rows")
+                Typed.Enqueue("17281130" & "10LOTG03")
+                tx.Text = "0104912345720103" : Run(f, "TxRgText_Leave", tx, EventArgs.Empty)
+                AreEqual(5, grid.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Cells(0).Value.ToString = "未"), "pending rows")
                 Check(Said.Any(Function(s) s.Contains("3 個、注文しています")), "bulk entry offered")
                 Run(f, "BtReagentAdd_Click", f, EventArgs.Empty)
             End Using
@@ -90,9 +96,10 @@ Public Class ReceivingTests
         AreEqual(3, dt.Select("管理ID = '720102' AND 使用期限 = '" & Format(Exp, "yyyyMMdd") & "' AND LotNo = 'LOTB02'").Length, "entries B")
         AreEqual(0, New Cl_RgChuMon().RgOrderSel("720102", Format(Today, "yyyy/MM/dd")).Rows.Count, "order delivered")
         Dim labels = IO.File.ReadAllText(prn, Text.Encoding.GetEncoding("Shift_JIS"))
-        AreEqual(7, labels.Count(Function(c) c = Chr(2)), "labels (1 + 3 x 2)")
+        AreEqual(1, dt.Select("管理ID = '720103' AND 使用期限 = '20281130' AND LotNo = 'LOTG03'").Length, "entry G (split barcode)")
+        AreEqual(8, labels.Count(Function(c) c = Chr(2)), "labels (1 + 3 x 2 + 1)")
         For Each s In {"受入試薬A", "720101　包装01　使用01", Today8 & "72010101", "2028/12/31", "LOTA01", Format(Today, "yyyy/MM/dd"),
-                       "受入試薬B", "720102　包装03　使用02", Format(Exp, "yyyy/MM/dd"), "LOTB02"}
+                       "受入試薬B", "720102　包装03　使用02", Format(Exp, "yyyy/MM/dd"), "LOTB02", "受入試薬G", "LOTG03"}
             Check(labels.Contains(s), "label stream holds " & s)
         Next
     End Sub

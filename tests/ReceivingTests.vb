@@ -105,10 +105,11 @@ Public Class ReceivingTests
     End Sub
 
     ''' <summary>Dialog_NyuKo refuses a missing LotNo and a past expiry with their messages; a Cancel after a
-    ''' scan and a cancelled bulk entry add no row.</summary>
+    ''' scan and a cancelled bulk entry add no row; 試薬選択 (F11) from the 発注済・未入庫 tab adds the bulk entry.</summary>
     Public Shared Sub TestDialogChecksAndCancels()
         AddReagent("720201", "受入試薬C")
-        Check(New Cl_RgChuMon().RgOrderAdd(Today8, "720201", 1, 2, 0, "", "T") >= 1, "order")
+        Dim no = New Cl_RgChuMon().RgOrderAdd(Today8, "720201", 1, 2, 0, "", "T")
+        AreEqual(1, New Cl_RgChuMon().RgOrderRsv1Upd(Today8, CShort(no), Format(Today, "yyyy/MM/dd"), "T"), "ordered (発注日)")
         Said.Clear() : Tm.Start()
         Try
             Using d As New Dialog_NyuKo("720201", "")
@@ -124,9 +125,18 @@ Public Class ReceivingTests
                 Dim tx = CType(Ctl(f, "TxRgText"), TextBox), grid = CType(Ctl(f, "DataGridView1"), DataGridView)
                 Lot = Nothing
                 tx.Text = "720201" : Run(f, "TxRgText_Leave", tx, EventArgs.Empty)
+                AreEqual(0, grid.Rows.Count, "rows after Cancel")
+                ' 試薬選択 (F11) from the 発注済・未入庫 tab's row: bulk entry cancelled, then 2 bottles.
+                Dim orders = CType(Ctl(f, "DataGridView2"), DataGridView)
+                Dim r = orders.Rows.Cast(Of DataGridViewRow).Single(Function(x) x.Cells("管理ID").Value.ToString = "720201")
+                orders.CurrentCell = r.Cells(0)
                 Lot = "L1" : Exp = Today.AddDays(30) : Count = 0
-                Run(f, "SubReagentSet", "720201", "20300101", "L1")
-                AreEqual(0, grid.Rows.Count, "rows after Cancel / bulk count 0")
+                Run(f, "BtManual_Click", f, EventArgs.Empty)
+                AreEqual(0, grid.Rows.Count, "rows after bulk Cancel")
+                orders.CurrentCell = r.Cells(0) : Count = 2
+                Run(f, "BtManual_Click", f, EventArgs.Empty)
+                AreEqual("720201 L1 " & Format(Exp, "yyyyMMdd") & "|720201 L1 " & Format(Exp, "yyyyMMdd"), String.Join("|", grid.Rows.Cast(Of DataGridViewRow).
+                    Select(Function(x) x.Cells("管理ID").Value.ToString & " " & x.Cells("LotNo").Value.ToString & " " & x.Cells("使用期限").Value.ToString)), "rows after F11")
             End Using
         Finally
             Tm.Stop()

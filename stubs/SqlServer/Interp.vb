@@ -221,7 +221,7 @@ Public Class Parser
                 If pu = "UNION" OrElse pu = "ALL" OrElse pu = "EXCEPT" OrElse pu = "INTERSECT" Then Continue For
             End If
             If u = "SET" AndAlso kw = "UPDATE" AndAlso Not seenSet Then seenSet = True : Continue For
-            If (u = "DELETE" OrElse u = "UPDATE") AndAlso pu = "ON" AndAlso kw <> "" Then Continue For
+            If (u = "DELETE" OrElse u = "UPDATE") AndAlso pu = "ON" AndAlso kw = "CREATE" Then Continue For
             Return j
         Next
         Return T.Count

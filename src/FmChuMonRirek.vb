@@ -218,7 +218,7 @@ Public Class FmChuMonRirek
             dt.Rows.Add(dr)
         Next
         '検索条件にて抽出
-        Dim dv As DataView = dt.AsDataView()
+        Dim dv As DataView = New DataView(dt)
         If Not String.IsNullOrWhiteSpace(RgSysNo) Then
             ' An ID filter is an exact match and takes precedence over the name. Quotes are
             ' doubled so the value stays a literal in the filter expression.

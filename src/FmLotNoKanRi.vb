@@ -307,7 +307,7 @@ Public Class FmLotNoKanRi
         Next
 
         '表示データフィルター　All
-        Dim view As DataView = dt.AsDataView()
+        Dim view As DataView = New DataView(dt)
 
         '試薬ID指定　コードスキャン
         If Not String.IsNullOrWhiteSpace(RgSysNo) Then

@@ -247,7 +247,7 @@ Public Class FmNyuKoRirek
         Next
 
         'ＤＧＶにデータセット
-        DataView1 = DtGrid.AsDataView()
+        DataView1 = New DataView(DtGrid)
 
         ''フィルタ適用
         If Not String.IsNullOrWhiteSpace(RgSysNo) Then  '試薬管理ＩＤがあるとき

@@ -293,7 +293,7 @@ Public Class FmShuKoRirek
             Dt.Rows.Add(Row)
         Next
 
-        Dim DvRgDt As DataView = Dt.AsDataView()
+        Dim DvRgDt As DataView = New DataView(Dt)
         If Not String.IsNullOrWhiteSpace(RgSysNo) Then
             ' Quotes are doubled so an apostrophe in the input cannot end the string literal. An
             ' ID filter takes priority over a name filter.

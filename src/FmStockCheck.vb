@@ -234,7 +234,7 @@ Public Class FmStockCheck
         Next
 
 
-        Dim dView As DataView = dtDetail.AsDataView()
+        Dim dView As DataView = New DataView(dtDetail)
 
         ' The ID filter is an exact match and takes precedence over the name filter. Only single
         ' quotes are doubled, so * or % typed into the name box act as LIKE wildcards.

@@ -282,7 +282,7 @@ Public Class FmZaiKoKanRi
         Next
 
         'バインディング用データビュー作成
-        Dim dv As DataView = dtView.AsDataView()
+        Dim dv As DataView = New DataView(dtView)
 
         ' When both an ID and a name are given, the ID filter wins and the name is ignored.
         If Not String.IsNullOrWhiteSpace(RgSysNo) Then

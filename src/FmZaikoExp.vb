@@ -269,7 +269,7 @@ Public Class FmZaikoExp
             Dt2.Rows.Add(Dr)
         Next i
 
-        Dim DV1 As DataView = Dt2.AsDataView
+        Dim DV1 As DataView = New DataView(Dt2)
         ' A reagent ID takes precedence, and the name filter applies only when no ID is given.
         ' Single quotes in the name are doubled so the filter expression stays valid.
         If Not String.IsNullOrWhiteSpace(RgSysNo) Then

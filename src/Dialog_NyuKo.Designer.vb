@@ -217,7 +217,7 @@ Partial Class Dialog_NyuKo
         Me.RgMsMasterDataGridView.Name = "RgMsMasterDataGridView"
         Me.RgMsMasterDataGridView.ReadOnly = True
         Me.RgMsMasterDataGridView.RowHeadersVisible = False
-        Me.RgMsMasterDataGridView.RowTemplate.Height = 21
+        Me.RgMsMasterDataGridView.RowTemplate.Height = 36
         Me.RgMsMasterDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.RgMsMasterDataGridView.Size = New System.Drawing.Size(372, 233)
         Me.RgMsMasterDataGridView.TabIndex = 119

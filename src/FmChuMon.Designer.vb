@@ -171,7 +171,7 @@ Partial Class FmChuMon
         Me.DataGridView1.MultiSelect = False
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.RowHeadersVisible = False
-        Me.DataGridView1.RowTemplate.Height = 21
+        Me.DataGridView1.RowTemplate.Height = 36
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.CellSelect
         Me.DataGridView1.Size = New System.Drawing.Size(803, 381)
         Me.DataGridView1.TabIndex = 2
@@ -317,7 +317,7 @@ Partial Class FmChuMon
         Me.RgMsMasterDataGridView.Name = "RgMsMasterDataGridView"
         Me.RgMsMasterDataGridView.ReadOnly = True
         Me.RgMsMasterDataGridView.RowHeadersVisible = False
-        Me.RgMsMasterDataGridView.RowTemplate.Height = 21
+        Me.RgMsMasterDataGridView.RowTemplate.Height = 36
         Me.RgMsMasterDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.RgMsMasterDataGridView.Size = New System.Drawing.Size(372, 397)
         Me.RgMsMasterDataGridView.TabIndex = 116
@@ -469,7 +469,7 @@ Partial Class FmChuMon
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.ReadOnly = True
         Me.DataGridView2.RowHeadersVisible = False
-        Me.DataGridView2.RowTemplate.Height = 25
+        Me.DataGridView2.RowTemplate.Height = 36
         Me.DataGridView2.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView2.Size = New System.Drawing.Size(803, 133)
         Me.DataGridView2.TabIndex = 2

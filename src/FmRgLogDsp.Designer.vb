@@ -107,7 +107,7 @@ Partial Class FmRgLogDsp
         DataGridViewCellStyle3.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         DataGridViewCellStyle3.Padding = New System.Windows.Forms.Padding(3)
         Me.DataGridView1.RowsDefaultCellStyle = DataGridViewCellStyle3
-        Me.DataGridView1.RowTemplate.Height = 25
+        Me.DataGridView1.RowTemplate.Height = 36
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView1.Size = New System.Drawing.Size(1201, 425)
         Me.DataGridView1.TabIndex = 18

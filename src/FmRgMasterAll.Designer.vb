@@ -269,7 +269,7 @@ Partial Class FmRgMasterAll
         Me.RgMsMasterDataGridView.Location = New System.Drawing.Point(12, 42)
         Me.RgMsMasterDataGridView.MultiSelect = False
         Me.RgMsMasterDataGridView.Name = "RgMsMasterDataGridView"
-        Me.RgMsMasterDataGridView.RowTemplate.Height = 21
+        Me.RgMsMasterDataGridView.RowTemplate.Height = 36
         Me.RgMsMasterDataGridView.Size = New System.Drawing.Size(1218, 610)
         Me.RgMsMasterDataGridView.TabIndex = 5
         '

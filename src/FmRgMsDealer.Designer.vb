@@ -779,7 +779,7 @@ Partial Class FmRgMsDealer
         Me.RgMsDealerDataGridView.Name = "RgMsDealerDataGridView"
         Me.RgMsDealerDataGridView.ReadOnly = True
         Me.RgMsDealerDataGridView.RowHeadersVisible = False
-        Me.RgMsDealerDataGridView.RowTemplate.Height = 21
+        Me.RgMsDealerDataGridView.RowTemplate.Height = 36
         Me.RgMsDealerDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.RgMsDealerDataGridView.Size = New System.Drawing.Size(582, 540)
         Me.RgMsDealerDataGridView.TabIndex = 46

@@ -561,7 +561,7 @@ Partial Class FmRgMsDevice
         Me.RgMsDeviceDataGridView.Name = "RgMsDeviceDataGridView"
         Me.RgMsDeviceDataGridView.ReadOnly = True
         Me.RgMsDeviceDataGridView.RowHeadersVisible = False
-        Me.RgMsDeviceDataGridView.RowTemplate.Height = 21
+        Me.RgMsDeviceDataGridView.RowTemplate.Height = 36
         Me.RgMsDeviceDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.RgMsDeviceDataGridView.Size = New System.Drawing.Size(287, 533)
         Me.RgMsDeviceDataGridView.TabIndex = 28

@@ -591,7 +591,7 @@ Partial Class FmRgMsGroup
         Me.RgMsGroupDataGridView.Name = "RgMsGroupDataGridView"
         Me.RgMsGroupDataGridView.ReadOnly = True
         Me.RgMsGroupDataGridView.RowHeadersVisible = False
-        Me.RgMsGroupDataGridView.RowTemplate.Height = 21
+        Me.RgMsGroupDataGridView.RowTemplate.Height = 36
         Me.RgMsGroupDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.RgMsGroupDataGridView.Size = New System.Drawing.Size(394, 520)
         Me.RgMsGroupDataGridView.TabIndex = 30

@@ -617,7 +617,7 @@ Partial Class FmRgMsMaker
         Me.RgMsMakerDataGridView.Name = "RgMsMakerDataGridView"
         Me.RgMsMakerDataGridView.ReadOnly = True
         Me.RgMsMakerDataGridView.RowHeadersVisible = False
-        Me.RgMsMakerDataGridView.RowTemplate.Height = 21
+        Me.RgMsMakerDataGridView.RowTemplate.Height = 36
         Me.RgMsMakerDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.RgMsMakerDataGridView.Size = New System.Drawing.Size(625, 532)
         Me.RgMsMakerDataGridView.TabIndex = 32

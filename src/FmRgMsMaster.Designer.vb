@@ -872,7 +872,7 @@ Partial Class FmRgMsMaster
         Me.RgMsMasterDataGridView.Name = "RgMsMasterDataGridView"
         Me.RgMsMasterDataGridView.ReadOnly = True
         Me.RgMsMasterDataGridView.RowHeadersVisible = False
-        Me.RgMsMasterDataGridView.RowTemplate.Height = 21
+        Me.RgMsMasterDataGridView.RowTemplate.Height = 36
         Me.RgMsMasterDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.RgMsMasterDataGridView.Size = New System.Drawing.Size(622, 587)
         Me.RgMsMasterDataGridView.TabIndex = 8
@@ -1586,7 +1586,7 @@ Partial Class FmRgMsMaster
         Me.MsKenKouDataGridView.Name = "MsKenKouDataGridView"
         Me.MsKenKouDataGridView.ReadOnly = True
         Me.MsKenKouDataGridView.RowHeadersVisible = False
-        Me.MsKenKouDataGridView.RowTemplate.Height = 21
+        Me.MsKenKouDataGridView.RowTemplate.Height = 36
         Me.MsKenKouDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.MsKenKouDataGridView.Size = New System.Drawing.Size(289, 338)
         Me.MsKenKouDataGridView.TabIndex = 82
@@ -1704,7 +1704,7 @@ Partial Class FmRgMsMaster
         Me.RgMsMasterDataGridView1.Name = "RgMsMasterDataGridView1"
         Me.RgMsMasterDataGridView1.ReadOnly = True
         Me.RgMsMasterDataGridView1.RowHeadersVisible = False
-        Me.RgMsMasterDataGridView1.RowTemplate.Height = 21
+        Me.RgMsMasterDataGridView1.RowTemplate.Height = 36
         Me.RgMsMasterDataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.RgMsMasterDataGridView1.Size = New System.Drawing.Size(481, 185)
         Me.RgMsMasterDataGridView1.TabIndex = 130

@@ -629,7 +629,7 @@ Partial Class FmRgMsSysCod
         Me.RgMsSysCodDataGridView.Name = "RgMsSysCodDataGridView"
         Me.RgMsSysCodDataGridView.ReadOnly = True
         Me.RgMsSysCodDataGridView.RowHeadersVisible = False
-        Me.RgMsSysCodDataGridView.RowTemplate.Height = 21
+        Me.RgMsSysCodDataGridView.RowTemplate.Height = 36
         Me.RgMsSysCodDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.RgMsSysCodDataGridView.Size = New System.Drawing.Size(525, 540)
         Me.RgMsSysCodDataGridView.TabIndex = 32
@@ -701,7 +701,7 @@ Partial Class FmRgMsSysCod
         Me.RgMsSysShuDataGridView.Name = "RgMsSysShuDataGridView"
         Me.RgMsSysShuDataGridView.ReadOnly = True
         Me.RgMsSysShuDataGridView.RowHeadersVisible = False
-        Me.RgMsSysShuDataGridView.RowTemplate.Height = 21
+        Me.RgMsSysShuDataGridView.RowTemplate.Height = 36
         Me.RgMsSysShuDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.RgMsSysShuDataGridView.Size = New System.Drawing.Size(326, 181)
         Me.RgMsSysShuDataGridView.TabIndex = 33

@@ -130,6 +130,7 @@ Public Class OrdersTests
             a = Order("710011")
             AreEqual("-1|至急", a("修正数").ToString & "|" & a("コメント").ToString.Trim, "changed row")
         End Using
+        Clock.Stop()
     End Sub
 
     Public Shared Sub TestOrderEntryRules()
@@ -170,6 +171,7 @@ Public Class OrdersTests
             AreEqual("更新処理不可,発注済削除不可", String.Join(",", Seen), "ordered row kept")
             AreEqual("710041", Ids(g, "71004"), "ordered row still listed")
         End Using
+        Clock.Stop()
     End Sub
 
     Public Shared Sub TestOrderOutPrintsAndCancels()
@@ -201,6 +203,7 @@ Public Class OrdersTests
             AreEqual("", Order("710021")("Rsv1").ToString, "order cancelled")
             AreEqual(Format(Today, "yyyy/MM/dd"), Order("710022")("Rsv1").ToString, "other order kept")
         End Using
+        Clock.Stop()
     End Sub
 
     Public Shared Sub TestHistoryFiltersAndDelivers()
@@ -228,5 +231,6 @@ Public Class OrdersTests
             Click(f, g, 9, 0)
             AreEqual("0|", Order("710031")("DelivedFlg").ToString & "|" & Order("710031")("DelivedYmd").ToString, "delivery undone")
         End Using
+        Clock.Stop()
     End Sub
 End Class

@@ -9,7 +9,7 @@ Public Class SecondDbTests
         Try
             ' Closing a master screen copies the whole table; then an order, a receipt and an issue.
             Check(New RgCtrl.Cl_MasterTblCopy().FcMasterTblCopy("RgMsMaster"), "master copy")
-            Check(New RgCtrl.Cl_RgChuMon().RgOrderAdd("20261215", "760001", 1, 2, 0, "mirror", "T") > 0, "order")
+            Check(New RgCtrl.Cl_RgChuMon().RgOrderAdd("20250706", "760001", 1, 2, 0, "mirror", "T") > 0, "order")
             AreEqual(1, New RgCtrl.Cl_RgNyuKo().RgReagentAdd("20261215", "760001", 1, "20271231", "LOT1", "in", "T"), "receipt")
             AreEqual(1, New RgCtrl.Cl_RgShuKo().RgShuKoCtrlNoDtl("202612157600010101", "20261215", "out", "0", "T"), "issue")
             For Each q In {"SELECT * FROM RgMsMaster WHERE RgSysNo LIKE '76000_' ORDER BY RgSysNo",

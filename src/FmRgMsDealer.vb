@@ -96,7 +96,7 @@ Public Class FmRgMsDealer
             End If
         End If
         Try
-            Call RgMsDealerBindingSource.AddNew()
+            RgMsDealerBindingSource.Position = RgMsDealerBindingSource.IndexOf(RgMsDealerBindingSource.AddNew())
 
         Catch ex As Exception
             Call MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -190,7 +190,7 @@ Public Class FmRgMsDealer
         End If
         ' Validate and EndEdit push the text box values into the row, so its RowState is Added or
         ' Modified before it is checked below.
-        Me.Validate()
+        Me.ValidateChildren()
         Try
             Call RgMsDealerBindingSource.EndEdit()
 

@@ -99,7 +99,7 @@ Public Class FmRgMsDevice
 
         Try
             ' 新規追加行を追加する
-            RgMsDeviceBindingSource.AddNew()
+            RgMsDeviceBindingSource.Position = RgMsDeviceBindingSource.IndexOf(RgMsDeviceBindingSource.AddNew())
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -196,7 +196,7 @@ Public Class FmRgMsDevice
         ' データ入力チェック
         If FcInputErrorChk() = 0 Then Exit Sub
 
-        Me.Validate()
+        Me.ValidateChildren()
         Try
             RgMsDeviceBindingSource.EndEdit()
         Catch ex As Exception

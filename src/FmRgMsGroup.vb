@@ -91,7 +91,7 @@ Public Class FmRgMsGroup
         End If
 
         Try
-            RgMsGroupBindingSource.AddNew()
+            RgMsGroupBindingSource.Position = RgMsGroupBindingSource.IndexOf(RgMsGroupBindingSource.AddNew())
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -185,7 +185,7 @@ Public Class FmRgMsGroup
         If FcInputErrorChk() = 0 Then Exit Sub
 
         '変更を反映する
-        Me.Validate()
+        Me.ValidateChildren()
 
         Try
             RgMsGroupBindingSource.EndEdit()

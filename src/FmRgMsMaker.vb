@@ -105,7 +105,7 @@ Public Class FmRgMsMaker
 
         '新規追加レコード追加
         Try
-            RgMsMakerBindingSource.AddNew()
+            RgMsMakerBindingSource.Position = RgMsMakerBindingSource.IndexOf(RgMsMakerBindingSource.AddNew())
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -219,7 +219,7 @@ Public Class FmRgMsMaker
         End If
 
         'バインドされているデータソースに内容を反映
-        Me.Validate()
+        Me.ValidateChildren()
         Try
             RgMsMakerBindingSource.EndEdit()
         Catch ex As Exception

@@ -130,7 +130,7 @@ Partial Public Class FmRgMsMaster
         End If
 
         Try
-            Me.RgMsMasterBindingSource.AddNew()
+            Me.RgMsMasterBindingSource.Position = Me.RgMsMasterBindingSource.IndexOf(Me.RgMsMasterBindingSource.AddNew())
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -393,7 +393,7 @@ Partial Public Class FmRgMsMaster
             Exit Sub
         End If
 
-        Me.Validate()
+        Me.ValidateChildren()
 
         Try
             ' EndEdit commits the bound controls into the row. A new row turns from Detached to

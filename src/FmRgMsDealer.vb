@@ -190,7 +190,7 @@ Public Class FmRgMsDealer
         End If
         ' Validate and EndEdit push the text box values into the row, so its RowState is Added or
         ' Modified before it is checked below.
-        Me.ValidateChildren()
+        For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
         Try
             Call RgMsDealerBindingSource.EndEdit()
 

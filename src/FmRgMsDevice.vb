@@ -196,7 +196,7 @@ Public Class FmRgMsDevice
         ' データ入力チェック
         If FcInputErrorChk() = 0 Then Exit Sub
 
-        Me.ValidateChildren()
+        For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
         Try
             RgMsDeviceBindingSource.EndEdit()
         Catch ex As Exception

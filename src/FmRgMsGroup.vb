@@ -185,7 +185,7 @@ Public Class FmRgMsGroup
         If FcInputErrorChk() = 0 Then Exit Sub
 
         '変更を反映する
-        Me.ValidateChildren()
+        For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
 
         Try
             RgMsGroupBindingSource.EndEdit()

@@ -219,7 +219,7 @@ Public Class FmRgMsMaker
         End If
 
         'バインドされているデータソースに内容を反映
-        Me.ValidateChildren()
+        For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
         Try
             RgMsMakerBindingSource.EndEdit()
         Catch ex As Exception

@@ -130,13 +130,12 @@ Partial Public Class FmRgMsMaster
         End If
 
         Try
-            Me.RgMsMasterBindingSource.Position = Me.RgMsMasterBindingSource.IndexOf(Me.RgMsMasterBindingSource.AddNew())
+            drv = CType(Me.RgMsMasterBindingSource.AddNew(), DataRowView)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
 
-        drv = CType(Me.RgMsMasterBindingSource.Current, DataRowView)
         drv("Seq") = "0"
         drv("RgID") = "1000"
         drv("RgName") = String.Empty
@@ -170,9 +169,11 @@ Partial Public Class FmRgMsMaster
         drv("UpM") = String.Empty
         ' New rows start with DelFlg "A"; retirement sets "D".
         drv("DelFlg") = "A"
+        Me.RgMsMasterBindingSource.Position = Me.RgMsMasterBindingSource.IndexOf(drv)
         ' さらにコントロールの初期値を設定する
 
         SeqTextBox.Text = "0"
+        TxUseCount.Text = String.Empty
 
         ' Delete is enabled so the unsaved new row can be thrown away.
         BtDelete.Enabled = True
@@ -393,7 +394,7 @@ Partial Public Class FmRgMsMaster
             Exit Sub
         End If
 
-        Me.ValidateChildren()
+        For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
 
         Try
             ' EndEdit commits the bound controls into the row. A new row turns from Detached to
@@ -417,10 +418,9 @@ Partial Public Class FmRgMsMaster
 
         iIdo = 0
 
-        drvRec = dtRec.Rows(0)
-
         If Not String.IsNullOrWhiteSpace(TxUseCount.Text) Then
             If CInt(TxUseCount.Text) > 0 Then
+                drvRec = dtRec.Rows(0)
                 ' The old row is the record as it was loaded. Changing any of these six fields on
                 ' a reagent with usage history starts a new version, while other fields are
                 ' overwritten in place. Values are compared as text, so 100 and "100" count as
@@ -674,10 +674,9 @@ Partial Public Class FmRgMsMaster
 
                 iIdo = 0
 
-                drvRec = dtRec.Rows(0)
-
                 If Not String.IsNullOrWhiteSpace(TxUseCount.Text) Then
                     If CInt(TxUseCount.Text) > 0 Then
+                        drvRec = dtRec.Rows(0)
                         ' Same six-field rule as in BtSave_Click, but Rsv3 is not stamped here.
                         If Not (drvRec("DealerNo").ToString = drv("DealerNo").ToString And _
                                 drvRec("MakerSysNo").ToString = drv("MakerSysNo").ToString And _

@@ -1638,7 +1638,7 @@ Partial Class FmRgMsMaster
         '
         'DeviceFlgCheckBox
         '
-        Me.DeviceFlgCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.RgMsMasterBindingSource, "DeviceFlg", True))
+        Me.DeviceFlgCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.RgMsMasterBindingSource, "DeviceFlg", True))
         Me.DeviceFlgCheckBox.Location = New System.Drawing.Point(116, 55)
         Me.DeviceFlgCheckBox.Name = "DeviceFlgCheckBox"
         Me.DeviceFlgCheckBox.Size = New System.Drawing.Size(104, 24)

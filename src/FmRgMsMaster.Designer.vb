@@ -1704,7 +1704,7 @@ Partial Class FmRgMsMaster
         Me.RgMsMasterDataGridView1.Name = "RgMsMasterDataGridView1"
         Me.RgMsMasterDataGridView1.ReadOnly = True
         Me.RgMsMasterDataGridView1.RowHeadersVisible = False
-        Me.RgMsMasterDataGridView1.RowTemplate.Height = 21
+        Me.RgMsMasterDataGridView1.RowTemplate.Height = 36
         Me.RgMsMasterDataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.RgMsMasterDataGridView1.Size = New System.Drawing.Size(481, 185)
         Me.RgMsMasterDataGridView1.TabIndex = 130

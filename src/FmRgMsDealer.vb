@@ -188,8 +188,8 @@ Public Class FmRgMsDealer
             Exit Sub
         Else
         End If
-        ' Validate and EndEdit push the text box values into the row, so its RowState is Added or
-        ' Modified before it is checked below.
+        ' Writing the focused control's bindings (Mono's Validate does not) and EndEdit push the text
+        ' box values into the row, so its RowState is Added or Modified before it is checked below.
         For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
         Try
             Call RgMsDealerBindingSource.EndEdit()

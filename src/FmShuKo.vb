@@ -453,6 +453,9 @@ Step05:
 
         End If
 
+        ' A JAN, GS1 or ID scan takes the first stock bottle; a label scan takes its own bottle.
+        Dim RgDaRow As DataRow = RgDaDt(0)
+
         '完全一致
         If Not String.IsNullOrWhiteSpace(RgCtrlNoDtl) Then
 
@@ -505,6 +508,7 @@ Step05:
                 GoTo Step05
 
             End If
+            RgDaRow = rowsDt(0)
 
         End If
         Dim rowsZaiko() As DataRow
@@ -549,12 +553,12 @@ Step05:
             ' New rows leave 残在庫 and OrderSet empty, so CellFormatting gives them no background
             ' colour.
             DataGridView1.Rows.Add(IIf(DataEndFlg = 0, "未", "替").ToString, RgSysNo,
-                               RgDaDt(0)("包装").ToString, RgDaDt(0)("使用").ToString,
-                               RgDaDt(0)("試薬名称").ToString(), RgDaDt(0)("入庫日").ToString,
-                               RgDaDt(0)("使用期限").ToString(), RgDaDt(0)("LotNo").ToString,
-                               RgDaDt(0)("使用開始").ToString(), RgDaDt(0)("使用終了").ToString,
-                               "", RgDaDt(0)("コメント").ToString(),
-                               RgDaDt(0)("RgCtrlNoDtl").ToString(), "")
+                               RgDaRow("包装").ToString, RgDaRow("使用").ToString,
+                               RgDaRow("試薬名称").ToString(), RgDaRow("入庫日").ToString,
+                               RgDaRow("使用期限").ToString(), RgDaRow("LotNo").ToString,
+                               RgDaRow("使用開始").ToString(), RgDaRow("使用終了").ToString,
+                               "", RgDaRow("コメント").ToString(),
+                               RgDaRow("RgCtrlNoDtl").ToString(), "")
         Next
 
         If DataGridView1.Rows.Count > 0 Then

@@ -137,6 +137,20 @@ Public Class IssuingTests
         End Using
     End Sub
 
+    ''' <summary>出庫処理: a bottle's own label queues and issues that bottle, not the first in stock.</summary>
+    Public Shared Sub TestLabelScanIssuesThatBottle()
+        AddReagent("730041", "Label reagent")
+        Dim first As String = Receive("730041", "20300131"), later As String = Receive("730041", "20300331")
+        Using f As New RgCtrl.FmShuKo
+            f.Show() : Application.DoEvents()
+            AreEqual(0, Scan(f, later).Count, "label scan messages")
+            AreEqual(later, Grid(f).Rows(Grid(f).Rows.Count - 1).Cells("RgCtrlNoDtl").Value, "scanned bottle queued")
+            Answering(Sub() Ctl(Of Button)(f, "BtReagentAdd").PerformClick())
+        End Using
+        AreEqual(1, CInt(Bottle(later)("StateFlg")), "scanned bottle issued")
+        AreEqual(0, CInt(Bottle(first)("StateFlg")), "first bottle still in stock")
+    End Sub
+
     ''' <summary>出庫一覧: 使用情報編集 (F11) ends a bottle as expired through Dialog_Shuko and the list follows.</summary>
     Public Shared Sub TestUseEditInShuKoRirek()
         AddReagent("730021", "Edit reagent")

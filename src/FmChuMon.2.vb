@@ -343,11 +343,10 @@ Public Class FmChuMon
         Dim RgDaZaiRead As New Cl_RgMs
         Dim RgDaZaiDt As DataTable = RgDaZaiRead.RgMsMaterCount(2)
 
+        DataGridView2.DataSource = RgDaZaiDt
         If RgDaZaiDt.Rows.Count = 0 Then
             Exit Sub
         End If
-
-        DataGridView2.DataSource = RgDaZaiDt
 
         For Each col As DataGridViewColumn In DataGridView2.Columns
             col.SortMode = DataGridViewColumnSortMode.NotSortable
@@ -697,12 +696,14 @@ Public Class FmChuMon
     Private Sub DataGridView1_CellValidating(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs) Handles DataGridView1.CellValidating
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         If e.RowIndex = dgv.NewRowIndex Then Exit Sub
-        If Not dgv.IsCurrentCellDirty Then Exit Sub
+        ' Mono never sets IsCurrentCellDirty, so an edited cell is told by its edit mode.
+        If Not dgv.IsCurrentCellInEditMode Then Exit Sub
         If dgv.Columns(e.ColumnIndex).Name = "修正数" Then
             If Not IsNumeric(e.FormattedValue.ToString) Then
-                ' A non-numeric 修正数 is reverted to its previous value rather than kept with an
-                ' error.
+                ' A non-numeric 修正数 is reverted to its previous value. The commit is cancelled too,
+                ' as Mono's commit would still write the typed text; the cell stays current once.
                 dgv.CancelEdit()
+                e.Cancel = True
             End If
         End If
     End Sub

@@ -174,6 +174,34 @@ Public Class OrdersTests
         Clock.Stop()
     End Sub
 
+    ''' <summary>注文登録: every reagent of the 要発注 grid ordered at F12 empties it; a non-number typed into 修正数
+    ''' goes back when the cell is left, and F12 then saves the other rows.</summary>
+    Public Shared Sub TestOrderEntryNeededListAndBadCorrection()
+        Reagent("710051", "要発注試薬A")
+        Reagent("710052", "要発注試薬B")
+        Using f = Open(New FmChuMon)
+            Dim g = Ctl(Of DataGridView)(f, "DataGridView1"), n = Ctl(Of DataGridView)(f, "DataGridView2")
+            Check(Ids(n, "71005") = "710051,710052", "needed before")
+            For i As Integer = 0 To n.Rows.Count - 1
+                Answer()
+                n.CurrentCell = n("管理ID", i) : Run(f, "DataGridView2_CellClick", n, New DataGridViewCellEventArgs(0, i))
+            Next
+            Answer("TT")
+            Run(f, "BtOrderAdd_Click", f, EventArgs.Empty)
+            AreEqual(0, n.Rows.Count, "needed after all is ordered")
+            Dim a = Row(g, "710051"), b = Row(g, "710052")
+            g.CurrentCell = g("修正数", a) : g.BeginEdit(True)
+            g.EditingControl.Text = "1-2"
+            g.CurrentCell = g("コメント", a)
+            AreEqual("0", g("修正数", a).Value.ToString, "non-number turned back")
+            g("コメント", b).Value = "箱"
+            Answer("TT")
+            Run(f, "BtOrderAdd_Click", f, EventArgs.Empty)
+            AreEqual("0|箱", Order("710051")("修正数").ToString & "|" & Order("710052")("コメント").ToString.Trim, "saved after the bad entry")
+        End Using
+        Clock.Stop()
+    End Sub
+
     Public Shared Sub TestOrderOutPrintsAndCancels()
         Reagent("710021", "発注試薬A")
         Reagent("710022", "発注試薬B")

@@ -209,23 +209,6 @@ Partial Public Class RgCtrlDBDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As RgDaOrderRow
-            Get
-                Return CType(Me.Rows(index),RgDaOrderRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event RgDaOrderRowChanging As RgDaOrderRowChangeEventHandler
         
@@ -237,28 +220,6 @@ Partial Public Class RgCtrlDBDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event RgDaOrderRowDeleted As RgDaOrderRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddRgDaOrderRow(ByVal row As RgDaOrderRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddRgDaOrderRow(ByVal OrderYmd As String, ByVal OrderSeq As Short, ByVal RgSysNo As String, ByVal Seq As Short, ByVal OrderCnt As Short, ByVal OrderAdj As Short, ByVal OrderCom As String, ByVal DelivedFlg As Byte, ByVal DelivedYmd As String, ByVal Rsv1 As String, ByVal Rsv2 As String, ByVal Rsv3 As String, ByVal AddDate As Date, ByVal AddM As String, ByVal UppDate As String, ByVal UpM As String, ByVal DelFlg As String) As RgDaOrderRow
-            Dim rowRgDaOrderRow As RgDaOrderRow = CType(Me.NewRow,RgDaOrderRow)
-            Dim columnValuesArray() As Object = New Object() {OrderYmd, OrderSeq, RgSysNo, Seq, OrderCnt, OrderAdj, OrderCom, DelivedFlg, DelivedYmd, Rsv1, Rsv2, Rsv3, AddDate, AddM, UppDate, UpM, DelFlg}
-            rowRgDaOrderRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowRgDaOrderRow)
-            Return rowRgDaOrderRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByOrderYmdOrderSeq(ByVal OrderYmd As String, ByVal OrderSeq As Short) As RgDaOrderRow
-            Return CType(Me.Rows.Find(New Object() {OrderYmd, OrderSeq}),RgDaOrderRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -95,11 +95,11 @@ Public Class MasterTests
         AddEditDelete(f, "MakerSysNoTextBox", "MakerNameTextBox", "M750", "メーカー管理IDは空欄にすることはできません。", "RgMsMaker", "MakerSysNo", "MakerName")
         Dim t As New RgCtrl.RgCtrlDBDataSet.RgMsMakerDataTable
         Dim ta As New RgCtrl.RgCtrlDBDataSetTableAdapters.RgMsMakerTableAdapter
-        t.AddRgMsMakerRow("M751", "", "hidden", "", "", "", "", Now, "T", "", "", "") : t.AddRgMsMakerRow("M752", "10", "tenth", "", "", "", "", Now, "T", "", "", "")
-        t.AddRgMsMakerRow("M753", "9", "ninth", "", "", "", "", Now, "T", "", "", "") : ta.Update(t)
+        t.Rows.Add("M751", "", "hidden", "", "", "", "", Now, "T", "", "", "") : t.Rows.Add("M752", "10", "tenth", "", "", "", "", Now, "T", "", "", "")
+        t.Rows.Add("M753", "9", "ninth", "", "", "", "", Now, "T", "", "", "") : ta.Update(t)
         ta.FillByMakerNo(t)
-        Check(t.FindByMakerSysNo("M751") Is Nothing, "blank MakerNo left out")
-        Check(t.Rows.IndexOf(t.FindByMakerSysNo("M753")) < t.Rows.IndexOf(t.FindByMakerSysNo("M752")), "MakerNo ordered as a number")
+        Check(t.Rows.Find("M751") Is Nothing, "blank MakerNo left out")
+        Check(t.Rows.IndexOf(t.Rows.Find("M753")) < t.Rows.IndexOf(t.Rows.Find("M752")), "MakerNo ordered as a number")
     End Sub
 
     Public Shared Sub TestGroupScreenAndGroupIdFilter()

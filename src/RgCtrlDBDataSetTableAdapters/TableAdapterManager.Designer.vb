@@ -4,7 +4,7 @@ Option Explicit On
 Namespace RgCtrlDBDataSetTableAdapters
     
     '''<summary>
-    '''TableAdapterManager is used to coordinate TableAdapters in the dataset to enable Hierarchical Update scenarios
+    '''TableAdapterManager holds the dataset's TableAdapters and the update settings that the forms' designers set
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true),  _

@@ -96,6 +96,7 @@ Public Class FmRgMsDealer
             End If
         End If
         Try
+            Me.RgCtrlDBDataSet.RgMsDealer.RejectChanges()
             RgMsDealerBindingSource.Position = RgMsDealerBindingSource.IndexOf(RgMsDealerBindingSource.AddNew())
 
         Catch ex As Exception
@@ -188,9 +189,9 @@ Public Class FmRgMsDealer
             Exit Sub
         Else
         End If
-        ' Writing the focused control's bindings (Mono's Validate does not) and EndEdit push the text
-        ' box values into the row, so its RowState is Added or Modified before it is checked below.
-        For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
+        ' Writing every bound control's value (Mono's Validate and EndEdit do not) and EndEdit push the
+        ' text box values into the row, so its RowState is Added or Modified before it is checked below.
+        For Each b As Binding In RgMsDealerBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         Try
             Call RgMsDealerBindingSource.EndEdit()
 

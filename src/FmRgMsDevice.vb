@@ -98,6 +98,7 @@ Public Class FmRgMsDevice
         End If
 
         Try
+            RgCtrlDBDataSet.RgMsDevice.RejectChanges()
             ' 新規追加行を追加する
             RgMsDeviceBindingSource.Position = RgMsDeviceBindingSource.IndexOf(RgMsDeviceBindingSource.AddNew())
         Catch ex As Exception
@@ -196,7 +197,7 @@ Public Class FmRgMsDevice
         ' データ入力チェック
         If FcInputErrorChk() = 0 Then Exit Sub
 
-        For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
+        For Each b As Binding In RgMsDeviceBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         Try
             RgMsDeviceBindingSource.EndEdit()
         Catch ex As Exception

@@ -91,6 +91,7 @@ Public Class FmRgMsGroup
         End If
 
         Try
+            Me.RgCtrlDBDataSet.RgMsGroup.RejectChanges()
             RgMsGroupBindingSource.Position = RgMsGroupBindingSource.IndexOf(RgMsGroupBindingSource.AddNew())
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -185,7 +186,7 @@ Public Class FmRgMsGroup
         If FcInputErrorChk() = 0 Then Exit Sub
 
         '変更を反映する
-        For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
+        For Each b As Binding In RgMsGroupBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
 
         Try
             RgMsGroupBindingSource.EndEdit()

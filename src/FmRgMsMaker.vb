@@ -105,6 +105,7 @@ Public Class FmRgMsMaker
 
         '新規追加レコード追加
         Try
+            Me.RgCtrlDBDataSet.RgMsMaker.RejectChanges()
             RgMsMakerBindingSource.Position = RgMsMakerBindingSource.IndexOf(RgMsMakerBindingSource.AddNew())
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -219,7 +220,7 @@ Public Class FmRgMsMaker
         End If
 
         'バインドされているデータソースに内容を反映
-        For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
+        For Each b As Binding In RgMsMakerBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         Try
             RgMsMakerBindingSource.EndEdit()
         Catch ex As Exception

@@ -6,6 +6,10 @@ Partial Public Class FmRgMsMaster
         ' この呼び出しはデザイナーで必要です。
         InitializeComponent()
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
+        ' The codes are text in RgMsSysCod and Mono's combo finds a value only of the same type, so the
+        ' byte BarCodTyp and ExpTyp are shown as text; otherwise F12 would write the blank combo back.
+        AddHandler BarCodTypComboBox.DataBindings("SelectedValue").Format, Sub(o, ev) ev.Value = ev.Value.ToString()
+        AddHandler ExpTypComboBox.DataBindings("SelectedValue").Format, Sub(o, ev) ev.Value = ev.Value.ToString()
     End Sub
 
     ''' <summary>

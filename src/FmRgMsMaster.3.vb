@@ -130,6 +130,7 @@ Partial Public Class FmRgMsMaster
         End If
 
         Try
+            Me.RgCtrlDBDataSet.RgMsMaster.RejectChanges()
             drv = CType(Me.RgMsMasterBindingSource.AddNew(), DataRowView)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -170,6 +171,7 @@ Partial Public Class FmRgMsMaster
         ' New rows start with DelFlg "A"; retirement sets "D".
         drv("DelFlg") = "A"
         Me.RgMsMasterBindingSource.Position = Me.RgMsMasterBindingSource.IndexOf(drv)
+        For Each b As Binding In Me.RgMsMasterBindingSource.CurrencyManager.Bindings : b.ReadValue() : Next
         ' さらにコントロールの初期値を設定する
 
         SeqTextBox.Text = "0"
@@ -394,7 +396,7 @@ Partial Public Class FmRgMsMaster
             Exit Sub
         End If
 
-        For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
+        For Each b As Binding In Me.RgMsMasterBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
 
         Try
             ' EndEdit commits the bound controls into the row. A new row turns from Detached to

@@ -174,6 +174,33 @@ Public Class MasterTests
         f.Close()
     End Sub
 
+    ' F5 beside a shown reagent the user tabbed through: a spin box's arrow and the JAN button reach the new row, the shown
+    ' one keeps its UppDate; then that reagent, edited with the barcode tab open, keeps its barcode type.
+    Public Shared Sub TestReagentSpinAndJanSavedNeighbourUntouched()
+        AddReagent("750400", "neighbour")
+        Dim up As Object = Scalar("SELECT UppDate FROM RgMsMaster WHERE RgSysNo = '750400'")
+        Dim f As New RgCtrl.FmRgMsMaster
+        f.Show() : Application.DoEvents()
+        Dim ds As RgCtrl.RgCtrlDBDataSet = Ctl(f, "RgCtrlDBDataSet")
+        Dim Pick = Sub() CType(Ctl(f, "RgMsMasterBindingSource"), BindingSource).Position = ds.RgMsMaster.Rows.IndexOf(ds.RgMsMaster.Select("RgSysNo = '750400'")(0))
+        Pick()
+        CType(Ctl(f, "TabControl1"), TabControl).SelectedIndex = 1 : Application.DoEvents()
+        f.ActiveControl = Ctl(f, "RgNameTextBox") : f.ActiveControl = Ctl(f, "RgRyaTextBox")
+        Run(f, "BtAdd_Click", f, EventArgs.Empty)
+        CType(Ctl(f, "RgSysNoTextBox"), TextBox).Text = "750401"
+        CType(Ctl(f, "OrderCntNumericUpDown"), NumericUpDown).UpButton()
+        Run(f, "BtJAN_Click", f, EventArgs.Empty)
+        Save(f, "RgNameTextBox", "spun")
+        Dim q As String = "SELECT OrderCnt * 1000 + BarCodTyp * 100 + CodSta * 10 + StaSet FROM RgMsMaster WHERE RgSysNo = '{0}'"
+        AreEqual("2114", Convert.ToString(Scalar(String.Format(q, "750401"))), "OrderCnt 2 by the arrow; JAN: BarCodTyp 1, CodSta 1, StaSet 4")
+        AreEqual(up, Scalar("SELECT UppDate FROM RgMsMaster WHERE RgSysNo = '750400'"), "shown reagent untouched")
+        AreEqual(0, Scalar("SELECT COUNT(*) FROM RgDaLog WHERE LogDat LIKE '%|750400~%'"), "log describes the new reagent")
+        Pick()
+        Save(f, "RgNameTextBox", "edited")
+        AreEqual("1100", Convert.ToString(Scalar(String.Format(q, "750400"))), "edited reagent keeps its barcode type")
+        f.Close()
+    End Sub
+
     Public Shared Sub TestProductCodeCheck()
         AddReagent("750300", "coded", RgCod:="4987000750300")
         Dim ms As New RgCtrl.Cl_RgMs

@@ -96,8 +96,8 @@ Public Class FmRgMsDealer
             End If
         End If
         Try
-            Me.RgCtrlDBDataSet.RgMsDealer.RejectChanges()
             RgMsDealerBindingSource.Position = RgMsDealerBindingSource.IndexOf(RgMsDealerBindingSource.AddNew())
+            Me.RgCtrlDBDataSet.RgMsDealer.RejectChanges()
 
         Catch ex As Exception
             Call MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)

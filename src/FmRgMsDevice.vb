@@ -98,9 +98,9 @@ Public Class FmRgMsDevice
         End If
 
         Try
-            RgCtrlDBDataSet.RgMsDevice.RejectChanges()
             ' 新規追加行を追加する
             RgMsDeviceBindingSource.Position = RgMsDeviceBindingSource.IndexOf(RgMsDeviceBindingSource.AddNew())
+            RgCtrlDBDataSet.RgMsDevice.RejectChanges()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub

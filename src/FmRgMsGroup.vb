@@ -91,8 +91,8 @@ Public Class FmRgMsGroup
         End If
 
         Try
-            Me.RgCtrlDBDataSet.RgMsGroup.RejectChanges()
             RgMsGroupBindingSource.Position = RgMsGroupBindingSource.IndexOf(RgMsGroupBindingSource.AddNew())
+            Me.RgCtrlDBDataSet.RgMsGroup.RejectChanges()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub

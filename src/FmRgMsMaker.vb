@@ -105,8 +105,8 @@ Public Class FmRgMsMaker
 
         '新規追加レコード追加
         Try
-            Me.RgCtrlDBDataSet.RgMsMaker.RejectChanges()
             RgMsMakerBindingSource.Position = RgMsMakerBindingSource.IndexOf(RgMsMakerBindingSource.AddNew())
+            Me.RgCtrlDBDataSet.RgMsMaker.RejectChanges()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub

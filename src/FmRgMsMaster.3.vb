@@ -130,8 +130,10 @@ Partial Public Class FmRgMsMaster
         End If
 
         Try
-            Me.RgCtrlDBDataSet.RgMsMaster.RejectChanges()
             drv = CType(Me.RgMsMasterBindingSource.AddNew(), DataRowView)
+            ' Rows left behind keep no unsaved writes (Mono writes every control it validates and raises
+            ' no RowValidating), so F12 saves the new row alone.
+            Me.RgCtrlDBDataSet.RgMsMaster.RejectChanges()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub

@@ -97,6 +97,7 @@ Public Class FmRgMsDealer
         End If
         Try
             RgMsDealerBindingSource.Position = RgMsDealerBindingSource.IndexOf(RgMsDealerBindingSource.AddNew())
+            Me.RgCtrlDBDataSet.RgMsDealer.RejectChanges()
 
         Catch ex As Exception
             Call MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -188,9 +189,9 @@ Public Class FmRgMsDealer
             Exit Sub
         Else
         End If
-        ' Writing the focused control's bindings (Mono's Validate does not) and EndEdit push the text
-        ' box values into the row, so its RowState is Added or Modified before it is checked below.
-        For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
+        ' Writing every bound control's value (Mono's Validate and EndEdit do not) and EndEdit push the
+        ' text box values into the row, so its RowState is Added or Modified before it is checked below.
+        For Each b As Binding In RgMsDealerBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         Try
             Call RgMsDealerBindingSource.EndEdit()
 

@@ -100,6 +100,7 @@ Public Class FmRgMsDevice
         Try
             ' 新規追加行を追加する
             RgMsDeviceBindingSource.Position = RgMsDeviceBindingSource.IndexOf(RgMsDeviceBindingSource.AddNew())
+            RgCtrlDBDataSet.RgMsDevice.RejectChanges()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -196,7 +197,7 @@ Public Class FmRgMsDevice
         ' データ入力チェック
         If FcInputErrorChk() = 0 Then Exit Sub
 
-        For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
+        For Each b As Binding In RgMsDeviceBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         Try
             RgMsDeviceBindingSource.EndEdit()
         Catch ex As Exception

@@ -92,6 +92,7 @@ Public Class FmRgMsGroup
 
         Try
             RgMsGroupBindingSource.Position = RgMsGroupBindingSource.IndexOf(RgMsGroupBindingSource.AddNew())
+            Me.RgCtrlDBDataSet.RgMsGroup.RejectChanges()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -185,7 +186,7 @@ Public Class FmRgMsGroup
         If FcInputErrorChk() = 0 Then Exit Sub
 
         '変更を反映する
-        For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
+        For Each b As Binding In RgMsGroupBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
 
         Try
             RgMsGroupBindingSource.EndEdit()

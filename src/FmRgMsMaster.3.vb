@@ -131,6 +131,9 @@ Partial Public Class FmRgMsMaster
 
         Try
             drv = CType(Me.RgMsMasterBindingSource.AddNew(), DataRowView)
+            ' Rows left behind keep no unsaved writes (Mono writes every control it validates and raises
+            ' no RowValidating), so F12 saves the new row alone.
+            Me.RgCtrlDBDataSet.RgMsMaster.RejectChanges()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "システム障害", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -170,6 +173,7 @@ Partial Public Class FmRgMsMaster
         ' New rows start with DelFlg "A"; retirement sets "D".
         drv("DelFlg") = "A"
         Me.RgMsMasterBindingSource.Position = Me.RgMsMasterBindingSource.IndexOf(drv)
+        For Each b As Binding In Me.RgMsMasterBindingSource.CurrencyManager.Bindings : b.ReadValue() : Next
         ' さらにコントロールの初期値を設定する
 
         SeqTextBox.Text = "0"
@@ -394,7 +398,7 @@ Partial Public Class FmRgMsMaster
             Exit Sub
         End If
 
-        For Each b As Binding In ActiveControl.DataBindings : b.WriteValue() : Next
+        For Each b As Binding In Me.RgMsMasterBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
 
         Try
             ' EndEdit commits the bound controls into the row. A new row turns from Detached to

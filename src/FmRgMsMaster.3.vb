@@ -173,6 +173,7 @@ Partial Public Class FmRgMsMaster
         ' New rows start with DelFlg "A"; retirement sets "D".
         drv("DelFlg") = "A"
         Me.RgMsMasterBindingSource.Position = Me.RgMsMasterBindingSource.IndexOf(drv)
+        ' The boxes show the new row's defaults (Mono pushes none on a list that was empty).
         For Each b As Binding In Me.RgMsMasterBindingSource.CurrencyManager.Bindings : b.ReadValue() : Next
         ' さらにコントロールの初期値を設定する
 

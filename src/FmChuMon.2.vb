@@ -60,6 +60,7 @@ Public Class FmChuMon
             Case Keys.Escape
                 BtModri_Click(Me, e)
             Case Keys.F12
+                BtOrderAdd.Focus()
                 BtOrderAdd_Click(Me, e)
             Case Keys.Enter
                 Try

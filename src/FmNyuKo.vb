@@ -53,6 +53,7 @@ Public Class FmNyuKo
                 Call BtManual_Click(Me, e)
 
             Case Keys.F12
+                BtReagentAdd.Focus()
                 Call BtReagentAdd_Click(Me, e)
 
             Case Keys.Enter

@@ -48,6 +48,7 @@ Public Class FmShuKo
                 BtModri_Click(Me, e)
 
             Case Keys.F12
+                BtReagentAdd.Focus()
                 BtReagentAdd_Click(Me, e)
 
             Case Keys.Enter

@@ -115,7 +115,8 @@ Public Class IssuingTests
             Check(Scan(f, "730011")(0).Contains("使用中分を使用終了"), "替 question")
             AreEqual("替", Grid(f).Rows(0).Cells(0).Value, "替 mark")
             AreEqual(a2, Grid(f).Rows(0).Cells("RgCtrlNoDtl").Value, "bottle in stock before the one in use")
-            Answering(Sub() Ctl(Of Button)(f, "BtReagentAdd").PerformClick())
+            Answering(Sub() TypeThenPress(Grid(f), "コメント", 0, "for run 5", Keys.F12))
+            AreEqual("for run 5", Bottle(a2)("コメント").ToString, "comment typed before F12 stored")
             AreEqual(9, CInt(Bottle(a)("StateFlg")), "A ended by the 替 issue")
             AreEqual(0, Stock("730011"), "A stock after 替")
             Ctl(Of CheckBox)(f, "CbShuKo").Checked = False

@@ -124,9 +124,9 @@ Public Class OrdersTests
             Check(Order("710016") IsNot Nothing, "all six saved")
             Check(g.Rows.Cast(Of DataGridViewRow)().All(Function(r) r.Cells("No").Value.ToString <> "未"), "numbers after save")
             Dim r0 = g.Rows(Row(g, "710011"))
-            r0.Cells("修正数").Value = "-1" : r0.Cells("コメント").Value = "至急"
+            r0.Cells("修正数").Value = "-1"
             Answer("TT")
-            Run(f, "BtOrderAdd_Click", f, EventArgs.Empty)
+            TypeThenPress(g, "コメント", r0.Index, "至急", Keys.F12)
             a = Order("710011")
             AreEqual("-1|至急", a("修正数").ToString & "|" & a("コメント").ToString.Trim, "changed row")
         End Using
@@ -196,7 +196,7 @@ Public Class OrdersTests
             AreEqual("0", g("修正数", a).Value.ToString, "non-number turned back")
             g("コメント", b).Value = "箱"
             Answer("TT")
-            Run(f, "BtOrderAdd_Click", f, EventArgs.Empty)
+            TypeThenPress(g, "修正数", a, "1-2", Keys.F12)
             AreEqual("0|箱", Order("710051")("修正数").ToString & "|" & Order("710052")("コメント").ToString.Trim, "saved after the bad entry")
         End Using
         Clock.Stop()

@@ -86,13 +86,13 @@ Public Class ReceivingTests
                 tx.Text = "0104912345720103" : Run(f, "TxRgText_Leave", tx, EventArgs.Empty)
                 AreEqual(5, grid.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Cells(0).Value.ToString = "未"), "pending rows")
                 Check(Said.Any(Function(s) s.Contains("3 個、注文しています")), "bulk entry offered")
-                Run(f, "BtReagentAdd_Click", f, EventArgs.Empty)
+                TypeThenPress(grid, "コメント", 0, "box1", Keys.F12)
             End Using
         Finally
             Tm.Stop() : SetSetting("LabelPrinter", "")
         End Try
         Dim dt = New Cl_RgNyuKo().RgReagentRead(Today8, Today8, 0, 0, 0, 0)
-        AreEqual(1, dt.Select("管理ID = '720101' AND 使用期限 = '20281231' AND LotNo = 'LOTA01'").Length, "entry A")
+        AreEqual(1, dt.Select("管理ID = '720101' AND 使用期限 = '20281231' AND LotNo = 'LOTA01' AND コメント = 'box1'").Length, "entry A with the comment typed before F12")
         AreEqual(3, dt.Select("管理ID = '720102' AND 使用期限 = '" & Format(Exp, "yyyyMMdd") & "' AND LotNo = 'LOTB02'").Length, "entries B")
         AreEqual(0, New Cl_RgChuMon().RgOrderSel("720102", Format(Today, "yyyy/MM/dd")).Rows.Count, "order delivered")
         Dim labels = IO.File.ReadAllText(prn, Text.Encoding.GetEncoding("Shift_JIS"))

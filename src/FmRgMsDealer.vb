@@ -205,6 +205,11 @@ Public Class FmRgMsDealer
             Call SubChuMsg("新規追加ボタンを押してから新規レコードを入力してください。")
             Exit Sub
         End If
+        ' Rows left behind keep no unsaved writes (Mono writes every control it validates and raises no
+        ' RowValidating), so F12 saves this row alone and the log holds its values.
+        For Each r As DataRow In Me.RgCtrlDBDataSet.RgMsDealer.Select("", "", DataViewRowState.ModifiedCurrent)
+            If r IsNot DrV.Row Then r.RejectChanges()
+        Next
 
         Dim TantoCod As String
         Dim LogStr As String = "RgMsDealer- 0:" & DrV(0).ToString & "  1:" & DrV(1).ToString & " >>"

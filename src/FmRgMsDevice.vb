@@ -210,6 +210,11 @@ Public Class FmRgMsDevice
             SubChuMsg("新規追加ボタンを押してから新規レコードを入力してください。")
             Exit Sub
         End If
+        ' Rows left behind keep no unsaved writes (Mono writes every control it validates and raises no
+        ' RowValidating), so F12 saves this row alone and the log holds its values.
+        For Each r As DataRow In RgCtrlDBDataSet.RgMsDevice.Select("", "", DataViewRowState.ModifiedCurrent)
+            If r IsNot row.Row Then r.RejectChanges()
+        Next
         Log = "RgMsDevice" + "- 0:" + row(0).ToString + "  " + "1:" + row(1).ToString + " >>"
         SaveMode = String.Empty
 

@@ -200,6 +200,11 @@ Public Class FmRgMsGroup
             SubChuMsg("新規追加ボタンを押してから新規レコードを入力してください。")
             Exit Sub
         End If
+        ' Rows left behind keep no unsaved writes (Mono writes every control it validates and raises no
+        ' RowValidating), so F12 saves this row alone and the log holds its values.
+        For Each r As DataRow In Me.RgCtrlDBDataSet.RgMsGroup.Select("", "", DataViewRowState.ModifiedCurrent)
+            If r IsNot rv.Row Then r.RejectChanges()
+        Next
 
         'ログ判断 値をログに残す(EndEdit後)
         Dim log As String = "RgMsGroup- 0:" + rv(0).ToString + "  1:" + rv(1).ToString + " >>"

@@ -235,6 +235,11 @@ Public Class FmRgMsMaker
             SubChuMsg("新規追加ボタンを押してから新規レコードを入力してください。")
             Exit Sub
         End If
+        ' Rows left behind keep no unsaved writes (Mono writes every control it validates and raises no
+        ' RowValidating), so F12 saves this row alone and the log holds its values.
+        For Each r As DataRow In Me.RgCtrlDBDataSet.RgMsMaker.Select("", "", DataViewRowState.ModifiedCurrent)
+            If r IsNot row.Row Then r.RejectChanges()
+        Next
 
         'データログメッセージ
         LogMsg = "RgMsMaker- 0:" + row.Item(0).ToString + "  1:" + row.Item(1).ToString + " >>"

@@ -417,6 +417,11 @@ Partial Public Class FmRgMsMaster
             Call SubChuMsg("新規追加ボタンを押してから新規レコードを入力してください。")
             Exit Sub
         End If
+        ' Rows left behind keep no unsaved writes (Mono writes every control it validates and raises no
+        ' RowValidating), so F12 saves this row alone and the log holds its values.
+        For Each r As DataRow In Me.RgCtrlDBDataSet.RgMsMaster.Select("", "", DataViewRowState.ModifiedCurrent)
+            If r IsNot drv.Row Then r.RejectChanges()
+        Next
 
         strDaLog = "RgMsMaster- 0:" & drv(0).ToString & _
                                   "  1:" & drv(1).ToString & " >>"

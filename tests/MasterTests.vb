@@ -60,7 +60,15 @@ Public Class MasterTests
         Run(f, "BtSave_Click", f, EventArgs.Empty)
     End Sub
 
-    ' One master screen: add (F5) and save, edit and save, the blank-key message, delete (F9); each save logged.
+    ' A click on the row of key in the list of table's screen: the focused box is left, the row becomes current.
+    Private Shared Sub ClickRow(ByVal f As Form, ByVal table As String, ByVal keyCol As String, ByVal key As String)
+        Dim g As DataGridView = Ctl(f, table & "DataGridView")
+        f.ActiveControl = g
+        g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(r) CType(r.DataBoundItem, DataRowView)(keyCol).ToString = key).Cells(0)
+        Run(f, table & "DataGridView_CellClick", g, New DataGridViewCellEventArgs(0, g.CurrentCell.RowIndex))
+    End Sub
+
+    ' One master screen: add (F5) and save, edit and save (after a look at another row, which keeps its UppDate), the blank-key message, delete (F9); each save logged.
     Private Shared Sub AddEditDelete(ByVal f As Form, ByVal keyBox As String, ByVal nameBox As String, ByVal key As String,
                                      ByVal blankMsg As String, ByVal table As String, ByVal keyCol As String, ByVal nameCol As String)
         f.Show() : Application.DoEvents()
@@ -71,8 +79,12 @@ Public Class MasterTests
         Save(f, nameBox, "N1")
         AreEqual("N1", Scalar(q), table & " added")
         AreEqual("T1", Scalar(q.Replace(nameCol, "AddM")), table & " initials")
+        Dim other As String = CType(Ctl(f, table & "BindingSource"), BindingSource).Cast(Of DataRowView).Select(Function(v) v(keyCol).ToString).First(Function(k) k <> key)
+        Dim qo As String = String.Format("SELECT UppDate FROM {0} WHERE {1} = '{2}'", table, keyCol, other), up As Object = Scalar(qo)
+        ClickRow(f, table, keyCol, other) : f.ActiveControl = Ctl(f, nameBox) : ClickRow(f, table, keyCol, key)
         Save(f, nameBox, "N2")
         AreEqual("N2", Scalar(q), table & " edited")
+        AreEqual(up, Scalar(qo), table & " row looked at untouched")
         Run(f, "BtAdd_Click", f, EventArgs.Empty)
         Run(f, "BtSave_Click", f, EventArgs.Empty)
         AreEqual(blankMsg, CType(Ctl(f, "LbChuMsg"), Label).Text, table & " blank key")
@@ -91,12 +103,11 @@ Public Class MasterTests
     End Sub
 
     Public Shared Sub TestMakerScreenAndMakerIdFilter()
-        Dim f As New RgCtrl.FmRgMsMaker
-        AddEditDelete(f, "MakerSysNoTextBox", "MakerNameTextBox", "M750", "メーカー管理IDは空欄にすることはできません。", "RgMsMaker", "MakerSysNo", "MakerName")
         Dim t As New RgCtrl.RgCtrlDBDataSet.RgMsMakerDataTable
         Dim ta As New RgCtrl.RgCtrlDBDataSetTableAdapters.RgMsMakerTableAdapter
         t.Rows.Add("M751", "", "hidden", "", "", "", "", Now, "T", "", "", "") : t.Rows.Add("M752", "10", "tenth", "", "", "", "", Now, "T", "", "", "")
         t.Rows.Add("M753", "9", "ninth", "", "", "", "", Now, "T", "", "", "") : ta.Update(t)
+        AddEditDelete(New RgCtrl.FmRgMsMaker, "MakerSysNoTextBox", "MakerNameTextBox", "M750", "メーカー管理IDは空欄にすることはできません。", "RgMsMaker", "MakerSysNo", "MakerName")
         ta.FillByMakerNo(t)
         Check(t.Rows.Find("M751") Is Nothing, "blank MakerNo left out")
         Check(t.Rows.IndexOf(t.Rows.Find("M753")) < t.Rows.IndexOf(t.Rows.Find("M752")), "MakerNo ordered as a number")
@@ -152,12 +163,7 @@ Public Class MasterTests
         Check(nk.RgReagentAdd(Now.ToString("yyyyMMdd"), "750200", 1, "20301231", "L1", "", "T") > 0, "receipt")
         Dim f As New RgCtrl.FmRgMsMaster
         f.Show() : Application.DoEvents()
-        Dim ds As RgCtrl.RgCtrlDBDataSet = Ctl(f, "RgCtrlDBDataSet")
-        Dim Pick = Sub()
-                       Dim i As Integer = ds.RgMsMaster.Rows.IndexOf(ds.RgMsMaster.Select("RgSysNo = '750200'")(0))
-                       CType(Ctl(f, "RgMsMasterBindingSource"), BindingSource).Position = i
-                       Run(f, "SubRgInfDsp", i)
-                   End Sub
+        Dim Pick = Sub() ClickRow(f, "RgMsMaster", "RgSysNo", "750200")
         Pick()
         AreEqual("1", CType(Ctl(f, "TxUseCount"), TextBox).Text, "usage count")
         Save(f, "PriceTextBox", "1500")
@@ -175,15 +181,14 @@ Public Class MasterTests
     End Sub
 
     ' F5 beside a shown reagent the user tabbed through: a spin box's arrow and the JAN button reach the new row, the shown
-    ' one keeps its UppDate; then that reagent, edited with the barcode tab open, keeps its barcode type.
+    ' one keeps its UppDate; then that reagent, clicked in the list and edited with the barcode tab open, keeps its barcode
+    ' type, the new one keeps its UppDate and the log holds the edited one.
     Public Shared Sub TestReagentSpinAndJanSavedNeighbourUntouched()
         AddReagent("750400", "neighbour")
         Dim up As Object = Scalar("SELECT UppDate FROM RgMsMaster WHERE RgSysNo = '750400'")
         Dim f As New RgCtrl.FmRgMsMaster
         f.Show() : Application.DoEvents()
-        Dim ds As RgCtrl.RgCtrlDBDataSet = Ctl(f, "RgCtrlDBDataSet")
-        Dim Pick = Sub() CType(Ctl(f, "RgMsMasterBindingSource"), BindingSource).Position = ds.RgMsMaster.Rows.IndexOf(ds.RgMsMaster.Select("RgSysNo = '750400'")(0))
-        Pick()
+        ClickRow(f, "RgMsMaster", "RgSysNo", "750400")
         CType(Ctl(f, "TabControl1"), TabControl).SelectedIndex = 1 : Application.DoEvents()
         f.ActiveControl = Ctl(f, "RgNameTextBox") : f.ActiveControl = Ctl(f, "RgRyaTextBox")
         Run(f, "BtAdd_Click", f, EventArgs.Empty)
@@ -195,9 +200,12 @@ Public Class MasterTests
         AreEqual("2114", Convert.ToString(Scalar(String.Format(q, "750401"))), "OrderCnt 2 by the arrow; JAN: BarCodTyp 1, CodSta 1, StaSet 4")
         AreEqual(up, Scalar("SELECT UppDate FROM RgMsMaster WHERE RgSysNo = '750400'"), "shown reagent untouched")
         AreEqual(0, Scalar("SELECT COUNT(*) FROM RgDaLog WHERE LogDat LIKE '%|750400~%'"), "log describes the new reagent")
-        Pick()
+        up = Scalar("SELECT UppDate FROM RgMsMaster WHERE RgSysNo = '750401'")
+        ClickRow(f, "RgMsMaster", "RgSysNo", "750400")
         Save(f, "RgNameTextBox", "edited")
         AreEqual("1100", Convert.ToString(Scalar(String.Format(q, "750400"))), "edited reagent keeps its barcode type")
+        AreEqual(up, Scalar("SELECT UppDate FROM RgMsMaster WHERE RgSysNo = '750401'"), "reagent saved before untouched")
+        AreEqual(1, Scalar("SELECT COUNT(*) FROM RgDaLog WHERE LogDat LIKE '%0:750400 %|750400~%~edited~%'"), "log holds the edited reagent")
         f.Close()
     End Sub
 

@@ -60,7 +60,7 @@ Public Class FmChuMon
             Case Keys.Escape
                 BtModri_Click(Me, e)
             Case Keys.F12
-                BtOrderAdd.Focus()
+                BtOrderAdd.Focus()   ' as a click does, so a grid cell still in edit is committed first
                 BtOrderAdd_Click(Me, e)
             Case Keys.Enter
                 Try

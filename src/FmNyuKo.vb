@@ -53,7 +53,7 @@ Public Class FmNyuKo
                 Call BtManual_Click(Me, e)
 
             Case Keys.F12
-                BtReagentAdd.Focus()
+                BtReagentAdd.Focus()   ' as a click does, so a grid cell still in edit is committed first
                 Call BtReagentAdd_Click(Me, e)
 
             Case Keys.Enter

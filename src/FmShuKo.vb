@@ -48,7 +48,7 @@ Public Class FmShuKo
                 BtModri_Click(Me, e)
 
             Case Keys.F12
-                BtReagentAdd.Focus()
+                BtReagentAdd.Focus()   ' as a click does, so a grid cell still in edit is committed first
                 BtReagentAdd_Click(Me, e)
 
             Case Keys.Enter

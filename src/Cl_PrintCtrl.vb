@@ -43,6 +43,7 @@ Public Class Cl_PrintCtrl
         ' 700.
         Dim nbh As Integer = memoryImage.Height / 1.4
         Dim nb As New Bitmap(memoryImage, nbw, nbh)
+        memoryImage.Dispose()
         memoryImage = nb
         ' PrintDocumentオブジェクトの作成
         Dim pd As New System.Drawing.Printing.PrintDocument()

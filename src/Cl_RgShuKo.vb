@@ -63,9 +63,10 @@ Public Class Cl_RgShuKo
     '備考：
     '------------------------------------------
     Public Function RgShuKoCtrlNoDtl(RgCtrlNoDtl As String, ShipYmd As String, ShipCom As String, ShipFlg As String, UpM As String) As Integer
-        ' ret holds only the first database's procedure return value. Any caught exception in
-        ' either database makes the method return 0. A SQL Server procedure that ends without a
-        ' RETURN statement also yields 0, so 0 alone does not prove a failure.
+        ' ret holds only the first database's procedure return value. A caught exception in the
+        ' first database makes the method return 0; a failure of the second is only logged. A
+        ' SQL Server procedure that ends without a RETURN statement also yields 0, so 0 alone
+        ' does not prove a failure.
         Dim ret As Integer = -1
 
         Dim RgCtrlCon As New SqlClient.SqlConnection(My.Settings.RgCtrlDBConnectionString)
@@ -117,7 +118,7 @@ Public Class Cl_RgShuKo
             Catch ex As Exception
                 Dim EveLog As New RgCtrl.Cl_EventLog
                 Dim EveLogRtn As Boolean = EveLog.EventLogWrite("出庫データの書き込みに失敗しました。試薬管理システム2ndDB", 1)
-                Return 0
+                Return ret
             Finally
                 RgCtrlCon2.Close()
             End Try
@@ -136,8 +137,8 @@ Public Class Cl_RgShuKo
     '備考：解除の場合実績を戻し使用状況区分と終了エラーコードをクリアする
     '------------------------------------------
     Public Function RgShuKoDelCtrlNoDtl(RgCtrlNoDtl As String, ShipYmd As String, UpM As String) As Integer
-        ' Uses the same return and mirroring rules as RgShuKoCtrlNoDtl. A 0 from a failed mirror
-        ' means the first database has already undone the dispatch.
+        ' Uses the same return and mirroring rules as RgShuKoCtrlNoDtl. A failed mirror still
+        ' returns the first database's value, as that has already undone the dispatch.
         Dim ret As Integer = -1
 
         Dim RgCtrlCon As New SqlClient.SqlConnection(My.Settings.RgCtrlDBConnectionString)
@@ -178,7 +179,7 @@ Public Class Cl_RgShuKo
             Catch ex As Exception
                 Dim EveLog As New RgCtrl.Cl_EventLog
                 Dim EveLogRtn As Boolean = EveLog.EventLogWrite("出庫取消に失敗しました。試薬管理システム2ndDB", 1)
-                Return 0
+                Return ret
             Finally
                 RgCtrlCon2.Close()
             End Try
@@ -239,7 +240,7 @@ Public Class Cl_RgShuKo
             Catch ex As Exception
                 Dim EveLog As New RgCtrl.Cl_EventLog
                 Dim EveLogRtn As Boolean = EveLog.EventLogWrite("試薬データ出庫コメントの更新に失敗しました。試薬管理システム2ndDB", 1)
-                Return 0
+                Return ret
             Finally
                 RgCtrlCon2.Close()
             End Try
@@ -305,7 +306,7 @@ Public Class Cl_RgShuKo
             Catch ex As Exception
                 Dim EveLog As New RgCtrl.Cl_EventLog
                 Dim EveLogRtn As Boolean = EveLog.EventLogWrite("使用データの更新に失敗しました。試薬管理システム2ndDB", 1)
-                Return 0
+                Return ret
             Finally
                 RgCtrlCon2.Close()
             End Try
@@ -367,7 +368,7 @@ Public Class Cl_RgShuKo
             Catch ex As Exception
                 Dim EveLog As New RgCtrl.Cl_EventLog
                 Dim EveLogRtn As Boolean = EveLog.EventLogWrite("出庫・使用済みデータの書き込みに失敗しました。試薬管理システム2ndDB", 1)
-                Return 0
+                Return ret
             Finally
                 RgCtrlCon2.Close()
             End Try

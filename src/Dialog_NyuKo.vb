@@ -128,6 +128,7 @@ Public Class Dialog_NyuKo
                     Exit Sub
                 End If
             End Using
+            Exit Sub
         End If
 
         '使用期限が過去となっている場合
@@ -141,6 +142,7 @@ Public Class Dialog_NyuKo
                     Exit Sub
                 End If
             End Using
+            Exit Sub
         End If
 
 

@@ -4,6 +4,7 @@ Public Class Dialog_Shuko
     Private RgLotNo As String
     Private UseSta As String
     Private UseEnd As String
+    Private UsedUpdDone As Boolean
 
     Public Sub New(RqRgCtrlNoDtl As String,
                    RqRgName As String,
@@ -50,6 +51,7 @@ Public Class Dialog_Shuko
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
         SubDaUsedUpd()
+        If Not UsedUpdDone Then Exit Sub
         DialogResult = Windows.Forms.DialogResult.OK
         Close()
     End Sub
@@ -84,6 +86,7 @@ Public Class Dialog_Shuko
 
     Private Sub SubDaUsedUpd()
 
+        UsedUpdDone = False
         Dim InputTanto As String = FcTantoInput()
         ' Blank or cancelled initials return without calling RgUsedUpd.
         If String.IsNullOrWhiteSpace(InputTanto) Then
@@ -124,6 +127,7 @@ Public Class Dialog_Shuko
         ClRgShuKo = New Cl_RgShuKo()
         RtnCode = ClRgShuKo.RgUsedUpd(TxRgCtrlNoDtl.Text.Trim, 1, UdSta, UdStaSta, UdStaEnd,
                                       UdSuc, UdSucCod, InputTanto)
+        UsedUpdDone = True
 
     End Sub
     Public Function FcTantoInput() As String

@@ -58,7 +58,7 @@ Public Class Cl_BarCod
             SubETMojInj(A102)
             SubET印字位置Set(9, 2)
             SubETMojTypeSet(122)
-            SubETMojInj(RgName.Replace(A102, ""))
+            SubETMojInj(RgName.Replace(A102.TrimEnd(" "c), ""))
         End If
 
         SubET印字位置Set(13, 5)

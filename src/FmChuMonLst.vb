@@ -71,7 +71,7 @@ Public Class FmChuMonLst
         Next
         ' Dealer row 0 gets no button. Row i is shown on button i, and its label shows DealerNo as
         ' the function key.
-        For i2 As Integer = 1 To Me.RgCtrlDBDataSet.RgMsDealer.Rows.Count - 1
+        For i2 As Integer = 1 To Math.Min(Me.RgCtrlDBDataSet.RgMsDealer.Rows.Count - 1, testButtons.Length)
             testButtons(i2 - 1).Visible = True
             testButtons(i2 - 1).Text = Me.RgCtrlDBDataSet.RgMsDealer.Rows(i2).Item("DealerName").ToString.Trim() & " (F" & Me.RgCtrlDBDataSet.RgMsDealer.Rows(i2).Item("DealerNo").ToString.Trim() & ")"
         Next i2
@@ -291,10 +291,10 @@ Public Class FmChuMonLst
         Me.DataGridView1.CurrentCell = Nothing
         Me.DataGridView1.ClearSelection()
         '
-        For i = 1 To Me.RgCtrlDBDataSet.RgMsDealer.Rows.Count - 1
+        For i = 1 To Math.Min(Me.RgCtrlDBDataSet.RgMsDealer.Rows.Count - 1, testButtons.Length)
             ' Matching is by substring on the dealer name, so a name contained in another dealer's
             ' name also lights its button. Button i - 1 matches dealer row i, as in Load.
-            Dim rows() As DataRow = dTable1.Select("業者 Like '%" & Me.RgCtrlDBDataSet.RgMsDealer.Rows(i).Item("DealerName").ToString.Trim & "%'")
+            Dim rows() As DataRow = dTable1.Select("業者 Like '%" & Me.RgCtrlDBDataSet.RgMsDealer.Rows(i).Item("DealerName").ToString.Trim.Replace("'", "''") & "%'")
             If rows.Length > 0 Then
                 testButtons(i - 1).BackColor = Color.HotPink
             Else
@@ -360,8 +360,8 @@ Public Class FmChuMonLst
                 QuesMessageDlg = New MessegeYesNoDialog("発注取消し処理", TmpMessage)
                 Try
                     DResult = QuesMessageDlg.ShowDialog()
-                    ' Only No stops the cancel. Any other dialog result goes on.
-                    If DResult = DialogResult.No Then Exit Sub
+                    ' Only Yes lets the cancel go on.
+                    If DResult <> DialogResult.Yes Then Exit Sub
                 Finally
                     If QuesMessageDlg IsNot Nothing Then
                         QuesMessageDlg.Dispose()
@@ -403,13 +403,12 @@ Public Class FmChuMonLst
 
         Dim iComboItem = CType(ComboBox1.SelectedItem, Cl_ComboItem)
         Dim Qcheck = iComboItem.ItemCode
-        ' Dealer code 0 shows the prompt and stops only on OK. Any other result carries on and
-        ' orders every listed row.
+        ' Dealer code 0 shows the prompt and stops whatever the dialog result.
         Select Case Qcheck
             Case 0
                 Using msgdlg As New MessegeOKDialog("発注処理", "発注処理を行う業者を指定してください。")
-                    Dim DResult As DialogResult = msgdlg.ShowDialog()
-                    If DResult = DialogResult.OK Then Exit Sub
+                    msgdlg.ShowDialog()
+                    Exit Sub
                 End Using
         End Select
 
@@ -663,6 +662,8 @@ Public Class FmChuMonLst
             YPos = YoffSet + 40 + 6 + (i * 8)
             e.Graphics.DrawLine(l1mm, XPos, YPos, PageDx, YPos)
         Next
+        l3cm.Dispose()
+        l1mm.Dispose()
 
     End Sub
     Sub Sub固定部Edt(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
@@ -713,13 +714,13 @@ Public Class FmChuMonLst
         '
         RsRows = Me.RgCtrlDBDataSet.RgMsSysCod.Select("SysKanCod = 'TE'")
         If RsRows.Length > 0 Then
-            strVal = "TEL:  "
+            strVal = "TEL:  " + RsRows(0).Item("KanRiDat1").ToString()
             e.Graphics.DrawString(strVal, myFont11, System.Drawing.Brushes.Black, XoffSet + 130, YoffSet + 24)
         End If
         '
         RsRows = Me.RgCtrlDBDataSet.RgMsSysCod.Select("SysKanCod = 'FA'")
         If RsRows.Length > 0 Then
-            strVal = "FAX:  "
+            strVal = "FAX:  " + RsRows(0).Item("KanRiDat1").ToString()
             e.Graphics.DrawString(strVal, myFont11, System.Drawing.Brushes.Black, XoffSet + 130, YoffSet + 30)
         End If
         '
@@ -733,6 +734,9 @@ Public Class FmChuMonLst
         For i = 0 To clmWidth.Count - 1
             e.Graphics.DrawString(clmHead(i), myFont09, System.Drawing.Brushes.Black, CSng(XoffSet + clmWidth(i)), CSng(YoffSet + 40 + 1.5))     ' 印字する文字列（描画対象、フォント、色、開始座標X、開始座標Y）
         Next
+        myFont13.Dispose()
+        myFont11.Dispose()
+        myFont09.Dispose()
     End Sub
     Sub Sub件数Edt(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Dim ptX As Single
@@ -807,6 +811,7 @@ Public Class FmChuMonLst
             ' 26 rules drawn in Sub枠Edt.
             If CurPoi > 25 Then Exit For  'ページあたりの印字
         Next
+        myFont10.Dispose()
     End Sub
 
     ''' <summary>
@@ -827,9 +832,9 @@ Public Class FmChuMonLst
         For Each PrintName In System.Drawing.Printing.PrinterSettings.InstalledPrinters
             ' Matches by substring. If no installed printer name contains Printer, the default
             ' printer stays.
-            If PrintName.Contains(Printer) Then
+            If Not String.IsNullOrEmpty(Printer) AndAlso PrintName.Contains(Printer) Then
                 ' 印刷したいプリンタが存在
-                prnName = Printer
+                prnName = PrintName
                 Exit For
             End If
         Next

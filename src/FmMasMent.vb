@@ -105,31 +105,36 @@ Public Class FmMasMent
         cn.ConnectionString = "Server=localhost;Database=master;User ID=sa;Password=;"
 
         ' 接続する
-        cn.Open()
+        Dim cmdSampleData As SqlCommand = Nothing
+        Dim da As SqlDataAdapter = Nothing
+        Try
+            cn.Open()
 
-        ' SQL文の生成
-        Dim BackupSQL As String = "BACKUP DATABASE RgCtrlDB" _
-                        & " TO DISK = @path" _
-                        & " WITH FORMAT,NAME = 'RgCtrlDB';"
+            ' SQL文の生成
+            Dim BackupSQL As String = "BACKUP DATABASE RgCtrlDB" _
+                            & " TO DISK = @path" _
+                            & " WITH FORMAT,NAME = 'RgCtrlDB';"
 
-        ' アダプタとテーブルの作成
-        Dim cmdSampleData As New SqlCommand(BackupSQL, cn)
-        ' WITH FORMAT writes a new media set, so an existing file at this path is overwritten
-        ' rather than appended to.
-        cmdSampleData.Parameters.AddWithValue("@path", SaveFileDialog1.FileName)
-        ' Fill is used only to execute the statement. The DataTable receives no rows.
-        Dim da As New SqlDataAdapter(cmdSampleData)
-        Dim dtSampleData As New DataTable
+            ' アダプタとテーブルの作成
+            cmdSampleData = New SqlCommand(BackupSQL, cn)
+            ' WITH FORMAT writes a new media set, so an existing file at this path is overwritten
+            ' rather than appended to.
+            cmdSampleData.Parameters.AddWithValue("@path", SaveFileDialog1.FileName)
+            ' Fill is used only to execute the statement. The DataTable receives no rows.
+            da = New SqlDataAdapter(cmdSampleData)
+            Dim dtSampleData As New DataTable
 
-        ' クエリの実行
-        da.Fill(dtSampleData)
+            ' クエリの実行
+            da.Fill(dtSampleData)
 
-        '後処理
-        da.Dispose()
-        cmdSampleData.Dispose()
-        cn.Close()
+        Finally
+            '後処理
+            If da IsNot Nothing Then da.Dispose()
+            If cmdSampleData IsNot Nothing Then cmdSampleData.Dispose()
+            cn.Dispose()
 
-        Me.cursor = System.Windows.Forms.Cursors.default
+            Me.cursor = System.Windows.Forms.Cursors.default
+        End Try
 
         '完了メッセージ
         MessageBox.Show("バックアップ処理が完了しました。", "試薬管理バックアップ", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -180,33 +185,42 @@ Public Class FmMasMent
         cn.ConnectionString = "Server=localhost;Database=master;User ID=sa;Password=;"
 
         ' 接続する
-        cn.Open()
+        Dim cmdSampleData As SqlCommand = Nothing
+        Dim da As SqlDataAdapter = Nothing
+        Try
+            cn.Open()
 
-        ' SQL文の生成
-        Dim BackupSQL As String = "RESTORE DATABASE RgCtrlDB" _
-                        & " FROM DISK = @path" _
-                        & ";"
+            ' SQL文の生成
+            Dim BackupSQL As String = "RESTORE DATABASE RgCtrlDB" _
+                            & " FROM DISK = @path" _
+                            & ";"
 
-        ' アダプタとテーブルの作成
-        Dim cmdSampleData As New SqlCommand(BackupSQL, cn)
-        cmdSampleData.Parameters.AddWithValue("@path", OpenFileDialog1.FileName)
-        ' Only the adapter is built here. The RESTORE itself runs at Fill below, after Kill_User
-        ' has dropped the other sessions.
-        Dim da As New SqlDataAdapter(cmdSampleData)
+            ' アダプタとテーブルの作成
+            cmdSampleData = New SqlCommand(BackupSQL, cn)
+            cmdSampleData.Parameters.AddWithValue("@path", OpenFileDialog1.FileName)
+            ' Only the adapter is built here. The RESTORE itself runs at Fill below, after Kill_User
+            ' has dropped the other sessions.
+            da = New SqlDataAdapter(cmdSampleData)
 
 
-        ' 他のユーザーの使用中かをチェックする
-        Kill_User(cn)
+            ' 他のユーザーの使用中かをチェックする
+            Kill_User(cn)
 
-        Dim dtSampleData As New DataTable
+            Dim dtSampleData As New DataTable
 
-        ' クエリの実行
-        da.Fill(dtSampleData)
+            ' クエリの実行
+            da.Fill(dtSampleData)
 
-        '後処理
-        da.Dispose()
-        cmdSampleData.Dispose()
-        cn.Close()
+        Catch ex As Exception
+            MessageBox.Show("リストア処理に失敗しました。" & vbCrLf & ex.Message, "試薬管理リストア", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        Finally
+            '後処理
+            If da IsNot Nothing Then da.Dispose()
+            If cmdSampleData IsNot Nothing Then cmdSampleData.Dispose()
+            cn.Dispose()
+            Me.Cursor = System.Windows.Forms.Cursors.Default
+        End Try
 
         ' イベントログ記録
         Dim Ev As New Cl_EventLog
@@ -340,9 +354,12 @@ Public Class FmMasMent
 
         Catch ex As Exception
             Dim Ev As New Cl_EventLog
-            ' A failure is only recorded in the event log. The cursor is reset and the message
-            ' below is shown either way.
+            ' A failure is recorded in the event log, the cursor is reset and an error message is
+            ' shown instead of the completion message below.
             Dim RtnCd As Boolean = Ev.EventLogWrite("インデックス再構築確認に失敗しました。試薬管理システム", 1)
+            Me.Cursor = System.Windows.Forms.Cursors.Default
+            MessageBox.Show("インデックス再構築に失敗しました。", "試薬管理リストア", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
         Finally
             cn.Close()
         End Try

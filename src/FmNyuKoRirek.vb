@@ -17,6 +17,7 @@ Public Class FmNyuKoRirek
     ''' This stays 0 until Shown. The combo, date and name handlers do nothing until it is set.
     ''' </summary>
     Private FormShow As Integer = 0       '初期表示完了
+    Private SmallFont As Font
 
     Private Sub FmNyuKoRirek_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '初期設定
@@ -257,7 +258,7 @@ Public Class FmNyuKoRirek
         ElseIf Not String.IsNullOrWhiteSpace(RgName) Then  '試薬名称検索があるとき
             ' The name may match anywhere in 試薬名称. Quotes are doubled for the same reason as the
             ' ID filter.
-            DataView1.RowFilter = "試薬名称 Like '%" & RgName.Replace("'", "''") & "%'"
+            DataView1.RowFilter = "試薬名称 Like '%" & System.Text.RegularExpressions.Regex.Replace(RgName, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
         Else
             DataView1.RowFilter = String.Empty
         End If
@@ -285,7 +286,7 @@ Public Class FmNyuKoRirek
             Me.BtReSet.ForeColor = Color.White
             Me.BtReSet.BackColor = Color.Silver
         End If
-        Me.TxRgText.Focus()
+        If Not Me.TxRgNameSearch.Focused Then Me.TxRgText.Focus()
 
     End Sub
 
@@ -322,14 +323,15 @@ Public Class FmNyuKoRirek
         Me.DataGridView1.Columns("業者").Width = 140
 
         '小文字項目
-        Me.DataGridView1.Columns("業者").DefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
-        Me.DataGridView1.Columns("分類").DefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        If SmallFont Is Nothing Then SmallFont = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        Me.DataGridView1.Columns("業者").DefaultCellStyle.Font = SmallFont
+        Me.DataGridView1.Columns("分類").DefaultCellStyle.Font = SmallFont
 
         '数値（右寄せ）
         Me.DataGridView1.Columns("入庫数").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
         '全体的に小さめフォント
-        DataGridView1.ColumnHeadersDefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        DataGridView1.ColumnHeadersDefaultCellStyle.Font = SmallFont
 
         Me.DataGridView1.DefaultCellStyle.ForeColor = Color.Black
 
@@ -582,10 +584,10 @@ Public Class FmNyuKoRirek
         ' プリンタのインストール一覧を取得する
         For Each installName As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
             ' プリンタ名を表示する
-            If installName.Contains(Printer) Then
+            If Not String.IsNullOrEmpty(Printer) AndAlso installName.Contains(Printer) Then
                 ' The first installed printer whose name contains the configured text wins. If
                 ' none matches, the current printer stays.
-                myPrinterName = Printer
+                myPrinterName = installName
                 Exit For
             End If
         Next
@@ -790,11 +792,13 @@ Public Class FmNyuKoRirek
             Exit Sub
         End If
 
-        ' A combo that changes here fires its handler. That clears TxRgNameSearch, which re-enters
-        ' this handler and stops at the blank check.
+        ' FormShow is cleared while the combos are reset, so their handler does not clear
+        ' TxRgNameSearch or reload the list.
+        FormShow = 0
         Me.ComboBox1.SelectedIndex = 0
         Me.ComboBox2.SelectedIndex = 0
         Me.ComboBox3.SelectedIndex = 0
+        FormShow = 1
 
         '名称だけで検索
         Call SubNyuKoRead("", Me.TxRgNameSearch.Text.Trim())

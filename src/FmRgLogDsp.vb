@@ -38,12 +38,12 @@ Public Class FmRgLogDsp
 
     Private Sub SubFldIni()
         '初期値設定
-        Me.DateTimePicker1.Value = Date.Now
+        Me.DateTimePicker1.Value = Date.Today
         ' Value is set before the limits, and today always lies between three months back and one
         ' month ahead.
         Me.DateTimePicker1.MinDate = Date.Today.AddMonths(-3) '表示範囲　過去３ヶ月～１ヶ月先
         Me.DateTimePicker1.MaxDate = Date.Today.AddMonths(+1)
-        Me.DateTimePicker2.Value = Date.Now
+        Me.DateTimePicker2.Value = Date.Today.AddDays(1).AddSeconds(-1)
         Me.DateTimePicker2.MinDate = Date.Today.AddMonths(-3) '表示範囲　過去３ヶ月～１ヶ月先
         Me.DateTimePicker2.MaxDate = Date.Today.AddMonths(+1)
 

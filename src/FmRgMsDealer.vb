@@ -11,8 +11,7 @@ Public Class FmRgMsDealer
 
     Private Sub FmRgMsDealer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call FcDataload()
-        ' BtDelete_Click reads Current without a null check, so delete is disabled when there are
-        ' no records.
+        ' Delete is disabled when there are no records.
         If RgMsDealerBindingSource.Count = 0 Then BtDelete.Enabled = False
     End Sub
 
@@ -129,6 +128,7 @@ Public Class FmRgMsDealer
     Private Sub BtDelete_Click(sender As Object, e As EventArgs) Handles BtDelete.Click
         Call SubMsgClr()
         Dim DrV As DataRowView = RgMsDealerBindingSource.Current
+        If DrV Is Nothing Then Exit Sub
         Dim LogData As String = DrV(0).ToString & vbNewLine &
                                 DrV(1).ToString & vbNewLine
         Dim Dr As DialogResult
@@ -175,6 +175,7 @@ Public Class FmRgMsDealer
                 LReT = cDalog.DaLogAdd(TableName, "009", LogStr)
             ElseIf TRst = -1 Then
                 Call SubChuMsg("削除に失敗しました。(レコードは別の端末で削除されたか、更新されています)")
+                Call FcDataload()
             End If
         End If
     End Sub
@@ -300,6 +301,7 @@ Public Class FmRgMsDealer
     End Sub
     Private Sub RgMsDealerDataGridView_RowValidating(sender As Object, e As DataGridViewCellCancelEventArgs) Handles RgMsDealerDataGridView.RowValidating
         Dim DrV As DataRowView = RgMsDealerBindingSource.Current
+        If DrV Is Nothing Then Exit Sub
         If DrV IsNot Nothing AndAlso DrV.Row.RowState = DataRowState.Detached Then
             If Not String.IsNullOrWhiteSpace(DealerNoTextBox.Text) Then
                 Call MessageBox.Show("データを保存してください。", "注意", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

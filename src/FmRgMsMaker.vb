@@ -356,6 +356,9 @@ Public Class FmRgMsMaker
             End If
             Exit Sub
         End If
+        If row Is Nothing Then
+            Exit Sub
+        End If
         '操作中のレコードキーを取得
         CurrentRoeKey = row.Item(0).ToString
 
@@ -429,16 +432,16 @@ Public Class FmRgMsMaker
         Dim SearchEndNo As Integer
         Dim i As Integer
 
-        SearchEndNo = Me.RgCtrlDBDataSet.RgMsMaker.Rows.Count
+        SearchEndNo = RgMsMakerBindingSource.Count
         For i = 0 To SearchEndNo - 1
             ' The comparison is exact and case-sensitive, which is why keys are made uppercase
             ' before searching.
-            If Me.RgCtrlDBDataSet.RgMsMaker(i).MakerSysNo = SelectKey Then
+            If CType(RgMsMakerBindingSource(i), DataRowView).Item("MakerSysNo").ToString = SelectKey Then
                 Exit For
             End If
         Next
         ' i equals SearchEndNo only when nothing matched. In that case the position is unchanged.
-        ' The row index in the table is used as the BindingSource position.
+        ' The index in the BindingSource view is used as the BindingSource position.
         If i < SearchEndNo Then    '合致キーがあればカレント位置セット
             RgMsMakerBindingSource.Position = i
         End If

@@ -447,7 +447,7 @@ Partial Public Class FmRgMsMaster
 
                     ' Seq goes up by one for the new version, e.g. "2" becomes "3". The loaded row
                     ' keeps Seq 2 and is written as history by RgMasterAdd after the save.
-                    drv("Seq") = (CInt(drv("Seq")) + 1).ToString
+                    drv("Seq") = (CInt(drvRec("Seq")) + 1).ToString
 
                     drv("Rsv3") = DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss")
 
@@ -520,7 +520,7 @@ Partial Public Class FmRgMsMaster
             Call SubChuMsg("データの保存に失敗しました。(レコードは別の端末で更新されたか、削除されています)")
         End If
 
-        If iIdo = 1 Then
+        If iIdo = 1 AndAlso i4_Ret = 1 Then
             '履歴を生成
             '移動フラグがTrueの時、
 
@@ -700,7 +700,7 @@ Partial Public Class FmRgMsMaster
 
                             ' The raised Seq is discarded by the reload below if the user answers
                             ' No.
-                            drv("Seq") = (CInt(drv("Seq")) + 1).ToString
+                            drv("Seq") = (CInt(drvRec("Seq")) + 1).ToString
 
                         End If
                     End If
@@ -750,7 +750,7 @@ Partial Public Class FmRgMsMaster
                     End If
 
                     'マスタ更新をした場合の処理
-                    If iIdo = 1 Then
+                    If iIdo = 1 AndAlso i4_Ret = 1 Then
 
                         Dim Cls_RgMs As New Cl_RgMs
                         Dim str_Rc As String

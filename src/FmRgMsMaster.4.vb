@@ -293,7 +293,9 @@ Partial Public Class FmRgMsMaster
         Button3.Text = "抽出Off"
         Button3.BackColor = Color.LightGray
         FcDataload()
-        SubRgInfDsp(0)
+        If Me.RgCtrlDBDataSet.RgMsMaster.Rows.Count > 0 Then
+            SubRgInfDsp(0)
+        End If
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
@@ -343,9 +345,11 @@ Partial Public Class FmRgMsMaster
         If Not String.IsNullOrWhiteSpace(KouCodTextBox.Text) Then
             Dim RowCnt As Integer = Me.KenNetVDataSet.MsKenKou.Rows.Count
             Dim i As Integer
+            Dim KouCod As Integer
+            Dim Parsed As Boolean = Integer.TryParse(KouCodTextBox.Text, KouCod)
             For i = 0 To RowCnt - 1
-                ' This conversion relies on the KeyPress filter allowing digits only.
-                If Me.KenNetVDataSet.MsKenKou(i).KouCod = CInt(KouCodTextBox.Text) Then
+                ' Text that is not a valid integer matches no row.
+                If Parsed AndAlso Me.KenNetVDataSet.MsKenKou(i).KouCod = KouCod Then
                     Exit For
                 End If
             Next

@@ -186,6 +186,7 @@ Public Class FmRgMsSysCod
         SubMsgClr()
 
         Dim dvwDel As DataRowView = CType(RgMsSysCodBindingSource.Current, DataRowView)
+        If dvwDel Is Nothing Then Exit Sub
 
         Dim Tntno As String
         Dim msgbox As DialogResult
@@ -237,6 +238,7 @@ Public Class FmRgMsSysCod
                 ElseIf SaveCnt = -1 Then
 
                     SubChuMsg("削除に失敗しました。(レコードは別の端末で削除されたか、更新されています)")
+                    If dvwDel.Row.RowState = DataRowState.Deleted Then dvwDel.Row.RejectChanges()
 
                 End If
 
@@ -280,7 +282,7 @@ Public Class FmRgMsSysCod
         'ログのデータ
         Dim log As String = "RgMsSysCod- 1:" & dvw.Item(1).ToString & "  2:" & dvw.Item(2).ToString & " >>"
         Dim Kbn As String = String.Empty
-        ' Kbn stays empty when the current row is neither Added nor Modified.
+        ' A current row that is neither Added nor Modified has nothing to save.
         If dvw.Row.RowState = DataRowState.Added Then
             '新規追加
             Kbn = "001"
@@ -289,6 +291,8 @@ Public Class FmRgMsSysCod
             'データ更新
             Kbn = "002"
             log = log & "更新 担当:"
+        Else
+            Exit Sub
         End If
 
         '担当者入力

@@ -133,8 +133,8 @@ Public Class Cl_RgChuMon
                                   ByVal OrderAdj As Short, ByVal OrderCom As String, _
                                   ByVal AddM As String) As Integer
 
-        ' Returns the procedure's return value from the primary database, or 0 if either
-        ' database fails. When SecondDB_Use is set, the same command with the same parameter
+        ' Returns the procedure's return value from the primary database, or 0 if it fails. A
+        ' failure of the second database is only logged. When SecondDB_Use is set, the same command with the same parameter
         ' values is then run on the second database.
         Dim ret As Integer = -1
         Dim dbConA As New SqlClient.SqlConnection(My.Settings.RgCtrlDBConnectionString)
@@ -198,9 +198,9 @@ Public Class Cl_RgChuMon
                 ''イベントログ書き込み
                 Dim Cl_EventLog As New Cl_EventLog
                 Dim LogWR As Boolean = Cl_EventLog.EventLogWrite("注文情報の書き込みに失敗しました。試薬管理システム2ndDB", 1)
-                ' The primary insert has already been applied and is not undone. A 0 here does
-                ' not mean nothing was written, and the two databases may now differ.
-                Return 0
+                ' The primary insert has already been applied and is not undone, so the two
+                ' databases may now differ.
+                Return ret
             Finally
                 ''接続クローズ
                 dbConB.Close()
@@ -217,8 +217,8 @@ Public Class Cl_RgChuMon
     Public Function RgOrderDel(ByVal OrderYmd As String, ByVal OrderSeq As Short, _
                                   ByVal UpM As String, ByVal DelFlg As String) As Integer
 
-        ' Same flow as RgOrderAdd: returns the primary's return value, or 0 when either
-        ' database fails. The mirror runs only after the primary succeeded.
+        ' Same flow as RgOrderAdd: returns the primary's return value, or 0 when the primary
+        ' fails. The mirror runs only after the primary succeeded.
         Dim ret As Integer = -1
         Dim dbConA As New SqlClient.SqlConnection(My.Settings.RgCtrlDBConnectionString)
         Dim dbConB As New SqlClient.SqlConnection(My.Settings.RgCtrlDB2ConnectionString)
@@ -273,9 +273,8 @@ Public Class Cl_RgChuMon
                 ''イベントログ書き込み
                 Dim Cl_EventLog As New Cl_EventLog
                 Dim LogWR As Boolean = Cl_EventLog.EventLogWrite("注文情報の削除に失敗しました。試薬管理システム2ndDB", 1)
-                ' The primary delete has already been applied, so the databases may now differ
-                ' even though 0 is returned.
-                Return 0
+                ' The primary delete has already been applied, so the databases may now differ.
+                Return ret
             Finally
                 ''接続クローズ
                 dbConB.Close()
@@ -291,8 +290,8 @@ Public Class Cl_RgChuMon
                                   ByVal OrderAdj As Short, ByVal OrderCom As String, _
                                   ByVal UpM As String) As Integer
 
-        ' Same flow as RgOrderAdd: returns the primary's return value, or 0 when either
-        ' database fails. The mirror runs only after the primary succeeded.
+        ' Same flow as RgOrderAdd: returns the primary's return value, or 0 when the primary
+        ' fails. The mirror runs only after the primary succeeded.
         Dim ret As Integer = -1
         Dim dbConA As New SqlClient.SqlConnection(My.Settings.RgCtrlDBConnectionString)
         Dim dbConB As New SqlClient.SqlConnection(My.Settings.RgCtrlDB2ConnectionString)
@@ -348,9 +347,8 @@ Public Class Cl_RgChuMon
                 ''イベントログ書き込み
                 Dim Cl_EventLog As New Cl_EventLog
                 Dim LogWR As Boolean = Cl_EventLog.EventLogWrite("注文情報の更新に失敗しました。試薬管理システム2ndDB", 1)
-                ' The primary update has already been applied, so the databases may now differ
-                ' even though 0 is returned.
-                Return 0
+                ' The primary update has already been applied, so the databases may now differ.
+                Return ret
             Finally
                 ''接続クローズ
                 dbConB.Close()
@@ -365,8 +363,8 @@ Public Class Cl_RgChuMon
     Public Function RgOrderDelivedUpd(ByVal OrderYmd As String, ByVal OrderSeq As Short, _
                                           ByVal Delived As String, ByVal UpM As String) As Integer
 
-        ' Same flow as RgOrderAdd: returns the primary's return value, or 0 when either
-        ' database fails. The mirror runs only after the primary succeeded.
+        ' Same flow as RgOrderAdd: returns the primary's return value, or 0 when the primary
+        ' fails. The mirror runs only after the primary succeeded.
         Dim ret As Integer = -1
         Dim dbConA As New SqlClient.SqlConnection(My.Settings.RgCtrlDBConnectionString)
         Dim dbConB As New SqlClient.SqlConnection(My.Settings.RgCtrlDB2ConnectionString)
@@ -421,9 +419,8 @@ Public Class Cl_RgChuMon
                 ''イベントログ書き込み
                 Dim Cl_EventLog As New Cl_EventLog
                 Dim LogWR As Boolean = Cl_EventLog.EventLogWrite("注文情報Delivedの更新に失敗しました。試薬管理システム2ndDB", 1)
-                ' The primary update has already been applied, so the databases may now differ
-                ' even though 0 is returned.
-                Return 0
+                ' The primary update has already been applied, so the databases may now differ.
+                Return ret
             Finally
                 ''接続クローズ
                 dbConB.Close()
@@ -438,8 +435,8 @@ Public Class Cl_RgChuMon
     Public Function RgOrderRsv1Upd(ByVal OrderYmd As String, ByVal OrderSeq As Short, _
                                     ByVal Rsv1 As String, ByVal UpM As String) As Integer
 
-        ' Same flow as RgOrderAdd: returns the primary's return value, or 0 when either
-        ' database fails. The mirror runs only after the primary succeeded.
+        ' Same flow as RgOrderAdd: returns the primary's return value, or 0 when the primary
+        ' fails. The mirror runs only after the primary succeeded.
         Dim ret As Integer = -1
         Dim dbConA As New SqlClient.SqlConnection(My.Settings.RgCtrlDBConnectionString)
         Dim dbConB As New SqlClient.SqlConnection(My.Settings.RgCtrlDB2ConnectionString)
@@ -494,9 +491,8 @@ Public Class Cl_RgChuMon
                 ''イベントログ書き込み
                 Dim Cl_EventLog As New Cl_EventLog
                 Dim LogWR As Boolean = Cl_EventLog.EventLogWrite("注文情報Rsv1の更新に失敗しました。試薬管理システム2ndDB", 1)
-                ' The primary update has already been applied, so the databases may now differ
-                ' even though 0 is returned.
-                Return 0
+                ' The primary update has already been applied, so the databases may now differ.
+                Return ret
             Finally
                 ''接続クローズ
                 dbConB.Close()

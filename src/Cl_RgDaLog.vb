@@ -60,8 +60,8 @@ Public Class Cl_RgDalog
     ''' </summary>
     Public Function DalogDel() As Integer
 
-        ' ret never changes after this line, so the method returns 1 on success and 0 on any
-        ' failure. Which rows are purged is decided entirely by the procedure, since no
+        ' ret never changes after this line, so the method returns 1 on success and 0 when the
+        ' primary fails. Which rows are purged is decided entirely by the procedure, since no
         ' parameters are sent.
         Dim ret As Integer = 1
         Dim dbConA As New SqlClient.SqlConnection(My.Settings.RgCtrlDBConnectionString)
@@ -108,9 +108,8 @@ Public Class Cl_RgDalog
                 ''イベントログ書き込み
                 Dim Cl_EventLog As New Cl_EventLog
                 Dim LogWR As Boolean = Cl_EventLog.EventLogWrite("ログ削除に失敗しました。試薬管理システム2ndDB", 1)
-                ' The primary purge has already run, so the two databases may now differ even
-                ' though 0 is returned.
-                Return 0
+                ' The primary purge has already run, so the two databases may now differ.
+                Return ret
             Finally
                 ''接続クローズ
                 dbConB.Close()

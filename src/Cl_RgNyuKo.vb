@@ -64,8 +64,7 @@ Public Class Cl_RgNyuKo
                                   ByVal LotNo As String, _
                                   ByVal StockedCom As String, _
                                   ByVal AddM As String) As Integer
-        ' Returns the procedure's return value from the main database, or 0 if either database
-        ' write fails.
+        ' Returns the procedure's return value from the main database, or 0 if its write fails.
         Dim iI As Integer = -1
 
         Dim cnSQL As New SqlClient.SqlConnection(My.Settings.RgCtrlDBConnectionString)
@@ -108,8 +107,8 @@ Public Class Cl_RgNyuKo
         If My.Settings.SecondDB_Use = True Then
             'Gadget用在庫データの書込 20141027追加
             SqlCmd.Connection = cnSQL2end
-            ' The mirror runs only after the main write succeeded. If it fails, 0 is returned even
-            ' though the main database already holds the new entry.
+            ' The mirror runs only after the main write succeeded. If it fails, the main
+            ' database's return value is still returned, as it holds the new entry.
             Try
                 cnSQL2end.Open()
                 ' The same command object and parameter values are reused, so both databases
@@ -118,7 +117,7 @@ Public Class Cl_RgNyuKo
             Catch ex As Exception
                 Dim objEventLogCtl As New Cl_EventLog
                 Dim ret As Boolean = objEventLogCtl.EventLogWrite("試薬データの書き込みに失敗しました。試薬管理システム2ndDB", 1)
-                Return 0
+                Return iI
             Finally
                 cnSQL2end.Close()
             End Try
@@ -174,9 +173,9 @@ Public Class Cl_RgNyuKo
             Catch ex As Exception
                 Dim objEventLogCtl As New Cl_EventLog
                 Dim ret As Boolean = objEventLogCtl.EventLogWrite("試薬データの削除に失敗しました。試薬管理システム2ndDB", 1)
-                ' Reached only after the main delete went through, so when this returns 0 the two
-                ' databases can differ.
-                Return 0
+                ' Reached only after the main delete went through, so the two databases can now
+                ' differ.
+                Return iI
             Finally
                 cnSQL2end.Close()
             End Try
@@ -234,9 +233,9 @@ Public Class Cl_RgNyuKo
             Catch ex As Exception
                 Dim objEventLogCtl As New Cl_EventLog
                 Dim ret As Boolean = objEventLogCtl.EventLogWrite("試薬データの更新に失敗しました。試薬管理システム2ndDB", 1)
-                ' Reached only after the main update went through, so when this returns 0 the two
-                ' databases can differ.
-                Return 0
+                ' Reached only after the main update went through, so the two databases can now
+                ' differ.
+                Return iI
             Finally
                 cnSQL2end.Close()
             End Try

@@ -21,9 +21,9 @@ Public Class SecondDbTests
                 AreEqual(main, Rows("RgCtrlDB2", q), q)
             Next
 
-            ' A failing second database: the main write stays and 0 is returned.
+            ' A failing second database: the main write stays and its No is returned.
             SetSetting("RgCtrlDB2ConnectionString", ConnStr("NoSuchDB"))
-            AreEqual(0, New RgCtrl.Cl_RgChuMon().RgOrderAdd("20261214", "760002", 1, 1, 0, "", "T"), "order, mirror down")
+            Check(New RgCtrl.Cl_RgChuMon().RgOrderAdd("20261214", "760002", 1, 1, 0, "", "T") > 0, "order, mirror down")
             Check(Rows("RgCtrlDB", "SELECT RgSysNo FROM RgDaOrder WHERE OrderYmd = '20261214'").Contains("760002"), "main written")
             SetSetting("RgCtrlDB2ConnectionString", ConnStr("RgCtrlDB2"))
         Finally

@@ -492,8 +492,8 @@ Public Class FmChuMonRirek
         Dim DeviceName As String = Pd1.PrinterSettings.PrinterName
         Dim Prt As String
         For Each Prt In System.Drawing.Printing.PrinterSettings.InstalledPrinters
-            If Prt.Contains(Printer) Then
-                DeviceName = Printer
+            If Not String.IsNullOrEmpty(Printer) AndAlso Prt.Contains(Printer) Then
+                DeviceName = Prt
                 Exit For
             End If
         Next

@@ -705,8 +705,8 @@ Public Class FmLotNoKanRi
         For Each InsPr In System.Drawing.Printing.PrinterSettings.InstalledPrinters
             ' Matches when an installed printer name contains the configured name. With no match,
             ' Pd1 keeps its current printer.
-            If InsPr.Contains(Printer) Then
-                Pr = Printer
+            If Not String.IsNullOrEmpty(Printer) AndAlso InsPr.Contains(Printer) Then
+                Pr = InsPr
                 Exit For
             End If
         Next

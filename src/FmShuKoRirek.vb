@@ -709,8 +709,8 @@ Public Class FmShuKoRirek
 
         ' If no installed printer name contains Printer, the current default printer stays.
         For Each prnName As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
-            If prnName.Contains(Printer) Then
-                SelPrinterName = Printer
+            If Not String.IsNullOrEmpty(Printer) AndAlso prnName.Contains(Printer) Then
+                SelPrinterName = prnName
                 Exit For
             End If
         Next

@@ -691,8 +691,8 @@ PrtEnd:
         Dim PntSaveName As String = Pd1.PrinterSettings.PrinterName
         Dim PrinterName As String
         For Each PrinterName In PrinterSettings.InstalledPrinters
-            If PrinterName.Contains(Printer) Then
-                PntSaveName = Printer
+            If Not String.IsNullOrEmpty(Printer) AndAlso PrinterName.Contains(Printer) Then
+                PntSaveName = PrinterName
                 Exit For
             End If
         Next

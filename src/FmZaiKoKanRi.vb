@@ -684,8 +684,8 @@ PRINT_EXIT:
 
         'プリンター
         For Each CurPrinter As String In Drawing.Printing.PrinterSettings.InstalledPrinters
-            If CurPrinter.Contains(Printer) Then
-                DefoPrinter = Printer
+            If Not String.IsNullOrEmpty(Printer) AndAlso CurPrinter.Contains(Printer) Then
+                DefoPrinter = CurPrinter
                 Exit For
             End If
         Next

@@ -613,8 +613,8 @@ Public Class FmZaikoExp
         ' The first installed printer whose name contains the configured text makes that text the
         ' printer name. With no match, the printer already set on Pd1 stays.
         For Each prss In PrinterSettings.InstalledPrinters
-            If prss.Contains(Printer) Then
-                DefPrss = Printer
+            If Not String.IsNullOrEmpty(Printer) AndAlso prss.Contains(Printer) Then
+                DefPrss = prss
                 Exit For
             End If
         Next

@@ -225,7 +225,7 @@ Public Class FmChuMonRirek
             dv.RowFilter = "管理ID ='" & RgSysNo.Trim.Replace("'", "''") & "'"         '管理IDで抽出
         ElseIf Not String.IsNullOrWhiteSpace(RgName) Then
             ' Name search matches the text anywhere in 試薬名称.
-            dv.RowFilter = "試薬名称 Like '%" & RgName.Replace("'", "''") & "%'"
+            dv.RowFilter = "試薬名称 Like '%" & System.Text.RegularExpressions.Regex.Replace(RgName, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
         Else
             dv.RowFilter = String.Empty
         End If
@@ -248,7 +248,7 @@ Public Class FmChuMonRirek
             BtReSet.ForeColor = Color.White
             BtReSet.BackColor = Color.Silver
         End If
-        TxRgText.Focus()
+        If Not TxRgNameSearch.Focused Then TxRgText.Focus()
     End Sub
 
     Private Sub SubDGV1Setup()

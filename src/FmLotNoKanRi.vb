@@ -318,7 +318,7 @@ Public Class FmLotNoKanRi
             '試薬名称指定
             If Not String.IsNullOrWhiteSpace(RgName) Then
                 ' % on both sides makes this a contains match on the name.
-                view.RowFilter = "試薬名称 Like '%" + RgName.Replace("'", "''") + "%'"
+                view.RowFilter = "試薬名称 Like '%" + System.Text.RegularExpressions.Regex.Replace(RgName, "[\[\]*%]", "[$0]").Replace("'", "''") + "%'"
             Else
                 view.RowFilter = String.Empty
             End If
@@ -348,7 +348,7 @@ Public Class FmLotNoKanRi
             BtReSet.BackColor = Color.Silver
         End If
 
-        TxRgText.Focus()
+        If Not TxRgNameSearch.Focused Then TxRgText.Focus()
 
     End Sub
     ''' <summary>

@@ -299,7 +299,7 @@ Public Class FmShuKoRirek
             ' ID filter takes priority over a name filter.
             DvRgDt.RowFilter = "管理ID ='" & RgSysNo.Trim().Replace("'", "''") & "'"
         ElseIf Not String.IsNullOrWhiteSpace(RgName) Then
-            DvRgDt.RowFilter = "試薬名称 Like '%" & RgName.Replace("'", "''") & "%'"
+            DvRgDt.RowFilter = "試薬名称 Like '%" & System.Text.RegularExpressions.Regex.Replace(RgName, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
         Else
             DvRgDt.RowFilter = String.Empty
         End If
@@ -329,7 +329,7 @@ Public Class FmShuKoRirek
             BtReSet.BackColor = Color.Silver
         End If
 
-        TxRgText.Focus()
+        If Not TxRgNameSearch.Focused Then TxRgText.Focus()
 
     End Sub
 

@@ -241,7 +241,7 @@ Public Class FmStockCheck
         If Not String.IsNullOrWhiteSpace(RgSysNo) Then
             dView.RowFilter = "管理ID ='" & RgSysNo.Trim.Replace("'", "''") & "'"
         ElseIf Not String.IsNullOrWhiteSpace(RgName) Then
-            dView.RowFilter = "試薬名称 Like '%" & RgName.Replace("'", "''") & "%'"
+            dView.RowFilter = "試薬名称 Like '%" & System.Text.RegularExpressions.Regex.Replace(RgName, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
         Else
             dView.RowFilter = String.Empty
         End If
@@ -263,8 +263,9 @@ Public Class FmStockCheck
             BtReSet.BackColor = Color.Silver
         End If
 
-        ' Focus returns to the scan box so the next barcode can be read straight away.
-        TxRgText.Focus()
+        ' Focus returns to the scan box so the next barcode can be read straight away, unless a
+        ' name is being typed.
+        If Not TxRgNameSearch.Focused Then TxRgText.Focus()
 
 
     End Sub

@@ -290,7 +290,7 @@ Public Class FmZaiKoKanRi
             dv.RowFilter = "管理ID ='" & RgSysNo.Trim.Replace("'", "''") & "'"
         ElseIf Not String.IsNullOrWhiteSpace(RgName) Then
             ' This is a substring match on the full reagent name, not on 試薬略称.
-            dv.RowFilter = "試薬名称 Like '%" & RgName.Replace("'", "''") & "%'"
+            dv.RowFilter = "試薬名称 Like '%" & System.Text.RegularExpressions.Regex.Replace(RgName, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
         Else
             dv.RowFilter = String.Empty
         End If
@@ -317,8 +317,9 @@ Public Class FmZaiKoKanRi
             BtReSet.BackColor = Color.Silver
         End If
 
-        ' Focus returns to the ID box after every read so the next barcode scan lands there.
-        Me.TxRgText.Focus()
+        ' Focus returns to the ID box after every read so the next barcode scan lands there, unless
+        ' a name is being typed.
+        If Not Me.TxRgNameSearch.Focused Then Me.TxRgText.Focus()
 
     End Sub
 

@@ -276,7 +276,7 @@ Public Class FmZaikoExp
             DV1.RowFilter = "管理ID ='" & RgSysNo.Trim() & "'"
         Else
             If Not String.IsNullOrWhiteSpace(RgName) Then
-                DV1.RowFilter = "試薬名称 Like '%" & RgName.Replace("'", "''") & "%'"
+                DV1.RowFilter = "試薬名称 Like '%" & System.Text.RegularExpressions.Regex.Replace(RgName, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
             Else
                 DV1.RowFilter = String.Empty
             End If
@@ -303,7 +303,7 @@ Public Class FmZaikoExp
             BtReSet.BackColor = Color.Silver
         End If
 
-        TxRgText.Focus() 'フォーカスを設定
+        If Not TxRgNameSearch.Focused Then TxRgText.Focus() 'フォーカスを設定
 
     End Sub
 #End Region

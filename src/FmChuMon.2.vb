@@ -493,7 +493,7 @@ Public Class FmChuMon
                 (CInt(OrderDt.Rows(0).Item("注文数")) + CInt(OrderDt.Rows(0).Item("修正数"))).ToString & " 個、注文しています。" & vbCrLf & "追加注文を行いますか。"
             Using messBox = New MessegeYesNoDialog("追加発注確認", MeiText)
                 Dim result As DialogResult = messBox.ShowDialog()
-                If result = DialogResult.No Then
+                If result <> DialogResult.Yes Then
                     TxRgText.Focus()
                     Exit Sub
                 End If

@@ -756,7 +756,7 @@ ExitDef:
 
         Using ctmForm As New MessegeYesNoDialog("納品済み指定", strMessege)
             Dim ret As DialogResult = ctmForm.ShowDialog()
-            If ret = DialogResult.No Then
+            If ret <> DialogResult.Yes Then
                 Return
             End If
         End Using

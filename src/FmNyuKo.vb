@@ -595,8 +595,8 @@ Rend:
                     'ダイヤログ処理
                     Using frmmsg = New MessegeYesNoDialog("一括登録", msg)
                         Dim btn As DialogResult = frmmsg.ShowDialog()
-                        If btn = Windows.Forms.DialogResult.No Then
-                            ' Choosing No skips the whole add loop through NoNext, so declining
+                        If btn <> Windows.Forms.DialogResult.Yes Then
+                            ' Anything but Yes skips the whole add loop through NoNext, so declining
                             ' the bulk prompt adds no row at all, not a single row.
                             GoTo NoNext
                         End If

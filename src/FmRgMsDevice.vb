@@ -176,6 +176,7 @@ Public Class FmRgMsDevice
                 Dim bDalog = cDalog.DaLogAdd(TableName, "009", Log)
             ElseIf dlgret = -1 Then
                 SubChuMsg("削除に失敗しました。(レコードは別の端末で削除されたか、更新されています)")
+                FcDataload()
                 Exit Sub
             End If
         End If
@@ -300,6 +301,7 @@ Public Class FmRgMsDevice
     Private Sub RgMsDeviceDataGridView_RowValidating(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles RgMsDeviceDataGridView.RowValidating
         Dim row As DataRowView
         row = CType(RgMsDeviceBindingSource.Current, DataRowView)
+        If row Is Nothing Then Exit Sub
 
         ' 新規追加レコードで行を抜けるときは、入力を受け付けず、保存ボタンへ誘導
         If row IsNot Nothing Then

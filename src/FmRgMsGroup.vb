@@ -171,6 +171,7 @@ Public Class FmRgMsGroup
                 Dim logResult As Boolean = RgDalog.DaLogAdd(TableName, "009", log)
             ElseIf cnt = -1 Then
                 SubChuMsg("削除に失敗しました。(レコードは別の端末で削除されたか、更新されています)")
+                FcDataload()
             End If
         End If
 
@@ -308,6 +309,7 @@ Public Class FmRgMsGroup
     Private Sub RgMsGroupDataGridView_RowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles RgMsGroupDataGridView.RowValidating
 
         Dim rv As DataRowView = CType(RgMsGroupBindingSource.Current, DataRowView)
+        If rv Is Nothing Then Exit Sub
         If Not rv Is Nothing Then
             ' An unsaved new row is never written here; the operator is only reminded when an ID
             ' has been entered.

@@ -192,6 +192,7 @@ Public Class FmRgMsMaker
             Dim RgDalogResult As Boolean = RgDalog.DaLogAdd(TableName, "009", LogMsg)
         ElseIf Result = -1 Then     '更新に失敗(-1)の場合
             SubChuMsg("削除に失敗しました。(レコードは別の端末で削除されたか、更新されています)")
+            FcDataload()
         End If
     End Sub
 

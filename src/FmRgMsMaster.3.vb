@@ -289,6 +289,7 @@ Partial Public Class FmRgMsMaster
         Else
 
             drv = CType(Me.RgMsMasterBindingSource.Current, DataRowView)
+            If drv Is Nothing Then Exit Sub
             strMsg = "次のレコードを削除します。よろしいですか?" & vbCrLf & _
                                     drv(0).ToString & " - " & drv(1).ToString & vbCrLf & drv(3).ToString
             strDaLog = "RgMsMaster- 0:" & drv(0).ToString & _
@@ -345,6 +346,7 @@ Partial Public Class FmRgMsMaster
 
                     ElseIf i4_Ret = -1 Then
                         Call SubChuMsg("削除に失敗しました。(レコードは別の端末で削除されたか、更新されています)")
+                        Call FcDataload()
                     End If
 
                 End If
@@ -647,6 +649,7 @@ Partial Public Class FmRgMsMaster
         Dim shSeq As Short
 
         drv = CType(Me.RgMsMasterBindingSource.Current, DataRowView)
+        If drv Is Nothing Then Exit Sub
 
         '新規追加の編集中
         If Not (drv Is Nothing) AndAlso drv.Row.RowState = DataRowState.Detached Then

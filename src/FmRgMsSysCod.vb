@@ -390,6 +390,7 @@ Public Class FmRgMsSysCod
     Private Sub MsSysCodDataGridView_RowValidating(sender As System.Object, e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles RgMsSysCodDataGridView.RowValidating
 
         Dim dvw As DataRowView = CType(RgMsSysCodBindingSource.Current, DataRowView)
+        If dvw Is Nothing Then Exit Sub
 
         Dim log As String
         Dim msg As String

@@ -371,10 +371,10 @@ Public Class FmRgMsDealer
         Dim AllRec As Integer
         Dim RecCnt As Integer
 
-        AllRec = RgCtrlDBDataSet.RgMsDealer.Rows.Count
+        AllRec = RgMsDealerBindingSource.Count
         For RecCnt = 0 To AllRec - 1
             ' DealerNo is compared as an integer, so SelectKey must hold digits.
-            If RgCtrlDBDataSet.RgMsDealer(RecCnt).DealerNo = CInt(SelectKey) Then
+            If CType(RgMsDealerBindingSource(RecCnt), DataRowView)("DealerNo").ToString = CInt(SelectKey).ToString Then
                 Exit For
             End If
         Next

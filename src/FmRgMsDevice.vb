@@ -385,13 +385,13 @@ Public Class FmRgMsDevice
         Dim rowCount As Integer
         Dim findCount As Integer
 
-        rowCount = RgCtrlDBDataSet.RgMsDevice.Rows.Count
+        rowCount = RgMsDeviceBindingSource.Count
         Dim i As Integer
         For i = 0 To rowCount - 1
             ' Assumes SelectKey is numeric and fits a Short. The digit-only KeyPress and MaxLength
-            ' 4 keep typed IDs within 0 to 9999. The table row index doubles as the BindingSource
-            ' position, which holds only while the binding source has no Sort or Filter.
-            If RgCtrlDBDataSet.RgMsDevice(i).DeviceNo = CShort(SelectKey) Then
+            ' 4 keep typed IDs within 0 to 9999. The index in the BindingSource view is its
+            ' position.
+            If CType(RgMsDeviceBindingSource(i), DataRowView)("DeviceNo").ToString = CShort(SelectKey).ToString Then
                 Exit For
             End If
         Next i

@@ -385,13 +385,13 @@ Public Class FmRgMsGroup
 
     Private Sub SubItemSelect(ByVal SelectKey As String)
 
-        Dim rowCount As Integer = RgCtrlDBDataSet.RgMsGroup.Rows.Count
+        Dim rowCount As Integer = RgMsGroupBindingSource.Count
         Dim i As Integer
         For i = 0 To rowCount - 1
 
             ' The key is converted to Short, so it must be numeric and within Short range; the
             ' digits-only KeyPress and MaxLength 4 keep typed IDs within 0 to 9999.
-            If RgCtrlDBDataSet.RgMsGroup(i).GrpSysNo = CType(SelectKey, Short) Then
+            If CType(RgMsGroupBindingSource(i), DataRowView)("GrpSysNo").ToString = CType(SelectKey, Short).ToString Then
                 Exit For
             End If
 
@@ -399,8 +399,7 @@ Public Class FmRgMsGroup
 
         'キーが削除されていない場合
         If i < rowCount Then
-            ' The table row index is used as the BindingSource position, which holds only while
-            ' the binding source has no sort or filter.
+            ' The index in the BindingSource view is used as its position.
             RgMsGroupBindingSource.Position = i
         End If
 

@@ -502,12 +502,12 @@ Public Class FmRgMsSysCod
         Dim cnt As Integer
         Dim i As Integer
 
-        cnt = Me.RgCtrlDBDataSet.RgMsSysCod.Rows.Count
+        cnt = RgMsSysCodBindingSource.Count
 
         For i = 0 To cnt - 1
             '対象レコードの抽出
 
-            If RgCtrlDBDataSet.RgMsSysCod(i).SysKanCod = SelectKey Then '==SelectKeyの場合
+            If CType(RgMsSysCodBindingSource(i), DataRowView)("SysKanCod").ToString = SelectKey Then '==SelectKeyの場合
 
                 Exit For
 
@@ -515,8 +515,8 @@ Public Class FmRgMsSysCod
 
         Next
 
-        ' When no match is found, the For loop leaves i equal to cnt. Position is the table index,
-        ' which lines up only while the binding source has no sort or filter.
+        ' When no match is found, the For loop leaves i equal to cnt. Position is the index in the
+        ' BindingSource view.
         If i < cnt Then '対象レコードが発見された場合可視部に表示・選択する
 
             RgMsSysCodBindingSource.Position = i

@@ -4,6 +4,8 @@ Public Class FmChuMon
     Dim RgMsDt As New DataTable
     Dim RgDaOrderCopy As New DataTable
     Dim FormShow As Integer = 0
+    Dim SmallFont As System.Drawing.Font
+    Dim SmallFont2 As System.Drawing.Font
 
     Private Sub FmChuMon_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -374,8 +376,9 @@ Public Class FmChuMon
 
         DataGridView2.Columns("発注目安").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         DataGridView2.Columns("在庫数").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DataGridView2.Columns("業者").DefaultCellStyle.Font = New System.Drawing.Font(DataGridView2.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
-        DataGridView2.ColumnHeadersDefaultCellStyle.Font = New System.Drawing.Font(DataGridView2.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        If SmallFont2 Is Nothing Then SmallFont2 = New System.Drawing.Font(DataGridView2.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        DataGridView2.Columns("業者").DefaultCellStyle.Font = SmallFont2
+        DataGridView2.ColumnHeadersDefaultCellStyle.Font = SmallFont2
 
         DataGridView2.CurrentCell = Nothing
         DataGridView2.ClearSelection()
@@ -433,10 +436,11 @@ Public Class FmChuMon
         DataGridView1.Columns("修正数").Width = 70
         DataGridView1.Columns("コメント").Width = 300
 
-        DataGridView1.Columns("業者").DefaultCellStyle.Font = New System.Drawing.Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
-        DataGridView1.Columns("分類").DefaultCellStyle.Font = New System.Drawing.Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        If SmallFont Is Nothing Then SmallFont = New System.Drawing.Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        DataGridView1.Columns("業者").DefaultCellStyle.Font = SmallFont
+        DataGridView1.Columns("分類").DefaultCellStyle.Font = SmallFont
         DataGridView1.Columns("No").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-        DataGridView1.ColumnHeadersDefaultCellStyle.Font = New System.Drawing.Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        DataGridView1.ColumnHeadersDefaultCellStyle.Font = SmallFont
         DataGridView1.DefaultCellStyle.ForeColor = Color.Black
 
     End Sub

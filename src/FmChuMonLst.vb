@@ -28,6 +28,7 @@ Public Class FmChuMonLst
     '
     Dim testButtons() As Button
     Dim FKeyNo As Integer = 0
+    Dim SmallFont As Font
     Private Sub FmChuMonLst_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '
         Me.RgMsSysCodTableAdapter.FillBySysShuCod(Me.RgCtrlDBDataSet.RgMsSysCod, "PR")
@@ -329,12 +330,13 @@ Public Class FmChuMonLst
         Me.DataGridView1.Columns("発注数").Width = 70
         Me.DataGridView1.Columns("コメント").Width = 300
         '
-        Me.DataGridView1.Columns("業者").DefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
-        Me.DataGridView1.Columns("分類").DefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        If SmallFont Is Nothing Then SmallFont = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        Me.DataGridView1.Columns("業者").DefaultCellStyle.Font = SmallFont
+        Me.DataGridView1.Columns("分類").DefaultCellStyle.Font = SmallFont
         Me.DataGridView1.Columns("No").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         Me.DataGridView1.Columns("発注数").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         '
-        Me.DataGridView1.ColumnHeadersDefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        Me.DataGridView1.ColumnHeadersDefaultCellStyle.Font = SmallFont
         Me.DataGridView1.DefaultCellStyle.ForeColor = Color.Black
     End Sub
 

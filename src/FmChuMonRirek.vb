@@ -11,6 +11,7 @@ Public Class FmChuMonRirek
     Private XoffSet As Single = 13                                                  'X方向オフセット
     Private YoffSet As Single = 13                                                  'Y方向オフセット
     Private FormShow As Integer = 0                                                 'フォーム表示完了時点に１をセット
+    Private SmallFont As Font
 
     Private Sub FmChuMonRirek_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Starts one month back, and DateTimePicker2 keeps its default of the current date. From
@@ -282,13 +283,14 @@ Public Class FmChuMonRirek
         Me.DataGridView1.Columns("注文者").Width = 70
 
         '業者、分類列のフォント変更
-        Me.DataGridView1.Columns("業者").DefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
-        Me.DataGridView1.Columns("分類").DefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        If SmallFont Is Nothing Then SmallFont = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        Me.DataGridView1.Columns("業者").DefaultCellStyle.Font = SmallFont
+        Me.DataGridView1.Columns("分類").DefaultCellStyle.Font = SmallFont
 
         Me.DataGridView1.Columns("No").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         Me.DataGridView1.Columns("発注数").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
-        Me.DataGridView1.ColumnHeadersDefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        Me.DataGridView1.ColumnHeadersDefaultCellStyle.Font = SmallFont
         Me.DataGridView1.DefaultCellStyle.ForeColor = Color.Black
     End Sub
 

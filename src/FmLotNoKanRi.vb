@@ -37,6 +37,7 @@ Public Class FmLotNoKanRi
     ''' reload the grid. Shown sets it to 1.
     ''' </summary>
     Private FormShow As Integer = 0
+    Private SmallFont As Font
 #End Region
 
     Private Sub FmLotNoKanRi_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -386,15 +387,16 @@ Public Class FmLotNoKanRi
         DataGridView1.Columns("規格容量").Width = 120
         DataGridView1.Columns("業者").Width = 140
 
-        DataGridView1.Columns("業者").DefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
-        DataGridView1.Columns("分類").DefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        If SmallFont Is Nothing Then SmallFont = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        DataGridView1.Columns("業者").DefaultCellStyle.Font = SmallFont
+        DataGridView1.Columns("分類").DefaultCellStyle.Font = SmallFont
 
         DataGridView1.Columns("入庫数").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         DataGridView1.Columns("出庫数").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         DataGridView1.Columns("在庫数").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         DataGridView1.Columns("内訳").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
-        DataGridView1.ColumnHeadersDefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        DataGridView1.ColumnHeadersDefaultCellStyle.Font = SmallFont
 
         DataGridView1.DefaultCellStyle.ForeColor = Color.Black
 

@@ -17,6 +17,7 @@ Public Class FmNyuKo
     ''' Load do not reload the grids before the form is visible.
     ''' </summary>
     Dim FormShow As Integer = 0
+    Dim SmallFont As Font
 
     Private Sub FmNyuKo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -560,9 +561,10 @@ Rend:
         Me.DataGridView1.Columns("規格容量").Width = 140
         Me.DataGridView1.Columns("業者").Width = 140
         Me.DataGridView1.Columns("コメント").Width = 300
-        Me.DataGridView1.Columns("業者").DefaultCellStyle.Font = New Font(Me.DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        If SmallFont Is Nothing Then SmallFont = New Font(Me.DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        Me.DataGridView1.Columns("業者").DefaultCellStyle.Font = SmallFont
         Me.DataGridView1.Columns("No").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-        Me.DataGridView1.ColumnHeadersDefaultCellStyle.Font = New Font(Me.DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        Me.DataGridView1.ColumnHeadersDefaultCellStyle.Font = SmallFont
         Me.DataGridView1.DefaultCellStyle.ForeColor = Color.Black
     End Sub
     ''' <summary>

@@ -19,6 +19,7 @@ Public Class FmShuKo
     ''' grid.
     ''' </summary>
     Private FormShow As Integer = 0
+    Private SmallFont As Font
 
     Private Sub FmShuKo_Load(sender As Object, e As EventArgs) Handles Me.Load
 
@@ -378,7 +379,8 @@ Step05:
         DataGridView1.Columns("包装").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         DataGridView1.Columns("使用").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         DataGridView1.Columns("残在庫").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-        DataGridView1.ColumnHeadersDefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        If SmallFont Is Nothing Then SmallFont = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        DataGridView1.ColumnHeadersDefaultCellStyle.Font = SmallFont
         DataGridView1.DefaultCellStyle.ForeColor = Color.Black
 
 #End Region

@@ -19,6 +19,7 @@ Public Class FmShuKoRirek
     Private XoffSet As Single = 13      ' 横Offset
     Private YoffSet As Single = 13      ' 縦Offset
     Private FormShow As Integer = 0
+    Private SmallFont As Font
 
     Private Sub FmShuKoRirek_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Only the start date moves; the end date keeps the picker's initial value. The
@@ -358,7 +359,8 @@ Public Class FmShuKoRirek
         DataGridView1.Columns("包装").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         DataGridView1.Columns("使用").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
-        DataGridView1.ColumnHeadersDefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        If SmallFont Is Nothing Then SmallFont = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        DataGridView1.ColumnHeadersDefaultCellStyle.Font = SmallFont
         DataGridView1.DefaultCellStyle.ForeColor = Color.Black
     End Sub
 

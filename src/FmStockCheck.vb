@@ -29,6 +29,7 @@ Public Class FmStockCheck
     ''' own SubStockRead is the single initial query.
     ''' </summary>
     Dim FormShow As Integer = 0
+    Dim SmallFont As Font
 
     Private Sub FmStockCheck_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The start date is one month before today. The end picker keeps its default of the
@@ -293,8 +294,9 @@ Public Class FmStockCheck
         Me.DataGridView1.Columns("購入額").Width = 70
         Me.DataGridView1.Columns("在庫額").Width = 70
 
-        Me.DataGridView1.Columns("業者").DefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
-        Me.DataGridView1.Columns("分類").DefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        If SmallFont Is Nothing Then SmallFont = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        Me.DataGridView1.Columns("業者").DefaultCellStyle.Font = SmallFont
+        Me.DataGridView1.Columns("分類").DefaultCellStyle.Font = SmallFont
 
         Me.DataGridView1.Columns("SEQ").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
@@ -305,7 +307,7 @@ Public Class FmStockCheck
         Me.DataGridView1.Columns("購入額").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         Me.DataGridView1.Columns("在庫額").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
-        Me.DataGridView1.ColumnHeadersDefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        Me.DataGridView1.ColumnHeadersDefaultCellStyle.Font = SmallFont
         Me.DataGridView1.DefaultCellStyle.ForeColor = Color.Black
 
     End Sub

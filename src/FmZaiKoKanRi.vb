@@ -25,6 +25,7 @@ Public Class FmZaiKoKanRi
     ''' SelectedIndexChanged, skip their reads, so Load runs only one read at its end.
     ''' </summary>
     Dim FormShow As Integer = 0
+    Dim SmallFont As Font
 
     Private Sub FmZaiKoKanRi_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -354,20 +355,18 @@ Public Class FmZaiKoKanRi
         'CHG ------------------------------------------------- end 20150604
 
         Me.DataGridView1.Columns("業者").Width = 140
-        Me.DataGridView1.Columns("業者").DefaultCellStyle.Font = _
-            New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        If SmallFont Is Nothing Then SmallFont = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        Me.DataGridView1.Columns("業者").DefaultCellStyle.Font = SmallFont
 
         '分類　フォントサイズ変更
-        Me.DataGridView1.Columns("分類").DefaultCellStyle.Font = _
-        New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        Me.DataGridView1.Columns("分類").DefaultCellStyle.Font = SmallFont
 
         Me.DataGridView1.Columns("入庫数").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         Me.DataGridView1.Columns("在庫数").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         Me.DataGridView1.Columns("内訳").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
         'ヘッダータイトル
-        Me.DataGridView1.ColumnHeadersDefaultCellStyle.Font = _
-               New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        Me.DataGridView1.ColumnHeadersDefaultCellStyle.Font = SmallFont
 
         'グリットコントロールフォント色
         Me.DataGridView1.DefaultCellStyle.ForeColor = Color.Black

@@ -33,6 +33,7 @@ Public Class FmZaikoExp
     ''' made during Load and do not query early.
     ''' </summary>
     Private FormShow As Integer = 0
+    Private SmallFont As Font
 
 
     ''' <summary>
@@ -335,12 +336,13 @@ Public Class FmZaikoExp
         DataGridView1.Columns("業者").Width = 140
         DataGridView1.Columns("状況").Width = 80
 
-        DataGridView1.Columns("業者").DefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
-        DataGridView1.Columns("分類").DefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        If SmallFont Is Nothing Then SmallFont = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        DataGridView1.Columns("業者").DefaultCellStyle.Font = SmallFont
+        DataGridView1.Columns("分類").DefaultCellStyle.Font = SmallFont
         DataGridView1.Columns("在庫数").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         DataGridView1.Columns("内訳").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
-        DataGridView1.ColumnHeadersDefaultCellStyle.Font = New Font(DataGridView1.DefaultCellStyle.Font.FontFamily, 10, FontStyle.Regular)
+        DataGridView1.ColumnHeadersDefaultCellStyle.Font = SmallFont
         DataGridView1.DefaultCellStyle.ForeColor = Color.Black
 
     End Sub

@@ -363,6 +363,8 @@ Public Class FmChuMonRirek
             Gyo2 = YoffSet + 20 + 6 + (iii * 8)
             e.Graphics.DrawLine(midPen, Gyo1, Gyo2, Gyo3, Gyo2)
         Next
+        myPen.Dispose()
+        midPen.Dispose()
     End Sub
 
     Private Sub Sub固定部Edt(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
@@ -426,6 +428,9 @@ Public Class FmChuMonRirek
             Msg = ItmName(ii)
             e.Graphics.DrawString(Msg, ft3, System.Drawing.Brushes.Black, Gyo1, Gyo2)
         Next
+        ft1.Dispose()
+        ft2.Dispose()
+        ft3.Dispose()
     End Sub
 
     Private Sub Sub件数Edt(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
@@ -488,6 +493,7 @@ Public Class FmChuMonRirek
                 Exit For
             End If
         Next
+        ft1.Dispose()
     End Sub
 
     Private Sub SubPirnterSet(ByVal PaperSize As String, Optional ByVal Printer As String = "xxx", Optional ByVal Lndscp As Boolean = False, Optional ByVal PaperCase As Integer = 0)

@@ -500,6 +500,8 @@ Public Class FmLotNoKanRi
             ' frame edge.
             e.Graphics.DrawLine(Sen2, XoffSet, YoffSet + 20 + 6 + i * 8, XoffSet + Height, YoffSet + 20 + 6 + i * 8)
         Next
+        Sen1.Dispose()
+        Sen2.Dispose()
 
     End Sub
     Private Sub Sub固定部Edt(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
@@ -579,6 +581,9 @@ Public Class FmLotNoKanRi
             Curpos += Pos(i)
             e.Graphics.DrawString(ML(i), SmallFont, System.Drawing.Brushes.Black, Curpos, YoffSet + 20 + 1.5)
         Next
+        HeaderFont.Dispose()
+        TextFont.Dispose()
+        SmallFont.Dispose()
     End Sub
     Private Sub Sub件数Edt(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         e.Graphics.PageUnit = System.Drawing.GraphicsUnit.Millimeter
@@ -694,6 +699,7 @@ Public Class FmLotNoKanRi
             If CurPoi > 29 Then Exit For
 
         Next
+        Fon.Dispose()
 
     End Sub
     ''' <summary>

@@ -423,6 +423,8 @@ Public Class FmNyuKoRirek
         For i1 = 0 To 29
             e.Graphics.DrawLine(p2, XoffSet, YoffSet + 20 + 6 + (i1 * 8), XoffSet + WideLimit, YoffSet + 20 + 6 + (i1 * 8))
         Next
+        p1.Dispose()
+        p2.Dispose()
 
     End Sub
 
@@ -483,6 +485,9 @@ Public Class FmNyuKoRirek
             Dim StrCol As String = Col(i)
             e.Graphics.DrawString(StrCol, fnt3, Brushes.Black, PosiX, PosiY)
         Next
+        fnt1.Dispose()
+        fnt2.Dispose()
+        fnt3.Dispose()
 
     End Sub
 
@@ -572,6 +577,7 @@ Public Class FmNyuKoRirek
             ' CurPoi counts 0 to 29, so a page holds at most 30 rows.
             If Me.CurPoi > 29 Then Exit For
         Next
+        myFont.Dispose()
 
     End Sub
 

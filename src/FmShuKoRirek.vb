@@ -476,6 +476,8 @@ Public Class FmShuKoRirek
 
             e.Graphics.DrawLine(myPen2, X1, Y1, X2, Y1)
         Next cnt
+        myPen.Dispose()
+        myPen2.Dispose()
 
 
         Exit Sub
@@ -564,6 +566,9 @@ Public Class FmShuKoRirek
             dbuf = item(cnt)
             e.Graphics.DrawString(dbuf, myFont3, Brushes.Black, X1, Y1)
         Next cnt
+        myFont1.Dispose()
+        myFont2.Dispose()
+        myFont3.Dispose()
 
         Exit Sub
 
@@ -687,6 +692,7 @@ Public Class FmShuKoRirek
                 Exit For   ' 明細行 30行 印刷
             End If
         Next i
+        myFont1.Dispose()
 
 
         Exit Sub

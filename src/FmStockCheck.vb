@@ -416,6 +416,8 @@ PrtEnd:
             y1 = YoffSet + 10 + 6 + i * 6
             e.Graphics.DrawLine(KeiSenHoso, x1, y1, x2, y1)
         Next
+        KeiSenKoku.Dispose()
+        KeiSenHoso.Dispose()
 
 
     End Sub
@@ -529,6 +531,10 @@ PrtEnd:
             Edtstr = Caption(i)
             e.Graphics.DrawString(Edtstr, FntVSmall, Brushes.Black, xPoint, yPoint)    '項目名
         Next
+        FntTitle.Dispose()
+        FntBase.Dispose()
+        FntSmall.Dispose()
+        FntVSmall.Dispose()
 
     End Sub
     Private Sub Sub件数Edt(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
@@ -688,6 +694,8 @@ PrtEnd:
             e.Graphics.DrawString(Edtstr, FntTitle, Brushes.Black, xPoint, yPoint)
 
         End If
+        FntTitle.Dispose()
+        Fnt8.Dispose()
     End Sub
 
     Private Sub SubPirnterSet(PaperSize As String, Optional Printer As String = "xxx", Optional Lndscp As Boolean = False, Optional PaperCase As Integer = 0)

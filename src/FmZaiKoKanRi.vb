@@ -474,6 +474,8 @@ PRINT_EXIT:
             shtLft = YoffSet + 20 + 6 + (shtCnt * 8) 'タイトル分を除く
             gg.DrawLine(pn2, shtTop, shtLft, xx, shtLft)
         Next
+        pn.Dispose()
+        pn2.Dispose()
 
     End Sub
 
@@ -587,6 +589,9 @@ PRINT_EXIT:
             strPrn = wkColmn(shtCnt)
             e.Graphics.DrawString(strPrn, fnt9, Brushes.Black, xx, yy)
         Next
+        fnt13.Dispose()
+        fnt11.Dispose()
+        fnt9.Dispose()
 
     End Sub
 
@@ -675,6 +680,7 @@ PRINT_EXIT:
             DatNo = DatNo + 1
             If CurPoi > 29 Then Exit For
         Next
+        prnFnt.Dispose()
 
     End Sub
 

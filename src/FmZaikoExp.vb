@@ -449,6 +449,8 @@ Public Class FmZaikoExp
             Y1 = YoffSet + 20 + 6 + (r * 8)
             e.Graphics.DrawLine(Pen0, XoffSet, Y1, XoffSet + Width, Y1)
         Next
+        Pen1.Dispose()
+        Pen0.Dispose()
 
     End Sub
     ''' <summary>
@@ -527,6 +529,9 @@ Public Class FmZaikoExp
             PrintString = ColMyo(i)
             e.Graphics.DrawString(PrintString, Font2, Brushes.Black, XPos, YPos)
         Next
+        Font1.Dispose()
+        Font.Dispose()
+        Font2.Dispose()
 
     End Sub
 
@@ -598,9 +603,11 @@ Public Class FmZaikoExp
             ' A page holds 30 data rows, matching the 30 ruled rows in Sub枠Edt. Stopping here
             ' leaves DatNo at the first row of the next page.
             If CurPoi > 29 Then
+                Font2.Dispose()
                 Exit Sub
             End If
         Next
+        Font2.Dispose()
 
     End Sub
     Private Sub SubPirnterSet(ByVal PaperSize As String, _

@@ -11,7 +11,8 @@ Public Class OrdersTests
     Private Shared ReadOnly Seen As New List(Of String)
     Private Shared WithEvents Clock As Timer
 
-    ''' <summary>Answers the next modal dialogs in turn: InputBox text, "No" for a Yes/No dialog, anything else Yes/OK.</summary>
+    ''' <summary>Answers the next modal dialogs in turn: InputBox text, "No" for a Yes/No dialog, "Close" closes a message
+    ''' box unanswered, anything else Yes/OK.</summary>
     Private Shared Sub Answer(ParamArray a() As String)
         Answers.Clear() : Seen.Clear()
         For Each s In a : Answers.Enqueue(s) : Next
@@ -25,7 +26,9 @@ Public Class OrdersTests
             Dim a As String = If(Answers.Count > 0, Answers.Dequeue(), "")
             Seen.Add(f.Text)
             Dim tb = f.Controls.OfType(Of TextBox)().FirstOrDefault()
-            If TypeOf f Is MessegeYesNoDialog Then
+            If a = "Close" AndAlso tb Is Nothing Then
+                f.Close()
+            ElseIf TypeOf f Is MessegeYesNoDialog Then
                 f.DialogResult = If(a = "No", DialogResult.No, DialogResult.Yes)
             ElseIf tb IsNot Nothing Then
                 tb.Text = a : f.DialogResult = DialogResult.OK
@@ -208,8 +211,18 @@ Public Class OrdersTests
         Dim co As New Cl_RgChuMon
         co.RgOrderAdd(Today8, "710021", 1, 2, 1, "", "T")
         co.RgOrderAdd(Today8, "710022", 1, 1, 0, "箱", "T")
+        Dim ds As New RgCtrlDBDataSet, ta As New RgCtrlDBDataSetTableAdapters.RgMsDealerTableAdapter
+        ta.Fill(ds.RgMsDealer)
+        For d As Integer = 711 To 718
+            If ds.RgMsDealer.FindByDealerNo(d) Is Nothing Then ds.RgMsDealer.AddRgMsDealerRow(d, "業者" & d, "", "", "", "", "", "", "", "", "", "", "", "", Now, "T", "", "", "")
+        Next
+        ta.Update(ds.RgMsDealer)
         Using f = Open(New FmChuMonLst)
             Dim g = Ctl(Of DataGridView)(f, "DataGridView1")
+            ' All dealers: the prompt to pick one, closed unanswered, orders nothing.
+            Answer("Close", "TT")
+            Run(f, "BtHaChu_Click", f, EventArgs.Empty)
+            AreEqual("", Order("710021")("Rsv1").ToString, "not ordered without a dealer")
             Dim cb = Ctl(Of ComboBox)(f, "ComboBox1")
             cb.SelectedItem = cb.Items.Cast(Of Cl_ComboItem)().First(Function(c) c.ItemCode = Dealer)
             Application.DoEvents()
@@ -226,6 +239,9 @@ Public Class OrdersTests
             Ctl(Of CheckBox)(f, "CbHaChu").Checked = False
             Application.DoEvents()
             Dim i = Row(g, "710021")
+            Answer("Close", "TT")
+            Click(f, g, 8, i)
+            AreEqual(Format(Today, "yyyy/MM/dd"), Order("710021")("Rsv1").ToString, "cancel prompt closed unanswered")
             Answer("Yes", "TT")
             Click(f, g, 8, i)
             AreEqual("", Order("710021")("Rsv1").ToString, "order cancelled")

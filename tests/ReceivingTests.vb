@@ -17,10 +17,10 @@ Public Class ReceivingTests
     End Sub
 
     ' Answers the modal dialogs the code under test opens: message texts are kept in Said and answered
-    ' OK/Yes; Dialog_NyuKo gets Lot and Exp (Cancel when Lot is Nothing), Dialog_IkaTu gets Count (Cancel when 0),
+    ' OK/Yes (closed unanswered while CloseMsg); Dialog_NyuKo gets Lot and Exp (Cancel when Lot is Nothing), Dialog_IkaTu gets Count (Cancel when 0),
     ' an InputBox gets the next of Typed, else the initials "TK".
     Private Shared Said As New List(Of String)
-    Private Shared Lot As String, Exp As Date, Count As Integer
+    Private Shared Lot As String, Exp As Date, Count As Integer, CloseMsg As Boolean
     Private Shared Done As New HashSet(Of Form), Typed As New Queue(Of String)
     Private Shared WithEvents Tm As New Timer With {.Interval = 50}
 
@@ -29,6 +29,7 @@ Public Class ReceivingTests
             If Not f.Visible OrElse Not f.Modal OrElse Not Done.Add(f) Then Continue For
             If TypeOf f Is MessegeOKDialog OrElse TypeOf f Is MessegeYesNoDialog Then
                 Said.Add(CType(Ctl(f, "Label1"), Label).Text)
+                If CloseMsg Then f.Close() : Continue For
                 CType(Ctl(f, If(TypeOf f Is MessegeOKDialog, "OK_Button", "Yes_Button")), Button).PerformClick()
             ElseIf TypeOf f Is Dialog_NyuKo Then
                 If Lot Is Nothing Then CType(Ctl(f, "Cancel_Button"), Button).PerformClick() : Continue For
@@ -120,6 +121,11 @@ Public Class ReceivingTests
                 CType(Ctl(d, "OK_Button"), Button).PerformClick()
                 AreEqual("LotNo を入力してください。|使用期限が過去となっています。", String.Join("|", Said), "messages")
                 Check(d.Visible AndAlso d.DialogResult <> DialogResult.OK, "dialog stays open")
+                CloseMsg = True
+                CType(Ctl(d, "TxLotNo"), TextBox).Text = ""
+                CType(Ctl(d, "OK_Button"), Button).PerformClick()
+                CloseMsg = False
+                Check(d.Visible AndAlso d.DialogResult <> DialogResult.OK, "dialog stays open when the message is closed")
             End Using
             Using f = Shown(Of FmNyuKo)()
                 Dim tx = CType(Ctl(f, "TxRgText"), TextBox), grid = CType(Ctl(f, "DataGridView1"), DataGridView)

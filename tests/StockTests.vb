@@ -108,7 +108,7 @@ Public Class StockTests
         AreEqual(2, Mine(z.RgReagentLotNo(Ymd(-30), Ymd(0), 7401, 0, 0)).Length, "dealer filter")
     End Sub
 
-    ''' <summary>Each view under Xvfb: a dealer picked, then a name typed: the name stays and narrows the list.</summary>
+    ''' <summary>Each view under Xvfb: a dealer picked, then a name typed: the name stays and narrows the list; [ is no pattern.</summary>
     Public Shared Sub TestViewsNameSearchAfterDealerFilter()
         Seed()
         For Each f As Form In {New RgCtrl.FmStockCheck, New RgCtrl.FmZaiKoKanRi, New RgCtrl.FmZaikoExp, New RgCtrl.FmLotNoKanRi}
@@ -124,6 +124,8 @@ Public Class StockTests
                 For Each r As DataGridViewRow In grid.Rows
                     AreEqual("740001", r.Cells("管理ID").Value, f.Name & " only the named reagent")
                 Next
+                name.Text = "[在庫"
+                AreEqual(0, grid.Rows.Count, f.Name & " a name with [ is searched as typed")
             End Using
         Next
     End Sub

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Issuing (issue 9): 出庫処理 (FmShuKo), 出庫一覧 (FmShuKoRirek) and 使用情報編集 (Dialog_Shuko).</summary>
+''' <summary>Issuing: 出庫処理 (FmShuKo), 出庫一覧 (FmShuKoRirek) and 使用情報編集 (Dialog_Shuko).</summary>
 Public Class IssuingTests
     Private Shared ReadOnly Day As String = Format(Today, "yyyyMMdd")
 

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports RgCtrl
 
 ''' <summary>
-''' Orders (issue 7): 注文登録 (FmChuMon), 発注処理 with the 発注書 (FmChuMonLst) and 注文履歴 (FmChuMonRirek),
+''' Orders: 注文登録 (FmChuMon), 発注処理 with the 発注書 (FmChuMonLst) and 注文履歴 (FmChuMonRirek),
 ''' driven through the forms' own handlers under Xvfb; dialogs and the initials prompt are answered by a timer.
 ''' </summary>
 Public Class OrdersTests

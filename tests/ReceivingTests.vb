@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports RgCtrl
 
-''' <summary>Receiving (issue 8): 入庫処理 (FmNyuKo, Dialog_NyuKo, Dialog_IkaTu, labels), entry cancel and comments, 入庫一覧 (FmNyuKoRirek).</summary>
+''' <summary>Receiving: 入庫処理 (FmNyuKo, Dialog_NyuKo, Dialog_IkaTu, labels), entry cancel and comments, 入庫一覧 (FmNyuKoRirek).</summary>
 Public Class ReceivingTests
     Private Const NP As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
     Private Shared ReadOnly Today8 As String = Format(Today, "yyyyMMdd")

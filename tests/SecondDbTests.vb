@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>The second database (issue 12): with SecondDB_Use on, every write is repeated on RgCtrlDB2.</summary>
+''' <summary>The second database: with SecondDB_Use on, every write is repeated on RgCtrlDB2.</summary>
 Public Class SecondDbTests
     Public Shared Sub TestSecondDbMirrorsWrites()
         AddReagent("760001", "Mirror reagent")

@@ -1,7 +1,7 @@
 Imports RgCtrl.RgCtrlDBDataSetTableAdapters
 
 ''' <summary>
-''' Stock views (issue 10): 棚卸 (Rg_DaReagenStock), 在庫 (Rg_DaReagentZaiko), 使用期限 (Rg_DaReagentExpOut) and
+''' Stock views: 棚卸 (Rg_DaReagenStock), 在庫 (Rg_DaReagentZaiko), 使用期限 (Rg_DaReagentExpOut) and
 ''' LotNo (Rg_DaReagentLotNo) through Cl_RgZaiko, after receipts through Cl_RgNyuKo and issues through Cl_RgShuKo
 ''' as FmNyuKo/FmShuKo call them. Counts are packages (入庫数, 在庫数...), 内訳 is bottles in stock.
 ''' </summary>

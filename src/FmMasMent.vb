@@ -105,7 +105,7 @@ Public Class FmMasMent
         cn.ConnectionString = "Server=localhost;Database=master;User ID=sa;Password=;"
 
         ' 接続する
-        Dim cmdSampleData As SqlCommand = Nothing
+        Dim cmdSql As SqlCommand = Nothing
         Dim da As SqlDataAdapter = Nothing
         Try
             cn.Open()
@@ -116,21 +116,21 @@ Public Class FmMasMent
                             & " WITH FORMAT,NAME = 'RgCtrlDB';"
 
             ' アダプタとテーブルの作成
-            cmdSampleData = New SqlCommand(BackupSQL, cn)
+            cmdSql = New SqlCommand(BackupSQL, cn)
             ' WITH FORMAT writes a new media set, so an existing file at this path is overwritten
             ' rather than appended to.
-            cmdSampleData.Parameters.AddWithValue("@path", SaveFileDialog1.FileName)
+            cmdSql.Parameters.AddWithValue("@path", SaveFileDialog1.FileName)
             ' Fill is used only to execute the statement. The DataTable receives no rows.
-            da = New SqlDataAdapter(cmdSampleData)
-            Dim dtSampleData As New DataTable
+            da = New SqlDataAdapter(cmdSql)
+            Dim dtResult As New DataTable
 
             ' クエリの実行
-            da.Fill(dtSampleData)
+            da.Fill(dtResult)
 
         Finally
             '後処理
             If da IsNot Nothing Then da.Dispose()
-            If cmdSampleData IsNot Nothing Then cmdSampleData.Dispose()
+            If cmdSql IsNot Nothing Then cmdSql.Dispose()
             cn.Dispose()
 
             Me.cursor = System.Windows.Forms.Cursors.default
@@ -185,31 +185,31 @@ Public Class FmMasMent
         cn.ConnectionString = "Server=localhost;Database=master;User ID=sa;Password=;"
 
         ' 接続する
-        Dim cmdSampleData As SqlCommand = Nothing
+        Dim cmdSql As SqlCommand = Nothing
         Dim da As SqlDataAdapter = Nothing
         Try
             cn.Open()
 
             ' SQL文の生成
-            Dim BackupSQL As String = "RESTORE DATABASE RgCtrlDB" _
+            Dim RestoreSQL As String = "RESTORE DATABASE RgCtrlDB" _
                             & " FROM DISK = @path" _
                             & ";"
 
             ' アダプタとテーブルの作成
-            cmdSampleData = New SqlCommand(BackupSQL, cn)
-            cmdSampleData.Parameters.AddWithValue("@path", OpenFileDialog1.FileName)
+            cmdSql = New SqlCommand(RestoreSQL, cn)
+            cmdSql.Parameters.AddWithValue("@path", OpenFileDialog1.FileName)
             ' Only the adapter is built here. The RESTORE itself runs at Fill below, after Kill_User
             ' has dropped the other sessions.
-            da = New SqlDataAdapter(cmdSampleData)
+            da = New SqlDataAdapter(cmdSql)
 
 
             ' 他のユーザーの使用中かをチェックする
             Kill_User(cn)
 
-            Dim dtSampleData As New DataTable
+            Dim dtResult As New DataTable
 
             ' クエリの実行
-            da.Fill(dtSampleData)
+            da.Fill(dtResult)
 
         Catch ex As Exception
             MessageBox.Show("リストア処理に失敗しました。" & vbCrLf & ex.Message, "試薬管理リストア", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -217,7 +217,7 @@ Public Class FmMasMent
         Finally
             '後処理
             If da IsNot Nothing Then da.Dispose()
-            If cmdSampleData IsNot Nothing Then cmdSampleData.Dispose()
+            If cmdSql IsNot Nothing Then cmdSql.Dispose()
             cn.Dispose()
             Me.Cursor = System.Windows.Forms.Cursors.Default
         End Try
@@ -268,9 +268,9 @@ Public Class FmMasMent
             Dim sql_kill As String = "KILL " & dt1.Rows(i).Item(0).ToString
 
             ' アダプタとテーブルの作成
-            Dim cmdSampleData As New SqlCommand(sql_kill, _con)
+            Dim cmdSql As New SqlCommand(sql_kill, _con)
             ' KILL returns no rows. Fill only executes it, and the table stays empty.
-            da = New SqlDataAdapter(cmdSampleData)
+            da = New SqlDataAdapter(cmdSql)
             Dim dt As New DataTable
 
             ' クエリの実行
@@ -278,7 +278,7 @@ Public Class FmMasMent
 
             '後処理
             da.Dispose()
-            cmdSampleData.Dispose()
+            cmdSql.Dispose()
         Next
     End Sub
     ''' <summary>

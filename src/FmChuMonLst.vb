@@ -26,7 +26,7 @@ Public Class FmChuMonLst
     Dim XoffSet As Single = 13
     Dim YoffSet As Single = 13
     '
-    Dim testButtons() As Button
+    Dim DealerButtons() As Button
     Dim FKeyNo As Integer = 0
     Dim SmallFont As Font
     Private Sub FmChuMonLst_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -63,18 +63,18 @@ Public Class FmChuMonLst
         Next i
         ComboBox3.SelectedIndex = 0
 
-        Me.testButtons = New Button() {Button1, Button2, Button3, Button4, Button5, Button6, Button7}
+        Me.DealerButtons = New Button() {Button1, Button2, Button3, Button4, Button5, Button6, Button7}
         '
         Dim i1 As Integer
         For i1 = 0 To 6
-            testButtons(i1).Text = String.Empty
-            testButtons(i1).Visible = False
+            DealerButtons(i1).Text = String.Empty
+            DealerButtons(i1).Visible = False
         Next
         ' Dealer row 0 gets no button. Row i is shown on button i, and its label shows DealerNo as
         ' the function key.
-        For i2 As Integer = 1 To Math.Min(Me.RgCtrlDBDataSet.RgMsDealer.Rows.Count - 1, testButtons.Length)
-            testButtons(i2 - 1).Visible = True
-            testButtons(i2 - 1).Text = Me.RgCtrlDBDataSet.RgMsDealer.Rows(i2).Item("DealerName").ToString.Trim() & " (F" & Me.RgCtrlDBDataSet.RgMsDealer.Rows(i2).Item("DealerNo").ToString.Trim() & ")"
+        For i2 As Integer = 1 To Math.Min(Me.RgCtrlDBDataSet.RgMsDealer.Rows.Count - 1, DealerButtons.Length)
+            DealerButtons(i2 - 1).Visible = True
+            DealerButtons(i2 - 1).Text = Me.RgCtrlDBDataSet.RgMsDealer.Rows(i2).Item("DealerName").ToString.Trim() & " (F" & Me.RgCtrlDBDataSet.RgMsDealer.Rows(i2).Item("DealerNo").ToString.Trim() & ")"
         Next i2
 
         ' This is called directly because FormShow is still 0. That makes the SelectedIndexChanged
@@ -292,14 +292,14 @@ Public Class FmChuMonLst
         Me.DataGridView1.CurrentCell = Nothing
         Me.DataGridView1.ClearSelection()
         '
-        For i = 1 To Math.Min(Me.RgCtrlDBDataSet.RgMsDealer.Rows.Count - 1, testButtons.Length)
+        For i = 1 To Math.Min(Me.RgCtrlDBDataSet.RgMsDealer.Rows.Count - 1, DealerButtons.Length)
             ' Matching is by substring on the dealer name, so a name contained in another dealer's
             ' name also lights its button. Button i - 1 matches dealer row i, as in Load.
             Dim rows() As DataRow = dTable1.Select("業者 Like '%" & Me.RgCtrlDBDataSet.RgMsDealer.Rows(i).Item("DealerName").ToString.Trim.Replace("'", "''") & "%'")
             If rows.Length > 0 Then
-                testButtons(i - 1).BackColor = Color.HotPink
+                DealerButtons(i - 1).BackColor = Color.HotPink
             Else
-                testButtons(i - 1).BackColor = Color.Gainsboro
+                DealerButtons(i - 1).BackColor = Color.Gainsboro
             End If
         Next
     End Sub

@@ -66,7 +66,7 @@ Public Class FmChuMonLst
         Me.DealerButtons = New Button() {Button1, Button2, Button3, Button4, Button5, Button6, Button7}
         '
         Dim i1 As Integer
-        For i1 = 0 To 6
+        For i1 = 0 To DealerButtons.Length - 1
             DealerButtons(i1).Text = String.Empty
             DealerButtons(i1).Visible = False
         Next

@@ -122,11 +122,7 @@ Public Class Dialog_NyuKo
         If String.IsNullOrWhiteSpace(Me.TxLotNo.Text) Then
             Dim MessegeStr1 As String = "LotNo を入力してください。"
             Using MesgForm As New MessegeOKDialog("試薬選択処理", MessegeStr1)
-                Dim dr As DialogResult = MesgForm.ShowDialog
-
-                If dr = Windows.Forms.DialogResult.OK Then
-                    Exit Sub
-                End If
+                MesgForm.ShowDialog()
             End Using
             Exit Sub
         End If
@@ -136,11 +132,7 @@ Public Class Dialog_NyuKo
             ' Reached when the expiry is before today; an expiry of today itself is accepted.
             Dim MessegeStr1 As String = "使用期限が過去となっています。"
             Using MesgForm As New MessegeOKDialog("試薬選択処理", MessegeStr1)
-                Dim dr As DialogResult = MesgForm.ShowDialog
-
-                If dr = Windows.Forms.DialogResult.OK Then
-                    Exit Sub
-                End If
+                MesgForm.ShowDialog()
             End Using
             Exit Sub
         End If

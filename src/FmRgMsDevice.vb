@@ -301,7 +301,6 @@ Public Class FmRgMsDevice
     Private Sub RgMsDeviceDataGridView_RowValidating(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles RgMsDeviceDataGridView.RowValidating
         Dim row As DataRowView
         row = CType(RgMsDeviceBindingSource.Current, DataRowView)
-        If row Is Nothing Then Exit Sub
 
         ' 新規追加レコードで行を抜けるときは、入力を受け付けず、保存ボタンへ誘導
         If row IsNot Nothing Then
@@ -315,6 +314,7 @@ Public Class FmRgMsDevice
             End If
         End If
 
+        If row Is Nothing Then Exit Sub
         ' カーソル位置の使用機器IDを記憶しておく
         Dim DeviceNoKey As String = row(0).ToString
 

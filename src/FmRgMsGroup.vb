@@ -309,7 +309,6 @@ Public Class FmRgMsGroup
     Private Sub RgMsGroupDataGridView_RowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles RgMsGroupDataGridView.RowValidating
 
         Dim rv As DataRowView = CType(RgMsGroupBindingSource.Current, DataRowView)
-        If rv Is Nothing Then Exit Sub
         If Not rv Is Nothing Then
             ' An unsaved new row is never written here; the operator is only reminded when an ID
             ' has been entered.
@@ -321,6 +320,7 @@ Public Class FmRgMsGroup
             End If
         End If
 
+        If rv Is Nothing Then Exit Sub
         Dim sNo As String = rv(0).ToString
 
         ' Only rows with an AddDate are checked; BtAdd_Click gives new rows none.

@@ -301,13 +301,13 @@ Public Class FmRgMsDealer
     End Sub
     Private Sub RgMsDealerDataGridView_RowValidating(sender As Object, e As DataGridViewCellCancelEventArgs) Handles RgMsDealerDataGridView.RowValidating
         Dim DrV As DataRowView = RgMsDealerBindingSource.Current
-        If DrV Is Nothing Then Exit Sub
         If DrV IsNot Nothing AndAlso DrV.Row.RowState = DataRowState.Detached Then
             If Not String.IsNullOrWhiteSpace(DealerNoTextBox.Text) Then
                 Call MessageBox.Show("データを保存してください。", "注意", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
         Else
+            If DrV Is Nothing Then Exit Sub
             Dim SelKey As String = DrV(0).ToString
             ' An empty ID on a record that has a creation date is reverted by reloading from the
             ' database.

@@ -649,7 +649,6 @@ Partial Public Class FmRgMsMaster
         Dim shSeq As Short
 
         drv = CType(Me.RgMsMasterBindingSource.Current, DataRowView)
-        If drv Is Nothing Then Exit Sub
 
         '新規追加の編集中
         If Not (drv Is Nothing) AndAlso drv.Row.RowState = DataRowState.Detached Then
@@ -661,6 +660,7 @@ Partial Public Class FmRgMsMaster
 
         Else
 
+            If drv Is Nothing Then Exit Sub
             ' The key is read before the reload so the same row can be selected again.
             str_SelectKey = drv(0).ToString
 

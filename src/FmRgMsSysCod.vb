@@ -390,7 +390,6 @@ Public Class FmRgMsSysCod
     Private Sub MsSysCodDataGridView_RowValidating(sender As System.Object, e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles RgMsSysCodDataGridView.RowValidating
 
         Dim dvw As DataRowView = CType(RgMsSysCodBindingSource.Current, DataRowView)
-        If dvw Is Nothing Then Exit Sub
 
         Dim log As String
         Dim msg As String
@@ -411,6 +410,7 @@ Public Class FmRgMsSysCod
             End If
         Else
 
+            If dvw Is Nothing Then Exit Sub
             'アップデート前での選択レコードをバックアップする
             Dim Select1 As String = dvw.Item(1).ToString
 

@@ -136,9 +136,9 @@ Public Class FmRgMsDevice
         Dim tantousya As String
 
         row = CType(RgMsDeviceBindingSource.Current, DataRowView)
+        ' Reads the current row before confirming, and returns when Current is Nothing. Load
+        ' disables the button when the list is empty.
         If row Is Nothing Then Exit Sub
-        ' Reads the current row before confirming, and returns when Current is Nothing. Load disables
-        ' the button when the list is empty.
         Msg = "次のレコードを削除します。よろしいですか?" + ControlChars.CrLf + row(0).ToString + ControlChars.CrLf + row(1).ToString + ControlChars.CrLf
         Log = "RgMsDevice" + "- 0:" + row(0).ToString + "  " + "1:" + row(1).ToString + " >>" + "削除" + " 担当:"
 

@@ -134,8 +134,8 @@ Public Class Cl_RgChuMon
                                   ByVal AddM As String) As Integer
 
         ' Returns the procedure's return value from the primary database, or 0 if it fails. A
-        ' failure of the second database is only logged. When SecondDB_Use is set, the same command with the same parameter
-        ' values is then run on the second database.
+        ' failure of the second database is only logged. When SecondDB_Use is set, the same
+        ' command with the same parameter values is then run on the second database.
         Dim ret As Integer = -1
         Dim dbConA As New SqlClient.SqlConnection(My.Settings.RgCtrlDBConnectionString)
         ' This connection is created on every call but only opened when SecondDB_Use is true.

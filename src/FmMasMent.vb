@@ -89,7 +89,7 @@ Public Class FmMasMent
         ' SAVEファイル表示
         Dim DlgRtn As DialogResult
         ' Only Cancel stops here. The chosen path goes to the server as @path, so the SQL Server
-        ' service on localhost writes the file, not this process.
+        ' service writes the file, not this process.
         DlgRtn = SaveFileDialog1.ShowDialog()
         ' キャンセルクリックならば終了
         If DlgRtn = Windows.Forms.DialogResult.Cancel Then
@@ -102,7 +102,7 @@ Public Class FmMasMent
         ' 接続オブジェクトの作成
         Dim cn As New SqlConnection
         ' 接続文字列の設定
-        cn.ConnectionString = "Server=localhost;Database=master;User ID=sa;Password=;"
+        cn.ConnectionString = New SqlConnectionStringBuilder(My.Settings.RgCtrlDBConnectionString) With {.InitialCatalog = "master"}.ConnectionString
 
         ' 接続する
         Dim cmdSql As SqlCommand = Nothing
@@ -182,7 +182,7 @@ Public Class FmMasMent
         ' 接続オブジェクトの作成
         Dim cn As New SqlConnection
         ' 接続文字列の設定
-        cn.ConnectionString = "Server=localhost;Database=master;User ID=sa;Password=;"
+        cn.ConnectionString = New SqlConnectionStringBuilder(My.Settings.RgCtrlDBConnectionString) With {.InitialCatalog = "master"}.ConnectionString
 
         ' 接続する
         Dim cmdSql As SqlCommand = Nothing

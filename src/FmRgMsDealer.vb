@@ -206,9 +206,9 @@ Public Class FmRgMsDealer
             Call SubChuMsg("新規追加ボタンを押してから新規レコードを入力してください。")
             Exit Sub
         End If
-        ' Rows left behind keep no unsaved writes (Mono writes every control it validates and raises no
-        ' RowValidating), so F12 saves this row alone and the log holds its values.
-        For Each r As DataRow In Me.RgCtrlDBDataSet.RgMsDealer.Select("", "", DataViewRowState.ModifiedCurrent)
+        ' Rows left behind keep no unsaved writes and no unsaved new rows (Mono writes every control it
+        ' validates and raises no RowValidating), so F12 saves this row alone and the log holds its values.
+        For Each r As DataRow In Me.RgCtrlDBDataSet.RgMsDealer.Select("", "", DataViewRowState.ModifiedCurrent Or DataViewRowState.Added)
             If r IsNot DrV.Row Then r.RejectChanges()
         Next
 

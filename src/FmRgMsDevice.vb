@@ -212,9 +212,9 @@ Public Class FmRgMsDevice
             SubChuMsg("新規追加ボタンを押してから新規レコードを入力してください。")
             Exit Sub
         End If
-        ' Rows left behind keep no unsaved writes (Mono writes every control it validates and raises no
-        ' RowValidating), so F12 saves this row alone and the log holds its values.
-        For Each r As DataRow In RgCtrlDBDataSet.RgMsDevice.Select("", "", DataViewRowState.ModifiedCurrent)
+        ' Rows left behind keep no unsaved writes and no unsaved new rows (Mono writes every control it
+        ' validates and raises no RowValidating), so F12 saves this row alone and the log holds its values.
+        For Each r As DataRow In RgCtrlDBDataSet.RgMsDevice.Select("", "", DataViewRowState.ModifiedCurrent Or DataViewRowState.Added)
             If r IsNot row.Row Then r.RejectChanges()
         Next
         Log = "RgMsDevice" + "- 0:" + row(0).ToString + "  " + "1:" + row(1).ToString + " >>"

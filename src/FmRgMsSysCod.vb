@@ -278,6 +278,11 @@ Public Class FmRgMsSysCod
             SubChuMsg("新規追加ボタンを押してから新規レコードを入力してください。")
             Exit Sub
         End If
+        ' Rows left behind keep no unsaved writes and no unsaved new rows (Mono writes every control it
+        ' validates and raises no RowValidating), so F12 saves this row alone and the log holds its values.
+        For Each r As DataRow In RgCtrlDBDataSet.RgMsSysCod.Select("", "", DataViewRowState.ModifiedCurrent Or DataViewRowState.Added)
+            If r IsNot dvw.Row Then r.RejectChanges()
+        Next
 
         'ログのデータ
         Dim log As String = "RgMsSysCod- 1:" & dvw.Item(1).ToString & "  2:" & dvw.Item(2).ToString & " >>"

@@ -53,10 +53,10 @@ Public Class MasterTests
     End Function
 
     ' Types text into a bound box as the user does (the box has focus), initials answered, then F12's handler.
-    Private Shared Sub Save(ByVal f As Form, ByVal box As String, ByVal text As String)
+    Private Shared Sub Save(ByVal f As Form, ByVal box As String, ByVal text As String, Optional ByVal initials As String = "T1")
         Dim tb As TextBox = Ctl(f, box)
         f.ActiveControl = tb : tb.Text = text
-        Answer("操作担当記録", "OK", "T1")
+        Answer("操作担当記録", "OK", initials)
         Run(f, "BtSave_Click", f, EventArgs.Empty)
     End Sub
 
@@ -68,7 +68,8 @@ Public Class MasterTests
         Run(f, table & "DataGridView_CellClick", g, New DataGridViewCellEventArgs(0, g.CurrentCell.RowIndex))
     End Sub
 
-    ' One master screen: add (F5) and save, edit and save (after a look at another row, which keeps its UppDate), the blank-key message, delete (F9); each save logged.
+    ' One master screen: add (F5) and save, a new row left at blank initials, edit and save (after a look at another row, which keeps its UppDate;
+    ' the row left is not saved with it), the blank-key message, delete (F9); each save logged.
     Private Shared Sub AddEditDelete(ByVal f As Form, ByVal keyBox As String, ByVal nameBox As String, ByVal key As String,
                                      ByVal blankMsg As String, ByVal table As String, ByVal keyCol As String, ByVal nameCol As String)
         f.Show() : Application.DoEvents()
@@ -81,8 +82,12 @@ Public Class MasterTests
         AreEqual("T1", Scalar(q.Replace(nameCol, "AddM")), table & " initials")
         Dim other As String = CType(Ctl(f, table & "BindingSource"), BindingSource).Cast(Of DataRowView).Select(Function(v) v(keyCol).ToString).First(Function(k) k <> key)
         Dim qo As String = String.Format("SELECT UppDate FROM {0} WHERE {1} = '{2}'", table, keyCol, other), up As Object = Scalar(qo)
+        Run(f, "BtAdd_Click", f, EventArgs.Empty)
+        CType(Ctl(f, keyBox), TextBox).Text = key & "1"
+        Save(f, nameBox, "N1", "")
         ClickRow(f, table, keyCol, other) : f.ActiveControl = Ctl(f, nameBox) : ClickRow(f, table, keyCol, key)
         Save(f, nameBox, "N2")
+        Check(Scalar(q.Replace("'" & key & "'", "'" & key & "1'")) Is Nothing, table & " new row left at blank initials not saved")
         AreEqual("N2", Scalar(q), table & " edited")
         AreEqual(up, Scalar(qo), table & " row looked at untouched")
         Run(f, "BtAdd_Click", f, EventArgs.Empty)

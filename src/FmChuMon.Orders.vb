@@ -168,10 +168,16 @@ Public Class FmChuMon
             End If
 
         ElseIf RgSysNo.Length = 18 Then
-            ' An 18-character scan takes characters 9 to 14 directly as the management ID, with no
-            ' lookup in RgMsDt here.
+            ' An 18-character scan takes characters 9 to 14 directly as the management ID.
             ScanKikai = RgSysNo.Substring(8, 6)
-            SubChuMonSet(ScanKikai)
+            RgDt = RgMsDt.Select("試薬管理ID = '" & ScanKikai & "'")
+            If RgDt.Length > 0 Then
+                SubChuMonSet(ScanKikai)
+            Else
+                Using messBox = New MessegeOKDialog("未登録", "試薬管理ID: " & ScanKikai & " は登録されていません。")
+                    messBox.ShowDialog()
+                End Using
+            End If
 
         ElseIf RgSysNo.Length = 16 AndAlso RgSysNo.Substring(0, 2) = "01" Then
             ChkCode = RgSysNo.Substring(2, 14)

@@ -127,6 +127,11 @@ Public Class Dialog_Shuko
         ClRgShuKo = New Cl_RgShuKo()
         RtnCode = ClRgShuKo.RgUsedUpd(TxRgCtrlNoDtl.Text.Trim, 1, UdSta, UdStaSta, UdStaEnd,
                                       UdSuc, UdSucCod, InputTanto)
+        ' A failed update keeps the dialog open.
+        If RtnCode <> 1 Then
+            MessageBox.Show("使用データの更新に失敗しました。", "使用データ更新失敗", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
         UsedUpdDone = True
 
     End Sub

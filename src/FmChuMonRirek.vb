@@ -685,6 +685,7 @@ Public Class FmChuMonRirek
 ' last to leave the ID filter on screen. The 18-character branch reaches here without a master
 ' check, so an unknown ID just shows an empty grid.
 CheckName:
+        TxRgText.Text = String.Empty   ' so the next scan does not add to this code
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0
@@ -703,9 +704,11 @@ ExitDef:
         If String.IsNullOrWhiteSpace(strTemp) Then
             Return
         End If
+        FormShow = 0 ' the combo handler would clear the name being searched
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0
+        FormShow = 1
         SubOrderRead("", strTemp)      '試薬名称の一部による画面検索
     End Sub
 

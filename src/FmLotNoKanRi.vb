@@ -916,7 +916,8 @@ Public Class FmLotNoKanRi
 LetEnd:
         ' Any combo whose index actually changes fires the combo handler, which clears both text
         ' boxes and reloads unfiltered. SysNo was already taken, so the next call still filters by
-        ' it.
+        ' it. The code is cleared in any case, so the next scan does not add to it.
+        TxRgText.Text = String.Empty
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0

@@ -886,9 +886,10 @@ NoNext:
                 End If
             Else
 
-                ' Shown for every issued row in the grid on each registration, whether or not its
-                ' comment was touched.
+                ' Shown for an issued row whose comment differs from the one read.
                 If Not String.IsNullOrWhiteSpace(DataGridView1.Rows(i).Cells("出庫日").Value.ToString) Then
+                    Dim rowIss As DataRow() = RgDaCopy.Select("管理番号 = '" & DataGridView1.Rows(i).Cells("管理番号").Value.ToString & "'")
+                    If rowIss.Length > 0 AndAlso rowIss(0).Item("コメント").ToString.Trim = Convert.ToString(DataGridView1.Rows(i).Cells("コメント").Value).Trim Then Continue For
                     Dim msg As String = "No: " & DataGridView1.Rows(i).Cells(0).Value.ToString & "　" & DataGridView1.Rows(i).Cells(2).Value.ToString & vbCrLf & "は出庫済みです。" & vbCrLf & "コメントは更新できません。"
 
                     'ダイヤログ処理

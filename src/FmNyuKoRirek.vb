@@ -779,7 +779,8 @@ Public Class FmNyuKoRirek
 
         ' Setting an index that actually changes fires the combo handler. That handler clears both
         ' text boxes and reloads the whole range. The filtered load below must come after this, or
-        ' it would be overwritten.
+        ' it would be overwritten. The code is cleared in any case, so the next scan does not add to it.
+        Me.TxRgText.Text = String.Empty
         Me.ComboBox1.SelectedIndex = 0
         Me.ComboBox2.SelectedIndex = 0
         Me.ComboBox3.SelectedIndex = 0

@@ -502,6 +502,7 @@ Step05:
                         Dim UpdCons As Integer = ClDelCtrlNoDtl.RgUsedUpd(RgCtrlNoDtl, 0, 9, "", _
                                                                          Convert.ToString(Format(DateTimePicker1.Value, "yyyyMMdd")), _
                                                                          0, "", FcName)
+                        If UpdCons <> 1 Then MessageBox.Show("使用データの更新に失敗しました。", "使用データ更新失敗", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         ' The grid is not reloaded after finishing, so the list shows the state
                         ' from the last read.
                         GoTo Step05

@@ -903,7 +903,9 @@ Public Class FmShuKoRirek
         End If
 
         ' Changing a combo index runs the combo handler, which clears both text boxes and reloads
-        ' without a filter. The filtered read must therefore come after these lines.
+        ' without a filter. The filtered read must therefore come after these lines. The code is
+        ' cleared in any case, so the next scan does not add to it.
+        TxRgText.Text = String.Empty
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0

@@ -874,7 +874,9 @@ PrtEnd:
 StockRead:
         ' Any combo that is not already at index 0 fires its handler here. That handler clears
         ' TxRgText and TxRgNameSearch and reloads unfiltered. The ID-filtered call below must come
-        ' last so its result is the one left in the grid.
+        ' last so its result is the one left in the grid. The code is cleared in any case, so the
+        ' next scan does not add to it.
+        TxRgText.Text = String.Empty
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0

@@ -885,7 +885,9 @@ PRINT_EXIT:
 SEARCH1:
         ' Setting an index that is not already 0 raises ComboBox1_SelectedIndexChanged. That
         ' handler clears both text boxes and runs its own unfiltered read before the filtered read
-        ' below. Str_Text is local, so the ID survives.
+        ' below. Str_Text is local, so the ID survives. The code is cleared in any case, so the next
+        ' scan does not add to it.
+        Me.TxRgText.Text = String.Empty
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0

@@ -799,6 +799,8 @@ Public Class FmZaikoExp
 
             ' Changing an index fires ComboBox1_SelectedIndexChanged, which clears both text boxes
             ' and reloads without a filter. The filtered reload below then replaces that result.
+            ' The code is cleared in any case, so the next scan does not add to it.
+            TxRgText.Text = String.Empty
             ComboBox1.SelectedIndex = 0
             ComboBox2.SelectedIndex = 0
             ComboBox3.SelectedIndex = 0

@@ -174,6 +174,11 @@ Public Class IssuingTests
             AreEqual(Day, row().Cells("使用終了").Value, "end date after")
         End Using
         AreEqual(9, CInt(Bottle(a)("StateFlg")), "bottle ended")
+        Using d As New RgCtrl.Dialog_Shuko(Day & "73002199" & "01", "Edit reagent", "", Day, "")
+            d.Show() : Application.DoEvents()
+            Dim msg As List(Of String) = Answering(Sub() Ctl(Of Button)(d, "OK_Button").PerformClick())
+            Check(d.Visible AndAlso msg.Count = 2, "an unknown bottle's update fails with a message and keeps the dialog open")
+        End Using
     End Sub
 
     ''' <summary>出庫一覧: typing a name resets the filter combos without clearing the name being searched.</summary>
@@ -193,6 +198,8 @@ Public Class IssuingTests
             AreEqual("Filter rea", Ctl(Of TextBox)(f, "TxRgNameSearch").Text, "name kept")
             AreEqual(0, Ctl(Of ComboBox)(f, "ComboBox1").SelectedIndex, "combo reset")
             AreEqual(1, Grid(f).Rows.Count, "rows by name")
+            Scan(f, "730031")
+            AreEqual("", Ctl(Of TextBox)(f, "TxRgText").Text, "scanned code cleared")
         End Using
     End Sub
 

@@ -69,12 +69,16 @@ Public Class ReceivingTests
     End Sub
 
     ''' <summary>F2 as a user does it: a GS1 scan (AI 17 expiry, lot), a split GS1 scan (BarCodTyp 3, second half asked) and a 管理ID scan through Dialog_NyuKo whose
-    ''' open order of 3 offers the bulk entry (Dialog_IkaTu, 3 bottles); 入庫登録 writes them and prints their labels.</summary>
+    ''' open order of 3 offers the bulk entry (Dialog_IkaTu, 3 bottles); 入庫登録 writes them and prints their labels, and again
+    ''' with nothing changed says nothing.</summary>
     Public Shared Sub TestReceiveScanBulkAndLabels()
         AddGs1Reagent("720101", "受入試薬A", "04912345720101")
         AddReagent("720102", "受入試薬B", BarCodOut:=2)
         AddGs1Reagent("720103", "受入試薬G", "04912345720103", 3)
         Check(New Cl_RgChuMon().RgOrderAdd(Format(Today.AddDays(-1), "yyyyMMdd"), "720102", 1, 3, 0, "", "T") >= 1, "order")
+        AddReagent("720104", "受入試薬H")
+        Dim issued = Today8 & "720104" & New Cl_RgNyuKo().RgReagentAdd(Today8, "720104", 1, "20300101", "L1", "", "T").ToString("00") & "01"
+        AreEqual(1, New Cl_RgShuKo().RgShuKoCtrlNoDtl(issued, Today8, "", "0", "T"), "an entry of today issued")
         Dim prn = IO.Path.Combine(DataDir, "labels.prn")
         SetSetting("LabelPrinter", prn)
         Lot = "LOTB02" : Exp = Today.AddDays(90) : Count = 3 : Said.Clear() : Tm.Start()
@@ -88,6 +92,9 @@ Public Class ReceivingTests
                 AreEqual(5, grid.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Cells(0).Value.ToString = "未"), "pending rows")
                 Check(Said.Any(Function(s) s.Contains("3 個、注文しています")), "bulk entry offered")
                 TypeThenPress(grid, "コメント", 0, "box1", Keys.F12)
+                Said.Clear()
+                Run(f, "BtReagentAdd_Click", f, EventArgs.Empty)
+                AreEqual("", String.Join("|", Said), "no message for today's entries left as read, the issued one among them")
             End Using
         Finally
             Tm.Stop() : SetSetting("LabelPrinter", "")
@@ -185,6 +192,7 @@ Public Class ReceivingTests
             Dim tx = CType(Ctl(f, "TxRgText"), TextBox)
             tx.Text = "720402" : Run(f, "TxRgText_Leave", tx, EventArgs.Empty)
             AreEqual(1, grid.Rows.Count, "ID filter")
+            AreEqual("", tx.Text, "scanned code cleared")
             CType(Ctl(f, "TxRgNameSearch"), TextBox).Text = "試薬E"
             AreEqual("720401 L1 2|720401 L2 1", String.Join("|", rows()), "name filter")
             AreEqual(2, grid.Rows.Count, "name filter rows")

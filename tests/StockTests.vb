@@ -108,7 +108,8 @@ Public Class StockTests
         AreEqual(2, Mine(z.RgReagentLotNo(Ymd(-30), Ymd(0), 7401, 0, 0)).Length, "dealer filter")
     End Sub
 
-    ''' <summary>Each view under Xvfb: a dealer picked, then a name typed: the name stays and narrows the list; [ is no pattern.</summary>
+    ''' <summary>Each view under Xvfb: a dealer picked, then a name typed: the name stays and narrows the list; [ is no pattern;
+''' a scan then leaves an empty box for the next one.</summary>
     Public Shared Sub TestViewsNameSearchAfterDealerFilter()
         Seed()
         For Each f As Form In {New RgCtrl.FmStockCheck, New RgCtrl.FmZaiKoKanRi, New RgCtrl.FmZaikoExp, New RgCtrl.FmLotNoKanRi}
@@ -126,6 +127,10 @@ Public Class StockTests
                 Next
                 name.Text = "[在庫"
                 AreEqual(0, grid.Rows.Count, f.Name & " a name with [ is searched as typed")
+                Dim code = f.Controls.Find("TxRgText", True)(0)
+                code.Text = "740001"
+                f.GetType().GetMethod("TxRgText_Leave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {code, EventArgs.Empty})
+                Check(grid.Rows.Count > 0 AndAlso code.Text = "", f.Name & " a scan lists the reagent and clears its code")
             End Using
         Next
     End Sub
